@@ -1,0 +1,45 @@
+Imports Telerik.WinControls
+
+
+Public Class frm_Units
+    Public Units_filter As Integer
+    Public form_status As String
+    Private Sub Tbl_unitsBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingNavigatorSaveItem.Click
+
+        ' Validate and EndEdit push the focused box's pending edit into the row; without them the
+        ' last typed value is not saved.
+        Me.Validate()
+        Me.Tbl_unitsBindingSource.EndEdit()
+        ' Only the tbl_units adapter is set on the manager, so only unit rows are written.
+        Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
+
+    End Sub
+
+    Private Sub frm_Units_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
+        ' Units_filter must be set before Load; unset, it is 0.
+        Me.Tbl_unitsTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_units, Me.Units_filter)
+
+    End Sub
+
+    Private Sub FillBy1ToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles FillBy1ToolStripButton.Click
+        Try
+            ' CInt throws on empty or non-numeric text, and the catch shows that message.
+            Me.Tbl_unitsTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_units, CInt(PkunitsToolStripTextBox.Text))
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub frm_Units_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
+        form_status = "shown"
+
+    End Sub
+
+    Private Sub Tbl_unitsBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingSource.CurrentChanged
+        Me.Tblfile_fileBindingSource.Filter = "fk2key=" & CStr(Units_filter) & " and file_type ='files' and file_kind='units'"
+        Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
+
+    End Sub
+End Class

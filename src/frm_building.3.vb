@@ -1,0 +1,480 @@
+Imports syvatia.Num2Text
+Imports syvatia.syvatiadbDataSet
+Imports System.Data.OleDb
+Imports System.Math
+Partial Public Class frm_building
+    Inherits System.Windows.Forms.Form
+
+    Private Sub ToolStripButton28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton28.Click
+
+        ' x is taken before the new-contract branch reloads the binding source, so in the edit
+        ' branch it is the row as it was when saving began.
+        Dim x As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+        If addnewcontract = "New" Then
+
+        Else
+
+        End If
+        If addnewcontract = "New" Then
+            If ComboBox1.Text = "" Then
+                MsgBox("you should select tenant before save")
+                Exit Sub
+            End If
+            If Contract_NumberTextBox.Text = "" Then
+                MsgBox("Contract Number is invalid")
+                Exit Sub
+            End If
+
+            ' A unit picked on the master form overrides the unit key typed here; the tenant below
+            ' is linked to whatever TextBox1 holds.
+            If frm_masterv1.last_select_Unit <> Nothing Then
+                TextBox1.Text = frm_masterv1.last_select_Unit
+            End If
+
+            Me.Validate()
+            Tbl_contractBindingSource.EndEdit()
+            Tbl_contractTableAdapter.Update(SyvatiadbDataSet.tbl_contract)
+
+            Dim tenantadpt As New syvatiadbDataSetTableAdapters.tbltenants_uponlyTableAdapter
+            ' Links the tenant to the unit. The new-contract tenant list only offers tenants with
+            ' no flat, so a linked tenant drops out of it.
+            tenantadpt.Update(TextBox1.Text, ComboBox1.SelectedValue)
+            Dim k As Integer
+            Dim cont As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
+            Dim dst As syvatiadbDataSet.tbl_contractDataTable
+            ' Reloads only the highest contract key, taken as the row just saved, so Current
+            ' points at it before recur and Noofrenew are set.
+            dst = cont.GetDataByMaxcont
+            k = dst.Rows(0).Item("Maxcont")
+            Tbl_contractTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_contract, k)
+
+            Dim r As syvatiadbDataSet.tbl_contractRow
+            r = Tbl_contractBindingSource.Current.row
+            r.BeginEdit()
+            r.recur = "True"
+            r.Noofrenew = ""
+            r.EndEdit()
+            Tbl_contractTableAdapter.Update(SyvatiadbDataSet.tbl_contract)
+            addnewcontract = ""
+        Else
+            ' Marks the unit Occupied only when status changes to 9. Re-saving a contract already
+            ' at 9 does not touch the unit again.
+            If StatusComboBoxx.SelectedValue = 9 And x.Status <> 9 Then
+
+
+                Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
+
+                Dim connenction As New OleDbConnection
+                connenction.ConnectionString = connstr
+                Dim Str As String = "Update tbl_units   SET  Unit_status='Occupied'  where pkunits = ?"
+                Dim command As New OleDbCommand(Str, connenction)
+                command.Parameters.AddWithValue("@pkunits", CInt(TextBox1.Text))
+                connenction.Open()
+                command.ExecuteNonQuery()
+                connenction.Close()
+
+                Dim y As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+                ' recur "True" means the schedule already exists, so generation (Button3) and
+                ' Button12 are enabled as a pair of opposites.
+                Button3.Enabled = IIf(y.recur = "True", True, False)
+                Button12.Enabled = IIf(y.recur = "True", False, True)
+
+            End If
+
+            ' Closing (status 2) runs only on a change to 2. Any pending payment row for the
+            ' contract blocks it.
+            If Statusoldvalue <> 2 And StatusComboBoxx.SelectedValue = 2 Then
+
+
+                Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
+                Dim st As syvatiadbDataSet.tblttpDataTable
+                st = ttp.GetDataBypending(PKcontractTextBox.Text)
+                If st.Rows.Count <> 0 Then
+                    MsgBox("You can not close the contract because till you have pending payment please solve this issue")
+                    ' Skips the unit and tenant changes but still falls through to UpdateAll
+                    ' below, so other edits on the form are saved.
+                    GoTo 10
+                End If
+
+                Tbl_unitsTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_units, TextBox1.Text)
+
+                Dim rr As syvatiadbDataSet.tbl_unitsRow = Tbl_unitsBindingSource.Current.row
+                rr.BeginEdit()
+                rr.Unit_status = "Under maintenace"
+                rr.EndEdit()
+                Tbl_unitsBindingSource.EndEdit()
+                Tbl_unitsTableAdapter.Update(SyvatiadbDataSet.tbl_units)
+
+                Dim tenantadpt As New syvatiadbDataSetTableAdapters.tbltenants_uponlyTableAdapter
+                ' Unlinking the tenant (flat 0) makes them selectable again for a new contract.
+                tenantadpt.Update(0, ComboBox1.SelectedValue)
+
+            End If
+        End If
+
+10:
+        Me.Validate()
+        Tblfile_imgBindingSource.EndEdit()
+        Tblfile_fileBindingSource.EndEdit()
+        Tbl_contractBindingSource.EndEdit()
+        TblttpBindingSource.EndEdit()
+        TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
+        ' Status 50 is the value set for a new contract in Button5, which keeps payment generation
+        ' off until the contract has a real status.
+        If StatusComboBoxx.SelectedValue = 50 Then
+            Button3.Enabled = False
+            Button12.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub ToolStripButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton27.Click
+
+        Me.Validate()
+        Me.TbltenantsBindingSource.EndEdit()
+        Me.TbltenantsTableAdapter.Update(Me.SyvatiadbDataSet)
+    End Sub
+
+
+    Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton15.Click
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If StatusComboBoxx.SelectedValue = 9 Then
+            Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
+
+            Dim connenction As New OleDbConnection
+            connenction.ConnectionString = connstr
+            Dim Str As String = "Update tbl_units   SET  Unit_status='Occupied'  where pkunits = ?"
+            Dim command As New OleDbCommand(Str, connenction)
+            command.Parameters.AddWithValue("@pkunits", CInt(TextBox1.Text))
+            connenction.Open()
+            command.ExecuteNonQuery()
+            connenction.Close()
+
+
+            ' Builds the payment schedule. Pass 1 books the up-front items on the start date. Each
+            ' later pass books one rent row and loops while the next period start is still before
+            ' the end date.
+            Dim BegunTerm_Date As Date = sStart_DateDateTimePicker.Value
+            Dim EndTerm_Date As Date = End_DateDateTimePicker.Value
+            Dim xxx As Nullable(Of Date)
+            xxx = Nothing
+            Dim k, l As Integer
+            Dim x1 As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+            Dim propdata As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
+            Dim prop As syvatiadbDataSet.tbl_unitsDataTable
+            prop = propdata.GetDataByunitkey(x1.fk2unit)
+            k = prop.Rows(0).Item("PropertyID")
+            l = x1.fk2unit
+            Dim mytype As String = Me.Type_of_termComboBox.SelectedItem
+10:
+
+            ' Dim without an initializer does not reset the value when GoTo 10 jumps back above
+            ' it, so nocycle counts passes 1, 2, 3 and so on.
+            Dim nocycle As Integer
+
+            nocycle += 1
+
+            Dim EndValue, BegunValue As Date
+            If nocycle = 1 Then
+                Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
+                ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "", "", "True", "", "Yes")
+                If OtherCostsTextBox.Text <> 0 Then
+                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, OtherCostsTextBox.Text, "pending", xxx, "Other Fees", "T", "", "", "True", "", "Yes")
+                End If
+                If InsuranceTextBox.Text <> 0 Then
+                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, InsuranceTextBox.Text, "pending", xxx, "Insurance Fee", "T", "", "", "True", "", "Yes")
+                    ' Insurance is booked twice: as pending on the start date and as
+                    ' "Payable_from" on the end date.
+                    ttp.Insert(PKcontractTextBox.Text, EndTerm_Date, InsuranceTextBox.Text, "Payable_from", xxx, "Insurance Fee", "T", "", "", "True", "", "Yes")
+
+                End If
+                If Opening_contractTextBox.Text <> "" Then
+                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Opening_contractTextBox.Text, "pending", xxx, "Contract openning fee", "T", "", "", "True", "", "Yes")
+                End If
+                EndValue = BegunTerm_Date
+                BegunValue = BegunTerm_Date
+            Else
+                ' The case labels must match the combo's item text exactly, including "Dailly".
+                ' Example, Monthly from 1 Jan to 1 Apr: pass 1 books rent on 1 Jan. Pass 2 books 1
+                ' Feb with next start 1 Mar. Pass 3 books 1 Mar with next start 1 Apr, which stops
+                ' the loop, so there are three rent rows.
+                Select Case mytype
+                    Case "Monthly"
+                        EndValue = DateAdd(DateInterval.Month, nocycle - 1, BegunTerm_Date)
+                        BegunValue = DateAdd(DateInterval.Month, nocycle, BegunTerm_Date)
+                    Case "Yearly"
+                        EndValue = DateAdd(DateInterval.Year, nocycle - 1, BegunTerm_Date)
+                        BegunValue = DateAdd(DateInterval.Year, nocycle, BegunTerm_Date)
+                    Case "Half year"
+                        EndValue = DateAdd(DateInterval.Month, (nocycle - 1) * 6, BegunTerm_Date)
+                        BegunValue = DateAdd(DateInterval.Month, nocycle * 6, BegunTerm_Date)
+                    Case "Quarterly"
+                        EndValue = DateAdd(DateInterval.Quarter, nocycle - 1, BegunTerm_Date)
+                        BegunValue = DateAdd(DateInterval.Quarter, nocycle, BegunTerm_Date)
+                    Case "Weekly"
+                        EndValue = DateAdd(DateInterval.WeekOfYear, nocycle - 1, BegunTerm_Date)
+                        BegunValue = DateAdd(DateInterval.WeekOfYear, nocycle, BegunTerm_Date)
+                    Case "Dailly"
+                        EndValue = DateAdd(DateInterval.Day, nocycle - 1, BegunTerm_Date)
+                        BegunValue = DateAdd(DateInterval.Day, nocycle, BegunTerm_Date)
+                End Select
+
+                Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
+                If nocycle = 1 Then
+                    ttp.Insert(PKcontractTextBox.Text, EndValue, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "cash", "", "True", "", "Yes")
+                Else
+                    ttp.Insert(PKcontractTextBox.Text, EndValue, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "", "", "True", "", "Yes")
+
+                End If
+            End If
+
+            ' If the start date is on or after the end date, only the pass 1 rows are created.
+            If BegunValue <> EndTerm_Date And BegunValue < EndTerm_Date Then
+                GoTo 10
+            End If
+            Dim yy As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+            yy.BeginEdit()
+            yy.recur = "True"
+            yy.Noofrenew = "1"
+            yy.EndEdit()
+            Tbl_contractTableAdapter.Update(SyvatiadbDataSet.tbl_contract)
+        End If
+        ' Runs whether or not status is 9, and writes over the recur value set just above.
+        Dim x As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+        x.BeginEdit()
+        x.recur = False
+        x.Noofrenew = "1"
+        x.EndEdit()
+        Tbl_contractTableAdapter.Update(SyvatiadbDataSet.tbl_contract)
+        ' An empty contract key becomes 0 so the filter expression stays valid and matches no
+        ' rows.
+        TblttpBindingSource.Filter = "FK2Contracts= " & IIf(PKcontractTextBox.Text = "", "0", PKcontractTextBox.Text)
+        TblttpTableAdapter.FillBycontractID(SyvatiadbDataSet.tblttp, PKcontractTextBox.Text)
+        Dim y As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+        Button12.Enabled = IIf(y.recur = True, False, True)
+
+    End Sub
+
+
+    Private Sub TabControl3_Selected(sender As System.Object, e As System.Windows.Forms.TabControlEventArgs) Handles TabControl3.Selected
+
+    End Sub
+
+    Private Sub TblttpDataGridView_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+
+        If e.ColumnIndex = 1 Then
+
+        End If
+    End Sub
+
+    Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton1.Click
+
+    End Sub
+
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        addnewunit = "New"
+        addnewunit_tab = "New"
+        Button5.Enabled = False
+        Me.TabControl1.SelectedTab = Me.TabPage2
+        Me.TabControl1.TabPages("TabPage2").Enabled = True
+        Tbl_unitsBindingSource.AddNew()
+        ' A new unit has no files yet, so both attachment lists are filtered to show nothing.
+        Tblfile_fileBindingSource.Filter = "pk_files = 0"
+        Tblfile_imgBindingSource.Filter = "pk_files = 0"
+
+    End Sub
+
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        addnewcontract_tab = "New"
+        addnewcontract = "New"
+        Dim xxx As Nullable(Of Date)
+        xxx = Nothing
+
+        Me.TabControl1.SelectedTab = Me.TabPage3
+        Me.TabControl1.TabPages("TabPage3").Enabled = True
+        ' A blank custom format shows the pickers as empty until a date is chosen. The
+        ' ValueChanged handlers restore dd/MM/yyyy.
+        Me.sStart_DateDateTimePicker.CustomFormat = " "
+        Me.End_DateDateTimePicker.CustomFormat = " "
+        Dim unit_code As String = frm_masterv1.last_select_contract
+        Tbl_contractBindingSource.AddNew()
+        Me.TabControl1.TabPages("TabPage2").Enabled = False
+        TblttpBindingSource.Filter = "PKTTP=0"
+        ' Only tenants not linked to any unit can be chosen for a new contract.
+        TbltenantsBindingSourceAll.Filter = "Fk_flat  Is Null OR Fk_flat = 0 "
+
+        StatusComboBoxx.SelectedText = "New"
+        StatusComboBoxx.Text = "New"
+        ' Status 50 marks a contract that is not yet saved. Button12 and Button13 stay off until
+        ' it is.
+        StatusComboBoxx.SelectedValue = 50
+        Button12.Enabled = False
+        Button13.Enabled = False
+
+    End Sub
+
+    Private Sub TabControl1_Selecting(sender As Object, e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl1.Selecting
+
+        If addnewunit_tab = "New" Then
+            e.TabPage.Enabled = True
+            addnewunit_tab = ""
+        End If
+        addnewcontract_tab = ""
+        ' Falls back to the contract last selected on the master form, and then to 0, so the
+        ' filter never ends in an empty value.
+        TblttpBindingSource.Filter = "FK2Contracts= " & IIf(PKcontractTextBox.Text = "", IIf(frm_masterv1.last_select_contract = "", 0, frm_masterv1.last_select_contract), PKcontractTextBox.Text)
+
+    End Sub
+
+    Private Sub StatusComboBox1_Enter(sender As Object, e As System.EventArgs)
+        combostatus = 1
+        Dim x As System.Windows.Forms.ComboBox
+        x = sender
+        oldvalue = x.Text
+    End Sub
+
+    Private Sub StatusComboBox1_Leave(sender As Object, e As System.EventArgs)
+        ' stopflag suppresses exactly one Leave check and then clears itself.
+        If stopflag = 1 Then
+            stopflag = 0
+            Exit Sub
+        End If
+        Dim x As System.Windows.Forms.ComboBox
+        x = sender
+        newovalue = x.Text
+        If newovalue = "paid" And oldvalue = "pending" Then
+            ' Only a change from pending to paid flags the row, at the index recorded by
+            ' DataRepeater1_ItemTemplate_Enter.
+            payment_cell(currentlocation) = 1
+        End If
+
+    End Sub
+
+    Private Sub StatusComboBox1_LostFocus(sender As Object, e As System.EventArgs)
+        combostatus = 0
+    End Sub
+
+    Private Sub DataRepeater1_ItemTemplate_Enter(sender As Object, e As System.EventArgs)
+        Dim x As Microsoft.VisualBasic.PowerPacks.DataRepeaterItem
+        x = sender
+        currentlocation = x.ItemIndex
+
+    End Sub
+    Private Sub Start_DateDateTimePicker_ValueChanged(sender As System.Object, e As System.EventArgs) Handles sStart_DateDateTimePicker.ValueChanged
+        sStart_DateDateTimePicker.CustomFormat = "dd/MM/yyyy"
+    End Sub
+
+    Private Sub End_DateDateTimePicker_ValueChanged(sender As System.Object, e As System.EventArgs) Handles End_DateDateTimePicker.ValueChanged
+        End_DateDateTimePicker.CustomFormat = "dd/MM/yyyy"
+    End Sub
+
+    Private Sub Contract_DateDateTimePicker_ValueChanged(sender As System.Object, e As System.EventArgs) Handles Contract_DateDateTimePicker.ValueChanged
+        Contract_DateDateTimePicker.CustomFormat = "dd/MM/yyyy"
+    End Sub
+
+    Private Sub DataGridView2_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
+        ' Any error, such as a double click on the header row, ends the handler silently.
+        On Error GoTo 10
+        editttp = DataGridView2.Rows(e.RowIndex).Cells(1).Value
+        ' A negative key is handled as a new payment entry for this contract rather than an edit.
+        If editttp < 0 Then
+            frm_ttp_edit.TblttpBindingSource.AddNew()
+            frm_ttp_edit.FK2ContractsTextBox.Text = PKcontractTextBox.Text
+            frm_ttp_edit.currentfromstatus = "addnew"
+        End If
+
+        frm_ttp_edit.Show()
+10:
+2150:
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim x, currentdir As String
+        Dim openfile As New OpenFileDialog
+        openfile.InitialDirectory = "C:\My Documents"
+        openfile.ShowDialog()
+        x = openfile.FileName
+        currentdir = openfile.SafeFileName
+
+        Dim appPath As String = IO.Directory.GetCurrentDirectory()
+        ' A cancelled dialog leaves SafeFileName empty, so nothing is copied or recorded.
+        If currentdir = "" Then
+            Exit Sub
+        End If
+        ' If a file with the same name already exists in fil_img, it is kept and the new record
+        ' points at it. Files are never overwritten.
+        If System.IO.File.Exists(appPath & "/fil_img/" & currentdir) = True Then
+        Else
+            FileCopy(x, appPath & "/fil_img/" & currentdir)
+        End If
+        Dim adp As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
+        Dim unitrow As syvatiadbDataSet.tbl_unitsRow
+        unitrow = Tbl_unitsBindingSource.Current.row
+        Dim mymax
+        mymax = unitrow.pkunits
+        Dim fch As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
+        Dim fch_tbl As syvatiadbDataSet.tbl_unitsDataTable
+        fch_tbl = fch.GetDataBymaxunit
+        ' A unit not yet saved has a negative key, so the attachment is linked to the highest
+        ' saved unit key instead.
+        If unitrow.pkunits < 0 Then
+            mymax = fch_tbl.Rows(0).Item("max_pkunits")
+        End If
+        ' The stored path is relative, so opening it later resolves against the current directory
+        ' at that time.
+        adp.Insert("images", 0, ".\fil_img\" & currentdir, "", "units", mymax)
+        Tblfile_imgTableAdapter.Fill(SyvatiadbDataSet.tblfile_img)
+
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Dim x, currentdir As String
+        Dim openfile As New OpenFileDialog
+        openfile.InitialDirectory = "C:\My Documents"
+        openfile.ShowDialog()
+        x = openfile.FileName
+        currentdir = openfile.SafeFileName
+
+        Dim appPath As String = IO.Directory.GetCurrentDirectory()
+        If currentdir = "" Then
+            Exit Sub
+        End If
+        If System.IO.File.Exists(appPath & "/fil_img/" & currentdir) = True Then
+        Else
+            FileCopy(x, appPath & "/fil_img/" & currentdir)
+        End If
+        Dim adp As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
+        Dim unitrow As syvatiadbDataSet.tbl_unitsRow
+        unitrow = Tbl_unitsBindingSource.Current.row
+        Dim mymax
+        mymax = unitrow.pkunits
+        Dim fch As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
+        Dim fch_tbl As syvatiadbDataSet.tbl_unitsDataTable
+        fch_tbl = fch.GetDataBymaxunit
+        If unitrow.pkunits < 0 Then
+            mymax = fch_tbl.Rows(0).Item("max_pkunits")
+        End If
+        adp.Insert("files", 0, ".\fil_img\" & currentdir, "", "units", mymax)
+        Tblfile_fileTableAdapter.Fill(SyvatiadbDataSet.tblfile_file)
+
+    End Sub
+
+    Private Sub Tblfile_fileDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Tblfile_fileDataGridView.CellContentClick
+
+        Dim x As String = Me.Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(1).Value
+
+        ' Opens the stored path with the program the shell associates with it.
+        System.Diagnostics.Process.Start(x)
+
+    End Sub
+
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        Dim x As String = Me.DataGridView1.Rows(e.RowIndex).Cells(1).Value
+
+        System.Diagnostics.Process.Start(x)
+
+    End Sub
+End Class

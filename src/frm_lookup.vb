@@ -1,0 +1,19 @@
+Public Class Frm_Lookup
+
+    Private Sub Frm_Lookup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Tbllookup1TableAdapter.Fill(Me.SyvatiadbDataSet.tbllookup1)
+        Me.TbllookupTableAdapter.Fill(Me.SyvatiadbDataSet.tbllookup)
+
+    End Sub
+
+    Private Sub Tbllookup1ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbllookup1ComboBox.SelectedIndexChanged
+        ' Replaces the designer filter covering both categories, so the grid shows only the chosen
+        ' category.
+        Me.TbllookupBindingSource.Filter = "category= '" & Tbllookup1ComboBox.Text & "'"
+    End Sub
+
+    Private Sub TbllookupBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbllookupBindingNavigatorSaveItem.Click
+        ' Saves only tbllookup; tbllookup1 only feeds the filter list.
+        Me.TbllookupTableAdapter.Update(Me.SyvatiadbDataSet.tbllookup)
+    End Sub
+End Class
