@@ -68,7 +68,7 @@ Public Class App_classes
             ' This expands before any children exist. The restore pass further down sets the final
             ' state.
             If frm_masterv1.arr(0, newNodex.Name) = "Yes" Then
-                frm_masterv1.TreeView1.Nodes(0).Expand()
+                frm_masterv1.TreeView1.Nodes(m).Expand()
             End If
 
 
@@ -146,8 +146,8 @@ Public Class App_classes
             ' after the whole subtree exists, so it decides the final state regardless of the
             ' earlier Expand call.
             If frm_masterv1.arr(0, newNodex.Name) = "Yes" Or frm_masterv1.arr(0, newNodex.Name) = "Yess" Then
-                frm_masterv1.TreeView1.Nodes(0).Expand()
-            Else : frm_masterv1.TreeView1.Nodes(0).Collapse()
+                frm_masterv1.TreeView1.Nodes(m).Expand()
+            Else : frm_masterv1.TreeView1.Nodes(m).Collapse()
             End If
 
             ' The restore pass reaches nodes by position, not by key, and queries the database
@@ -157,8 +157,8 @@ Public Class App_classes
             For building As Integer = 0 To BuildingsBYid.Rows.Count - 1
 
                 If frm_masterv1.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yes" Or frm_masterv1.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yess" Then
-                    frm_masterv1.TreeView1.Nodes(0).Nodes(building).Expand()
-                Else : frm_masterv1.TreeView1.Nodes(0).Nodes(building).Collapse()
+                    frm_masterv1.TreeView1.Nodes(m).Nodes(building).Expand()
+                Else : frm_masterv1.TreeView1.Nodes(m).Nodes(building).Collapse()
                 End If
 
                 Dim unitsa As syvatiadbDataSet.tbl_unitsDataTable = unitAdapter.GetDataByBuilID(BuildingsBYid.Rows(building).Item(0))
@@ -167,24 +167,24 @@ Public Class App_classes
                     ' Level index 2 is units. Companies, buildings, contracts and tenants use 0,
                     ' 1, 3 and 4.
                     If frm_masterv1.arr(2, unitsa.Rows(unitc).Item(0)) = "Yes" Or frm_masterv1.arr(2, unitsa.Rows(unitc).Item(0)) = "Yess" Then
-                        frm_masterv1.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Expand()
-                    Else : frm_masterv1.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Collapse()
+                        frm_masterv1.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Expand()
+                    Else : frm_masterv1.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Collapse()
                     End If
 
                     Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(unitsa.Rows(unitc).Item(0))
                     For contractcounter = 0 To contracts.Rows.Count - 1
 
                         If frm_masterv1.arr(3, contracts.Rows(contractcounter).Item(0)) = "Yes" Or frm_masterv1.arr(3, contracts.Rows(contractcounter).Item(0)) = "Yess" Then
-                            frm_masterv1.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Nodes(contractcounter).Expand()
-                        Else : frm_masterv1.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Nodes(contractcounter).Collapse()
+                            frm_masterv1.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Nodes(contractcounter).Expand()
+                        Else : frm_masterv1.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Nodes(contractcounter).Collapse()
                         End If
 
                         Dim tenants As syvatiadbDataSet.tbltenantsDataTable = tenantadap.GetDataBypktenant(contracts.Rows(contractcounter).Item("fK2Custmer"))
 
                         For tenantcounter = 0 To tenants.Rows.Count - 1
                             If frm_masterv1.arr(4, tenants.Rows(tenantcounter).Item(0)) = "Yes" Or frm_masterv1.arr(4, tenants.Rows(tenantcounter).Item(0)) = "Yess" Then
-                                frm_masterv1.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Nodes(contractcounter).Nodes(tenantcounter).Expand()
-                            Else : frm_masterv1.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Nodes(contractcounter).Nodes(tenantcounter).Collapse()
+                                frm_masterv1.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Nodes(contractcounter).Nodes(tenantcounter).Expand()
+                            Else : frm_masterv1.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Nodes(contractcounter).Nodes(tenantcounter).Collapse()
                             End If
 
                         Next
@@ -224,7 +224,7 @@ Public Class App_classes
             newNodex.Name = infodat.Rows(m)(0)
             frm_paymenttrk.TreeView1.Nodes.Add(newNodex)
             If frm_paymenttrk.arr(0, newNodex.Name) = "Yes" Then
-                frm_paymenttrk.TreeView1.Nodes(0).Expand()
+                frm_paymenttrk.TreeView1.Nodes(m).Expand()
             End If
             Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(newNodex.Name)
 
@@ -251,13 +251,13 @@ Public Class App_classes
             contractAdapter.Connection.Close()
             unitAdapter.Connection.Close()
             If frm_paymenttrk.arr(0, newNodex.Name) = "Yes" Or frm_paymenttrk.arr(0, newNodex.Name) = "Yess" Then
-                frm_paymenttrk.TreeView1.Nodes(0).Expand()
-            Else : frm_paymenttrk.TreeView1.Nodes(0).Collapse()
+                frm_paymenttrk.TreeView1.Nodes(m).Expand()
+            Else : frm_paymenttrk.TreeView1.Nodes(m).Collapse()
             End If
             For building As Integer = 0 To BuildingsBYid.Rows.Count - 1
                 If frm_paymenttrk.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yes" Or frm_paymenttrk.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yess" Then
-                    frm_paymenttrk.TreeView1.Nodes(0).Nodes(building).Expand()
-                Else : frm_paymenttrk.TreeView1.Nodes(0).Nodes(building).Collapse()
+                    frm_paymenttrk.TreeView1.Nodes(m).Nodes(building).Expand()
+                Else : frm_paymenttrk.TreeView1.Nodes(m).Nodes(building).Collapse()
                 End If
 
                 Dim unitsa As syvatiadbDataSet.tbl_unitsDataTable = unitAdapter.GetDataByBuilID(BuildingsBYid.Rows(building).Item(0))
@@ -265,8 +265,8 @@ Public Class App_classes
 
                 For unitc = 0 To unitsa.Rows.Count - 1
                     If frm_paymenttrk.arr(2, unitsa.Rows(unitc).Item(0)) = "Yes" Or frm_paymenttrk.arr(2, unitsa.Rows(unitc).Item(0)) = "Yess" Then
-                        frm_paymenttrk.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Expand()
-                    Else : frm_paymenttrk.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Collapse()
+                        frm_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Expand()
+                    Else : frm_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Collapse()
                     End If
 
                     Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(unitsa.Rows(unitc).Item(0))
@@ -321,7 +321,7 @@ Public Class App_classes
             newNodex.Name = infodat.Rows(m)(0)
             frm_rpt_paymenttrk.TreeView1.Nodes.Add(newNodex)
             If frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yes" Then
-                frm_rpt_paymenttrk.TreeView1.Nodes(0).Expand()
+                frm_rpt_paymenttrk.TreeView1.Nodes(m).Expand()
             End If
             Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(newNodex.Name)
 
@@ -351,20 +351,20 @@ Public Class App_classes
             ' last "Yess" found wins. For example, if both a company and one of its units hold
             ' "Yess", the unit ends up selected.
             If frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yes" Or frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yess" Then
-                frm_rpt_paymenttrk.TreeView1.Nodes(0).Expand()
+                frm_rpt_paymenttrk.TreeView1.Nodes(m).Expand()
                 If frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yess" Then
-                    frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(0)
+                    frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(m)
                 End If
 
-            Else : frm_rpt_paymenttrk.TreeView1.Nodes(0).Collapse()
+            Else : frm_rpt_paymenttrk.TreeView1.Nodes(m).Collapse()
             End If
             For building As Integer = 0 To BuildingsBYid.Rows.Count - 1
                 If frm_rpt_paymenttrk.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yes" Or frm_rpt_paymenttrk.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yess" Then
-                    frm_rpt_paymenttrk.TreeView1.Nodes(0).Nodes(building).Expand()
+                    frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building).Expand()
                     If frm_rpt_paymenttrk.arr(1, BuildingsBYid.Rows(building).Item(0)) = "Yess" Then
-                        frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(0).Nodes(building)
+                        frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building)
                     End If
-                Else : frm_rpt_paymenttrk.TreeView1.Nodes(0).Nodes(building).Collapse()
+                Else : frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building).Collapse()
                 End If
 
                 Dim unitsa As syvatiadbDataSet.tbl_unitsDataTable = unitAdapter.GetDataByBuilID(BuildingsBYid.Rows(building).Item(0))
@@ -372,11 +372,11 @@ Public Class App_classes
 
                 For unitc = 0 To unitsa.Rows.Count - 1
                     If frm_rpt_paymenttrk.arr(2, unitsa.Rows(unitc).Item(0)) = "Yes" Or frm_rpt_paymenttrk.arr(2, unitsa.Rows(unitc).Item(0)) = "Yess" Then
-                        frm_rpt_paymenttrk.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Expand()
+                        frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Expand()
                         If frm_rpt_paymenttrk.arr(2, unitsa.Rows(unitc).Item(0)) = "Yess" Then
-                            frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(0).Nodes(building).Nodes(unitc)
+                            frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc)
                         End If
-                    Else : frm_rpt_paymenttrk.TreeView1.Nodes(0).Nodes(building).Nodes(unitc).Collapse()
+                    Else : frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Collapse()
                     End If
 
                     Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(unitsa.Rows(unitc).Item(0))
