@@ -1,0 +1,83 @@
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test's own database, made from the program's schema in a new folder that becomes
+''' |DataDirectory| (where the program's connection string points), and the program's forms.
+''' </summary>
+Public Class TestDb
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "syvatia-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        Directory.SetCurrentDirectory(Folder)
+        Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "syvatiadb.sql")))
+    End Sub
+
+    Public Function Execute(sql As String, ParamArray values() As Object) As Integer
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "syvatiadb.sqlite"))
+            connection.Open()
+            Dim command As New SqliteCommand(sql, connection)
+            For Each value In values
+                command.Parameters.Add(New SqliteParameter With {.Value = value})
+            Next
+            Return command.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "syvatiadb.sqlite"))
+            connection.Open()
+            Dim command As New SqliteCommand(sql, connection)
+            For Each value In values
+                command.Parameters.Add(New SqliteParameter With {.Value = value})
+            Next
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Two companies: Alpha (building 1 with units 1 and 2) and Beta (building 2 with unit 3);
+    ''' contract 1 (active, tenant 1) on unit 1, contract 2 (active, tenant 2) on unit 3 and
+    ''' contract 3 (closed, tenant 3) on unit 2.
+    ''' </summary>
+    Public Sub SeedTwoCompanies()
+        Execute("INSERT INTO tblcompanyinfo VALUES (?, ?), (?, ?)", 1, "Alpha", 2, "Beta")
+        Execute("INSERT INTO tblbuildings (ID, fkcompany, Property_name) VALUES (?, ?, ?), (?, ?, ?)", 1, 1, "Tower", 2, 2, "Block")
+        Execute("INSERT INTO tbl_units (pkunits, PropertyID, Flat_Number, Unit_status) VALUES (?, ?, ?, ?), (?, ?, ?, ?), (?, ?, ?, ?)",
+                1, 1, "A1", "Occupied", 2, 1, "A2", "Vacant", 3, 2, "B1", "Occupied")
+        Execute("INSERT INTO tbltenants (Pktenants, Telants_Name, fk_flat) VALUES (?, ?, ?), (?, ?, ?), (?, ?, ?)", 1, "John", 1, 2, "Mary", 3, 3, "Gone", 0)
+        Execute("INSERT INTO tbl_contract (PKcontract, fk2unit, fK2Custmer, Contract_Number, Status) VALUES (?, ?, ?, ?, ?), (?, ?, ?, ?, ?), (?, ?, ?, ?, ?)",
+                1, 1, 1, "C-1", 9, 2, 3, 2, "C-2", 9, 3, 2, 3, "C-3", 2)
+    End Sub
+
+    ''' <summary>The program's default instance of a form (My.Forms), as its own code reaches it.</summary>
+    Friend Shared ReadOnly Property Forms As syvatia.My.MyProject.MyForms
+        Get
+            Return syvatia.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Shows a form, so that its Load runs, and lets it paint.</summary>
+    Public Shared Sub Show(form As Form)
+        form.Show()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Raises the tree's NodeMouseClick as a click on the node does.</summary>
+    Public Shared Sub ClickNode(node As TreeNode)
+        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(node.TreeView, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+            form.Dispose()
+        Next
+        SqliteConnection.ClearAllPools()
+    End Sub
+End Class
