@@ -74,6 +74,30 @@ Public Class TestDb
             Invoke(node.TreeView, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
     End Sub
 
+    ''' <summary>
+    ''' Runs the action, answering each message box that it shows with the named button (or by
+    ''' closing it); returns the boxes' texts.
+    ''' </summary>
+    Public Shared Function Answering(action As Action, Optional answer As String = "OK") As List(Of String)
+        Dim shown As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                    Dim button = box.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = answer)
+                    If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return shown
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
             form.Dispose()
