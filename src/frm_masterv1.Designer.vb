@@ -22,13 +22,17 @@ Partial Class frm_masterv1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.PaymentTrackingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportGeneratorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LookupListsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SearchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UnitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TenantDuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.LookupListsToolStripMenuItem, Me.SearchToolStripMenuItem, Me.UnitsToolStripMenuItem, Me.TenantDuesToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
@@ -43,6 +47,26 @@ Partial Class frm_masterv1
         '
         Me.ReportGeneratorToolStripMenuItem.Name = "ReportGeneratorToolStripMenuItem"
         Me.ReportGeneratorToolStripMenuItem.Text = "Report generator"
+        '
+        'LookupListsToolStripMenuItem
+        '
+        Me.LookupListsToolStripMenuItem.Name = "LookupListsToolStripMenuItem"
+        Me.LookupListsToolStripMenuItem.Text = "Lookup lists"
+        '
+        'SearchToolStripMenuItem
+        '
+        Me.SearchToolStripMenuItem.Name = "SearchToolStripMenuItem"
+        Me.SearchToolStripMenuItem.Text = "Search"
+        '
+        'UnitsToolStripMenuItem
+        '
+        Me.UnitsToolStripMenuItem.Name = "UnitsToolStripMenuItem"
+        Me.UnitsToolStripMenuItem.Text = "Units"
+        '
+        'TenantDuesToolStripMenuItem
+        '
+        Me.TenantDuesToolStripMenuItem.Name = "TenantDuesToolStripMenuItem"
+        Me.TenantDuesToolStripMenuItem.Text = "Tenant dues"
         '
         'TreeView1
         '
@@ -73,5 +97,9 @@ Partial Class frm_masterv1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents PaymentTrackingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportGeneratorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LookupListsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TenantDuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 End Class

@@ -56,4 +56,22 @@ Public Class frm_masterv1
     Private Sub ReportGeneratorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReportGeneratorToolStripMenuItem.Click
         ShowChild(frm_rpt_paymenttrk)
     End Sub
+
+    Private Sub LookupListsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LookupListsToolStripMenuItem.Click
+        ShowChild(Frm_Lookup)
+    End Sub
+
+    Private Sub SearchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SearchToolStripMenuItem.Click
+        ShowChild(frm_search)
+    End Sub
+
+    ''' <summary>Opens the unit picked in the tree (frm_Units reads Units_filter as it loads).</summary>
+    Private Sub UnitsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnitsToolStripMenuItem.Click
+        frm_Units.Units_filter = CInt(last_select_Unit)
+        ShowChild(frm_Units)
+    End Sub
+
+    Private Sub TenantDuesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TenantDuesToolStripMenuItem.Click
+        ShowChild(tenant_dues)
+    End Sub
 End Class
