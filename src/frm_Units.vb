@@ -6,9 +6,9 @@ Public Class frm_Units
     Public form_status As String
     Private Sub Tbl_unitsBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingNavigatorSaveItem.Click
 
-        ' Validate and EndEdit push the focused box's pending edit into the row; without them the
-        ' last typed value is not saved.
-        Me.Validate()
+        ' ValidateChildren and EndEdit push the focused box's pending edit into the row; without them
+        ' the last typed value is not saved (Mono's Validate does nothing).
+        Me.ValidateChildren()
         Me.Tbl_unitsBindingSource.EndEdit()
         ' Only the tbl_units adapter is set on the manager, so only unit rows are written.
         Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
@@ -25,7 +25,9 @@ Public Class frm_Units
     Private Sub FillBy1ToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles FillBy1ToolStripButton.Click
         Try
             ' CInt throws on empty or non-numeric text, and the catch shows that message.
-            Me.Tbl_unitsTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_units, CInt(PkunitsToolStripTextBox.Text))
+            ' The unit's files are filtered on Units_filter: it takes the key typed.
+            Units_filter = CInt(PkunitsToolStripTextBox.Text)
+            Me.Tbl_unitsTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_units, Units_filter)
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -38,8 +40,12 @@ Public Class frm_Units
     End Sub
 
     Private Sub Tbl_unitsBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingSource.CurrentChanged
+        ' Under Mono a fill or a new filter moves the grid's current cell onto its new-item row,
+        ' which adds a blank row to the files: that row is off meanwhile.
+        Me.Tblfile_fileDataGridView.AllowUserToAddRows = False
         Me.Tblfile_fileBindingSource.Filter = "fk2key=" & CStr(Units_filter) & " and file_type ='files' and file_kind='units'"
         Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
+        Me.Tblfile_fileDataGridView.AllowUserToAddRows = True
 
     End Sub
 End Class

@@ -20,9 +20,9 @@ Public Class Frm_Lookup
     End Sub
 
     Private Sub TbllookupBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbllookupBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push the grid's pending edit into the row, or the last typed value is
-        ' not saved. Saves only tbllookup; tbllookup1 only feeds the filter list.
-        Me.Validate()
+        ' ValidateChildren and EndEdit push the grid's pending edit into the row, or the last typed
+        ' value is not saved. Saves only tbllookup; tbllookup1 only feeds the filter list.
+        Me.ValidateChildren()
         Me.TbllookupBindingSource.EndEdit()
         ' Mono's grid also adds blank rows as it steps onto its new-item row: they are dropped.
         For Each blank As DataRow In Me.SyvatiadbDataSet.tbllookup.Select("Lookupitem IS NULL AND category IS NULL AND Tag IS NULL", "", DataViewRowState.Added)
