@@ -16,6 +16,8 @@ Public Class frm_Units
     End Sub
 
     Private Sub frm_Units_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Mono sizes a toolbar text box to its text: empty, the key box would have no width.
+        Me.PkunitsToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
         Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
         ' Units_filter must be set before Load; unset, it is 0.
         Me.Tbl_unitsTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_units, Me.Units_filter)
