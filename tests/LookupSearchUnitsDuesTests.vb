@@ -35,6 +35,7 @@ Public Class LookupTests
                    End Sub
         type(0, 0, "Fixing")
         type(1, 2, "")
+        ' Stepping onto the new-item row adds the new item (under Mono also blank ones, not saved).
         grid.CurrentCell = grid.Rows(2).Cells(0)
         Dim added As DataRowView = screen.TbllookupBindingSource.Current
         added("Lookupitem") = "Plumbing"
