@@ -56,4 +56,8 @@ Public Class frm_masterv1
     Private Sub ReportGeneratorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReportGeneratorToolStripMenuItem.Click
         ShowChild(frm_rpt_paymenttrk)
     End Sub
+
+    Private Sub VendorsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VendorsToolStripMenuItem.Click
+        ShowChild(frm_vendors)
+    End Sub
 End Class
