@@ -22,13 +22,17 @@ Partial Class frm_masterv1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.PaymentTrackingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportGeneratorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TenantDueDatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FinancialPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SummaryFinancialPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.ReportsToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
@@ -43,6 +47,30 @@ Partial Class frm_masterv1
         '
         Me.ReportGeneratorToolStripMenuItem.Name = "ReportGeneratorToolStripMenuItem"
         Me.ReportGeneratorToolStripMenuItem.Text = "Report generator"
+        '
+        'ReportsToolStripMenuItem
+        '
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TenantDueDatesToolStripMenuItem, Me.FinancialPositionToolStripMenuItem, Me.SummaryFinancialPositionToolStripMenuItem})
+        Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
+        Me.ReportsToolStripMenuItem.Text = "Reports"
+        '
+        'TenantDueDatesToolStripMenuItem
+        '
+        Me.TenantDueDatesToolStripMenuItem.Name = "TenantDueDatesToolStripMenuItem"
+        Me.TenantDueDatesToolStripMenuItem.Tag = "rpt_track"
+        Me.TenantDueDatesToolStripMenuItem.Text = "Tenant due dates"
+        '
+        'FinancialPositionToolStripMenuItem
+        '
+        Me.FinancialPositionToolStripMenuItem.Name = "FinancialPositionToolStripMenuItem"
+        Me.FinancialPositionToolStripMenuItem.Tag = "rpt_fposition"
+        Me.FinancialPositionToolStripMenuItem.Text = "Financial position"
+        '
+        'SummaryFinancialPositionToolStripMenuItem
+        '
+        Me.SummaryFinancialPositionToolStripMenuItem.Name = "SummaryFinancialPositionToolStripMenuItem"
+        Me.SummaryFinancialPositionToolStripMenuItem.Tag = "Srpt_fposition"
+        Me.SummaryFinancialPositionToolStripMenuItem.Text = "Summary financial position"
         '
         'TreeView1
         '
@@ -73,5 +101,9 @@ Partial Class frm_masterv1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents PaymentTrackingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportGeneratorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TenantDueDatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FinancialPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SummaryFinancialPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 End Class

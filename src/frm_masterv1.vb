@@ -56,4 +56,11 @@ Public Class frm_masterv1
     Private Sub ReportGeneratorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReportGeneratorToolStripMenuItem.Click
         ShowChild(frm_rpt_paymenttrk)
     End Sub
+
+    ''' <summary>Opens the report filters for the report in the item's Tag; an open one is closed first, as its Load reads Reportname.</summary>
+    Private Sub ReportFilters_Click(sender As Object, e As EventArgs) Handles TenantDueDatesToolStripMenuItem.Click, FinancialPositionToolStripMenuItem.Click, SummaryFinancialPositionToolStripMenuItem.Click
+        Reportname = sender.Tag
+        frm_rpt_filters.Close()
+        ShowChild(frm_rpt_filters)
+    End Sub
 End Class
