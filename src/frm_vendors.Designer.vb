@@ -44,7 +44,7 @@ Partial Class frm_vendors
         Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_vendors))
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.Pk_tblvendorsTextBox = New System.Windows.Forms.TextBox()
-        Me.TblvendorsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblvendorsBindingSource = New PullingBindingSource(Me.components)
         Me.SyvatiadbDataSet = New syvatia.syvatiadbDataSet()
         Me.VendornameTextBox = New System.Windows.Forms.TextBox()
         Me.PmtTextBox = New System.Windows.Forms.TextBox()
@@ -64,7 +64,7 @@ Partial Class frm_vendors
         Me.TaxIDTextBox = New System.Windows.Forms.TextBox()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
-        Me.VendordsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.VendordsDataGridView = New NewRowDataGridView()
         Me.Pk2vendoraccountttp = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.payment_Status = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Contract_Status = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -82,7 +82,7 @@ Partial Class frm_vendors
         Me.VendordsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.Tblfile_fileDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Tblfile_fileDataGridView = New NewRowDataGridView()
         Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -1082,7 +1082,7 @@ Partial Class frm_vendors
     Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents VendordsDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents TblvendorsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblvendorsBindingSource As PullingBindingSource
     Friend WithEvents TblvendorsTableAdapter As syvatia.syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

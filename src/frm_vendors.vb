@@ -122,9 +122,10 @@ Public Class frm_vendors
 
     Private Sub Tblfile_fileDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Tblfile_fileDataGridView.CellContentClick
         Dim s As String
-        ' Cells(1) is the location column. A relative path there resolves against the current
-        ' directory, so it must match the one used when the file was added.
-        s = Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(1).Value
+        ' Cells(0) is the Address column, where Button2 records the path (location stays empty).
+        ' A relative path there resolves against the current directory, so it must match the one
+        ' used when the file was added.
+        s = Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(0).Value
         Process.Start(s)
 
     End Sub

@@ -1,0 +1,43 @@
+' Stand-ins for the parts of .NET's Windows Forms that Mono's do not follow, which the vendor
+' screens rely on.
+
+''' <summary>
+''' A DataGridView whose new row stays a placeholder, as .NET shows it until a cell is typed
+''' into: Mono's grid adds a row to the data source whenever its current cell lands on the new
+''' row, also when a refill of an empty list moves the position there; the grid then misses the
+''' refill's rows, and a blank row that a filter hides makes it add again without end.
+''' </summary>
+Public Class NewRowDataGridView
+    Inherits DataGridView
+
+    Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+    End Sub
+End Class
+
+''' <summary>
+''' A BindingSource whose EndEdit first writes the bound controls' values into the current item,
+''' as .NET's does; Mono's writes none (and Form.Validate is not implemented), so a value the
+''' code or the user put into a control that still has the focus was lost.
+''' </summary>
+Public Class PullingBindingSource
+    Inherits BindingSource
+
+    Public Sub New(container As System.ComponentModel.IContainer)
+        MyBase.New(container)
+    End Sub
+
+    Public Shadows Sub EndEdit()
+        ' Mono puts the item back into every control each time one value is written: hold that
+        ' until all are written.
+        RaiseListChangedEvents = False
+        For Each bound As Binding In CurrencyManager.Bindings
+            ' As .NET's, a value that does not parse (e.g. "" for a number) is left out.
+            Try
+                bound.WriteValue()
+            Catch ex As ArgumentException
+            End Try
+        Next
+        RaiseListChangedEvents = True
+        MyBase.EndEdit()
+    End Sub
+End Class

@@ -1,0 +1,201 @@
+Public Class VendorTests
+    Implements IDisposable
+
+    Private ReadOnly db As New TestDb
+    Private ReadOnly main As frm_masterv1 = TestDb.Forms.frm_masterv1
+    Private ReadOnly screen As frm_vendors
+
+    ''' <summary>
+    ''' Vendors Pipes (Plumbing; work orders 1, 2 and 3, one file) and Sparks (Electric; work
+    ''' order 4) over the two companies; the vendor screen open.
+    ''' </summary>
+    Public Sub New()
+        db.SeedTwoCompanies()
+        db.Execute("INSERT INTO tbllookup (PKLookup, Lookupitem, category) VALUES (?, ?, ?), (?, ?, ?), (?, ?, ?), (?, ?, ?)",
+                   101, "Plumbing", "Vendortype", 102, "Electric", "Vendortype", 103, "All", "Vendortype", 201, "Repair", "Action_Subtype")
+        db.Execute("INSERT INTO tblvendors (pk_tblvendors, Vendorname, Vendortype, City) VALUES (?, ?, ?, ?), (?, ?, ?, ?)", 1, "Pipes", 101, "Oran", 2, "Sparks", 102, "Tlemcen")
+        db.Execute("INSERT INTO tblvendoraccountttp (Pk2vendoraccountttp, Cost, Action_type, Action_Details, Cost_Center_ID, SubCost_Center, Due_paid, OnAccount, payment_Status, VendorID, venordlock) VALUES " &
+                   "(1, 30, 201, 'tap', 1, 1, '2026-05-01', 'Owner', 'pending', 1, 'True'), (2, 40, 201, 'pipe', 1, 2, '2026-05-02', 'Owner', 'pending', 1, 'True'), " &
+                   "(3, 45, 201, 'drain', 2, 3, '2026-05-03', 'Owner', 'pending', 1, 'True'), (4, 50, 201, 'wiring', 2, 3, '2026-05-04', 'Owner', 'pending', 2, 'True')")
+        db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES (?, ?, ?, ?, ?, ?), (?, ?, ?, ?, ?, ?)",
+                   "files", 0, ".\fil_img\offer.pdf", "", "vendors", 1, "files", 0, ".\fil_img\plan.pdf", "", "Buildings", 1)
+        TestDb.Show(main)
+        main.VendorsToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        screen = TestDb.Forms.frm_vendors
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        db.Dispose()
+    End Sub
+
+    Private Function Names() As String()
+        Return screen.TreeView1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray()
+    End Function
+
+    ''' <summary>Raises a grid's event for a cell as the mouse does (OnCellDoubleClick, OnCellContentClick).</summary>
+    Private Shared Sub Raise(grid As DataGridView, handler As String, row As Integer, column As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>Runs the action, choosing the file in each file dialog that it opens.</summary>
+    Private Shared Sub Choosing(action As Action, file As String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                    Dim dialog As Object = box.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                    Dim field = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+                    field("fileNameComboBox").Text = file
+                    field("openSaveButton").PerformClick()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Opens a work order in the edit screen as a double-click on its row does (the last row: a new one).</summary>
+    Private Function OpenWorkOrder(row As Integer) As frm_Edit_ttp_vendor
+        Raise(screen.VendordsDataGridView, "OnCellDoubleClick", row, 1)
+        Application.DoEvents()
+        Return TestDb.Forms.frm_Edit_ttp_vendor
+    End Function
+
+    <Fact>
+    Public Sub The_tree_lists_the_vendors_shows_the_picked_one_and_filters_by_type()
+        Assert.Same(main, screen.MdiParent)
+        Assert.Equal({"Pipes", "Sparks"}, Names())
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        Assert.Equal({"Pipes", "Oran"}, {screen.VendornameTextBox.Text, screen.CityTextBox.Text})
+        Assert.Equal({"tap", "pipe", "drain"}, screen.VendordsBindingSource.Cast(Of DataRowView).Select(Function(r) r("Action_Details")))
+        Assert.Equal("Repair", screen.VendordsBindingSource(0)("Lookupitem"))
+        Assert.Equal({".\fil_img\offer.pdf"}, screen.Tblfile_fileBindingSource.Cast(Of DataRowView).Select(Function(r) r("Address")))
+
+        screen.ComboBox1.SelectedValue = 102
+        screen.Button3.PerformClick()
+        Assert.Equal({"Sparks"}, Names())
+        screen.ComboBox1.SelectedValue = 103
+        screen.Button3.PerformClick()
+        Assert.Equal({"Pipes", "Sparks"}, Names())
+    End Sub
+
+    <Fact>
+    Public Sub A_saved_vendor_shows_its_new_name_in_the_tree()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(1)
+        screen.VendornameTextBox.Text = "Sparks Ltd"
+        screen.Tbl_contractBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("Sparks Ltd", db.Scalar("SELECT Vendorname FROM tblvendors WHERE pk_tblvendors = 2"))
+        Assert.Equal({"Pipes", "Sparks Ltd"}, Names())
+    End Sub
+
+    <Fact>
+    Public Sub An_attached_file_is_copied_recorded_and_opened_from_the_grid()
+        Dim chosen = Path.Combine(Path.GetTempPath(), "quote-" & Guid.NewGuid().ToString("N") & ".txt")
+        File.WriteAllText(chosen, "quote")
+        Directory.CreateDirectory(Path.Combine(db.Folder, "fil_img"))
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        screen.TabControl1.SelectedTab = screen.TabPage2
+        Choosing(Sub() screen.Button2.PerformClick(), chosen)
+        File.Delete(chosen)
+
+        Dim name = Path.GetFileName(chosen)
+        Assert.Equal("quote", File.ReadAllText(Path.Combine(db.Folder, "fil_img", name)))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblfile_file WHERE Address = ? AND file_kind = 'vendors' AND fk2key = 1", ".\fil_img\" & name))
+        Dim grid = screen.Tblfile_fileDataGridView
+        Application.DoEvents()
+        Assert.Equal({".\fil_img\offer.pdf", ".\fil_img\" & name}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
+        ' Mono hands no document to a program here: the system's refusal of the named file is
+        ' what shows (an empty name fails before, with InvalidOperationException).
+        Dim opening = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Raise(grid, "OnCellContentClick", 1, 0))
+        Assert.IsType(Of ComponentModel.Win32Exception)(opening.InnerException)
+    End Sub
+
+    <Fact>
+    Public Sub A_work_order_added_from_the_new_row_is_saved_for_the_vendor_once_it_has_a_due_date()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(1)
+        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
+        Assert.True(edit.Panel1.Enabled)
+        edit.CostTextBox.Text = "75"
+        edit.Action_DetailsTextBox.Text = "socket"
+        edit.Action_typeComboBox.SelectedValue = 201
+        edit.Cost_Center_IDComboBox.SelectedValue = 2
+        edit.SubCost_CenterComboBox.SelectedValue = 3
+        edit.Payment_StatusComboBox.SelectedItem = "pending"
+        edit.OnAccountComboBox.SelectedItem = "Owner"
+        Dim texts = TestDb.Answering(Sub() edit.Button1.PerformClick())
+        Assert.Equal({"payment date is empty , please fill it before saving"}, texts)
+        Assert.Equal(4L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp"))
+
+        edit.Due_paidDateTimePicker.Checked = True
+        edit.Due_paidDateTimePicker.Value = #2026-07-01#
+        edit.Button1.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE VendorID = 2 AND Cost = 75 AND Action_Details = 'socket' AND Action_type = 201 AND SubCost_Center = 3 AND date(Due_paid) = '2026-07-01' AND venordlock = 'True'"))
+        Assert.Equal({"wiring", "socket"}, screen.VendordsBindingSource.Cast(Of DataRowView).Select(Function(r) r("Action_Details")))
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp"))
+    End Sub
+
+    <Fact>
+    Public Sub Paying_a_work_order_records_the_expense_but_not_without_its_action_date()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        Dim edit = OpenWorkOrder(0)
+        Assert.Equal("tap", edit.Action_DetailsTextBox.Text)
+        edit.Payment_StatusComboBox.SelectedItem = "paid"
+        Assert.Equal("Cash", edit.ComboBox1.Text)
+        Dim texts = TestDb.Answering(Sub() edit.Button1.PerformClick())
+        Assert.Equal({"payment  date is empty , please fill it before saving"}, texts)
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
+
+        edit.Action_DateDateTimePicker.Checked = True
+        edit.Action_DateDateTimePicker.Value = #2026-06-15#
+        edit.Button1.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 30 AND Action_type = 'Expenses' AND Action_Details LIKE 'tap  contract Number  %' AND Cost_Center_ID = 1 AND Subcost_center = 1"))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE Pk2vendoraccountttp = 1 AND payment_Status = 'paid' AND PaymentType = 'Cash' AND date(Action_Date) = '2026-06-15'"))
+        Assert.Equal("paid", screen.VendordsBindingSource(0)("payment_Status"))
+    End Sub
+
+    <Fact>
+    Public Sub A_work_order_on_account_of_the_tenant_charges_the_contract_a_pending_instalment()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
+        edit.CostTextBox.Text = "60"
+        edit.Action_DetailsTextBox.Text = "paint"
+        edit.Cost_Center_IDComboBox.SelectedValue = 1
+        edit.SubCost_CenterComboBox.SelectedValue = 1
+        edit.OnAccountComboBox.SelectedItem = "Tenant"
+        Assert.True(edit.ContractIDComboBox.Enabled)
+        edit.ContractIDComboBox.SelectedValue = 1
+        edit.Payment_StatusComboBox.SelectedItem = "pending"
+        edit.Due_paidDateTimePicker.Checked = True
+        edit.Due_paidDateTimePicker.Value = #2026-08-01#
+        edit.Button1.PerformClick()
+
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE FK2Contracts = 1 AND date(Duedate) = '2026-08-01' AND Paymnetvalue = 60 AND Status = 'pending' AND Payment_Date IS NULL AND Description = 'paint' AND ContractItem = 'No'"))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE VendorID = 1 AND OnAccount = 'Tenant' AND ContractID = 1"))
+        Assert.Equal("C-1", screen.VendordsBindingSource.Cast(Of DataRowView).Last()("Contract_Number"))
+    End Sub
+
+    <Fact>
+    Public Sub Vouchers_show_just_the_selected_work_orders()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        Application.DoEvents()
+        screen.VendordsDataGridView.Rows(0).Selected = True
+        screen.VendordsDataGridView.Rows(2).Selected = True
+        screen.Button1.PerformClick()
+        Application.DoEvents()
+
+        Dim voucher = TestDb.Forms.frm_rpt_v_voucher
+        Assert.Same(main, voucher.MdiParent)
+        Dim shown As BindingSource = voucher.ReportViewer1.Grid.DataSource
+        Assert.Same(voucher.QryvendorvoucherBindingSource, shown)
+        Assert.Equal({1, 3}, shown.Cast(Of DataRowView).Select(Function(r) CInt(r("Pk2vendoraccountttp"))).OrderBy(Function(k) k))
+        Assert.Equal("Pipes", shown(0)("Vendorname"))
+    End Sub
+End Class
