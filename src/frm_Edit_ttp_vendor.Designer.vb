@@ -67,7 +67,7 @@ Partial Class frm_Edit_ttp_vendor
         Me.Action_DetailsTextBox = New System.Windows.Forms.TextBox()
         Me.Cost_Center_IDComboBox = New System.Windows.Forms.ComboBox()
         Me.TblbuildingsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.SubCost_CenterComboBox = New System.Windows.Forms.ComboBox()
+        Me.SubCost_CenterComboBox = New TextChangedComboBox()
         Me.TblunitsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Action_SubtypeTextBox = New System.Windows.Forms.TextBox()
         Me.ContractIDComboBox = New System.Windows.Forms.ComboBox()

@@ -41,3 +41,23 @@ Public Class PullingBindingSource
         MyBase.EndEdit()
     End Sub
 End Class
+
+''' <summary>
+''' A ComboBox that raises TextChanged for each change of its text: once the code has set the
+''' text of Mono's to "", a pick from the list changes the text without raising it.
+''' </summary>
+Public Class TextChangedComboBox
+    Inherits ComboBox
+
+    Private raised As String = ""
+
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        raised = Text
+        MyBase.OnTextChanged(e)
+    End Sub
+
+    Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+        If Text <> raised Then OnTextChanged(EventArgs.Empty)
+        MyBase.OnSelectedIndexChanged(e)
+    End Sub
+End Class

@@ -14,9 +14,9 @@ Public Class VendorTests
         db.Execute("INSERT INTO tbllookup (PKLookup, Lookupitem, category) VALUES (?, ?, ?), (?, ?, ?), (?, ?, ?), (?, ?, ?)",
                    101, "Plumbing", "Vendortype", 102, "Electric", "Vendortype", 103, "All", "Vendortype", 201, "Repair", "Action_Subtype")
         db.Execute("INSERT INTO tblvendors (pk_tblvendors, Vendorname, Vendortype, City) VALUES (?, ?, ?, ?), (?, ?, ?, ?)", 1, "Pipes", 101, "Oran", 2, "Sparks", 102, "Tlemcen")
-        db.Execute("INSERT INTO tblvendoraccountttp (Pk2vendoraccountttp, Cost, Action_type, Action_Details, Cost_Center_ID, SubCost_Center, Due_paid, OnAccount, payment_Status, VendorID, venordlock) VALUES " &
-                   "(1, 30, 201, 'tap', 1, 1, '2026-05-01', 'Owner', 'pending', 1, 'True'), (2, 40, 201, 'pipe', 1, 2, '2026-05-02', 'Owner', 'pending', 1, 'True'), " &
-                   "(3, 45, 201, 'drain', 2, 3, '2026-05-03', 'Owner', 'pending', 1, 'True'), (4, 50, 201, 'wiring', 2, 3, '2026-05-04', 'Owner', 'pending', 2, 'True')")
+        db.Execute("INSERT INTO tblvendoraccountttp (Pk2vendoraccountttp, Cost, Action_type, Action_Details, Cost_Center_ID, SubCost_Center, Due_paid, Action_Date, OnAccount, payment_Status, VendorID, venordlock) VALUES " &
+                   "(1, 30, 201, 'tap', 1, 1, '2026-05-01', '2026-04-01', 'Owner', 'pending', 1, 'True'), (2, 40, 201, 'pipe', 1, 2, '2026-05-02', '2026-04-02', 'Owner', 'pending', 1, 'True'), " &
+                   "(3, 45, 201, 'drain', 2, 3, '2026-05-03', '2026-04-03', 'Owner', 'pending', 1, 'True'), (4, 50, 201, 'wiring', 2, 3, '2026-05-04', '2026-04-04', 'Owner', 'pending', 2, 'True')")
         db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES (?, ?, ?, ?, ?, ?), (?, ?, ?, ?, ?, ?)",
                    "files", 0, ".\fil_img\offer.pdf", "", "vendors", 1, "files", 0, ".\fil_img\plan.pdf", "", "Buildings", 1)
         TestDb.Show(main)
@@ -60,8 +60,18 @@ Public Class VendorTests
         End Try
     End Sub
 
+    ''' <summary>Gives the control the value and leaves it, as a user does: its bindings take it.</summary>
+    Private Shared Sub Enter(control As Control, propertyName As String, value As Object)
+        CallByName(control, propertyName, CallType.Set, value)
+        For Each bound As Binding In control.DataBindings
+            bound.WriteValue()
+        Next
+    End Sub
+
     ''' <summary>Opens a work order in the edit screen as a double-click on its row does (the last row: a new one).</summary>
     Private Function OpenWorkOrder(row As Integer) As frm_Edit_ttp_vendor
+        ' The first click of the two makes the cell current as well.
+        screen.VendordsDataGridView.CurrentCell = screen.VendordsDataGridView.Rows(row).Cells(1)
         Raise(screen.VendordsDataGridView, "OnCellDoubleClick", row, 1)
         Application.DoEvents()
         Return TestDb.Forms.frm_Edit_ttp_vendor
@@ -121,19 +131,19 @@ Public Class VendorTests
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(1)
         Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
         Assert.True(edit.Panel1.Enabled)
-        edit.CostTextBox.Text = "75"
-        edit.Action_DetailsTextBox.Text = "socket"
-        edit.Action_typeComboBox.SelectedValue = 201
-        edit.Cost_Center_IDComboBox.SelectedValue = 2
-        edit.SubCost_CenterComboBox.SelectedValue = 3
-        edit.Payment_StatusComboBox.SelectedItem = "pending"
-        edit.OnAccountComboBox.SelectedItem = "Owner"
+        Enter(edit.CostTextBox, "Text", "75")
+        Enter(edit.Action_DetailsTextBox, "Text", "socket")
+        Enter(edit.Action_typeComboBox, "SelectedValue", 201)
+        Enter(edit.Cost_Center_IDComboBox, "SelectedValue", 2)
+        Enter(edit.SubCost_CenterComboBox, "SelectedValue", 3)
+        Enter(edit.Payment_StatusComboBox, "SelectedItem", "pending")
+        Enter(edit.OnAccountComboBox, "SelectedItem", "Owner")
         Dim texts = TestDb.Answering(Sub() edit.Button1.PerformClick())
         Assert.Equal({"payment date is empty , please fill it before saving"}, texts)
         Assert.Equal(4L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp"))
 
-        edit.Due_paidDateTimePicker.Checked = True
-        edit.Due_paidDateTimePicker.Value = #2026-07-01#
+        Enter(edit.Due_paidDateTimePicker, "Checked", True)
+        Enter(edit.Due_paidDateTimePicker, "Value", #2026-07-01#)
         edit.Button1.PerformClick()
         Application.DoEvents()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE VendorID = 2 AND Cost = 75 AND Action_Details = 'socket' AND Action_type = 201 AND SubCost_Center = 3 AND date(Due_paid) = '2026-07-01' AND venordlock = 'True'"))
@@ -146,14 +156,15 @@ Public Class VendorTests
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         Dim edit = OpenWorkOrder(0)
         Assert.Equal("tap", edit.Action_DetailsTextBox.Text)
-        edit.Payment_StatusComboBox.SelectedItem = "paid"
+        Enter(edit.Payment_StatusComboBox, "SelectedItem", "paid")
         Assert.Equal("Cash", edit.ComboBox1.Text)
+        Enter(edit.ComboBox1, "Text", "Cash")
         Dim texts = TestDb.Answering(Sub() edit.Button1.PerformClick())
         Assert.Equal({"payment  date is empty , please fill it before saving"}, texts)
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
 
-        edit.Action_DateDateTimePicker.Checked = True
-        edit.Action_DateDateTimePicker.Value = #2026-06-15#
+        Enter(edit.Action_DateDateTimePicker, "Checked", True)
+        Enter(edit.Action_DateDateTimePicker, "Value", #2026-06-15#)
         edit.Button1.PerformClick()
         Application.DoEvents()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 30 AND Action_type = 'Expenses' AND Action_Details LIKE 'tap  contract Number  %' AND Cost_Center_ID = 1 AND Subcost_center = 1"))
@@ -165,16 +176,16 @@ Public Class VendorTests
     Public Sub A_work_order_on_account_of_the_tenant_charges_the_contract_a_pending_instalment()
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
-        edit.CostTextBox.Text = "60"
-        edit.Action_DetailsTextBox.Text = "paint"
-        edit.Cost_Center_IDComboBox.SelectedValue = 1
-        edit.SubCost_CenterComboBox.SelectedValue = 1
-        edit.OnAccountComboBox.SelectedItem = "Tenant"
+        Enter(edit.CostTextBox, "Text", "60")
+        Enter(edit.Action_DetailsTextBox, "Text", "paint")
+        Enter(edit.Cost_Center_IDComboBox, "SelectedValue", 1)
+        Enter(edit.SubCost_CenterComboBox, "SelectedValue", 1)
+        Enter(edit.OnAccountComboBox, "SelectedItem", "Tenant")
         Assert.True(edit.ContractIDComboBox.Enabled)
-        edit.ContractIDComboBox.SelectedValue = 1
-        edit.Payment_StatusComboBox.SelectedItem = "pending"
-        edit.Due_paidDateTimePicker.Checked = True
-        edit.Due_paidDateTimePicker.Value = #2026-08-01#
+        Enter(edit.ContractIDComboBox, "SelectedValue", 1)
+        Enter(edit.Payment_StatusComboBox, "SelectedItem", "pending")
+        Enter(edit.Due_paidDateTimePicker, "Checked", True)
+        Enter(edit.Due_paidDateTimePicker, "Value", #2026-08-01#)
         edit.Button1.PerformClick()
 
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE FK2Contracts = 1 AND date(Duedate) = '2026-08-01' AND Paymnetvalue = 60 AND Status = 'pending' AND Payment_Date IS NULL AND Description = 'paint' AND ContractItem = 'No'"))
