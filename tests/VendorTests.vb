@@ -70,8 +70,9 @@ Public Class VendorTests
 
     ''' <summary>Opens a work order in the edit screen as a double-click on its row does (the last row: a new one).</summary>
     Private Function OpenWorkOrder(row As Integer) As frm_Edit_ttp_vendor
-        ' The first click of the two makes the cell current as well.
+        ' The first click of the two makes the cell current as well, the second begins to edit it.
         screen.VendordsDataGridView.CurrentCell = screen.VendordsDataGridView.Rows(row).Cells(1)
+        screen.VendordsDataGridView.BeginEdit(True)
         Raise(screen.VendordsDataGridView, "OnCellDoubleClick", row, 1)
         Application.DoEvents()
         Return TestDb.Forms.frm_Edit_ttp_vendor
@@ -148,6 +149,7 @@ Public Class VendorTests
         Application.DoEvents()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE VendorID = 2 AND Cost = 75 AND Action_Details = 'socket' AND Action_type = 201 AND SubCost_Center = 3 AND date(Due_paid) = '2026-07-01' AND venordlock = 'True'"))
         Assert.Equal({"wiring", "socket"}, screen.VendordsBindingSource.Cast(Of DataRowView).Select(Function(r) r("Action_Details")))
+        Assert.Equal(3, screen.VendordsDataGridView.Rows.Count)
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp"))
     End Sub
 
