@@ -2,20 +2,21 @@
 ' screens rely on.
 
 ''' <summary>
-''' A DataGridView whose new row stays a placeholder that is not edited: Mono's grid adds a row
+''' A DataGridView for a list that its screen refills, whose new row stays a placeholder and
+''' whose cells are not edited in place (there an edit is never saved). Mono's grid adds a row
 ''' to the data source whenever its current cell lands on the new row, also when a refill of an
-''' empty list moves the position there, and a refill while a cell of the new row is edited
-''' leaves it without rows; the grid then misses the refill's rows, and a blank row that a
-''' filter hides makes it add again without end.
+''' empty list moves the position there, and a refill while a cell is edited (a double-click
+''' begins to edit it) leaves it without rows; a blank row that a filter hides makes it add again
+''' without end.
 ''' </summary>
-Public Class NewRowDataGridView
+Public Class ListDataGridView
     Inherits DataGridView
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
     End Sub
 
     Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
-        Return CurrentCell IsNot Nothing AndAlso Not CurrentCell.OwningRow.IsNewRow AndAlso MyBase.BeginEdit(selectAll)
+        Return False
     End Function
 End Class
 

@@ -171,7 +171,7 @@ Public Class VendorTests
         Application.DoEvents()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 30 AND Action_type = 'Expenses' AND Action_Details LIKE 'tap  contract Number  %' AND Cost_Center_ID = 1 AND Subcost_center = 1"))
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE Pk2vendoraccountttp = 1 AND payment_Status = 'paid' AND PaymentType = 'Cash' AND date(Action_Date) = '2026-06-15'"))
-        Assert.Equal("paid", screen.VendordsBindingSource(0)("payment_Status"))
+        Assert.Equal("paid", screen.VendordsDataGridView.Rows(0).Cells("payment_Status").Value)
     End Sub
 
     <Fact>
