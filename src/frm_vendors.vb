@@ -55,8 +55,7 @@ Public Class frm_vendors
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' No event reaches this handler (Button1 is handled by Button1_Click_1) and frm_Action_type
-        ' is not part of the program.
+        ' No event reaches this handler (Button1_Click_1 handles Button1); there is no frm_Action_type.
         'frm_Action_type.MdiParent = frm_masterv1
         'frm_Action_type.Show()
     End Sub
