@@ -26,13 +26,18 @@ Partial Class frm_masterv1
         Me.SearchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UnitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TenantDuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TenantDueDatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FinancialPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SummaryFinancialPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.LookupListsToolStripMenuItem, Me.SearchToolStripMenuItem, Me.UnitsToolStripMenuItem, Me.TenantDuesToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.LookupListsToolStripMenuItem, Me.SearchToolStripMenuItem, Me.UnitsToolStripMenuItem, Me.TenantDuesToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.VendorsToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
@@ -67,6 +72,34 @@ Partial Class frm_masterv1
         '
         Me.TenantDuesToolStripMenuItem.Name = "TenantDuesToolStripMenuItem"
         Me.TenantDuesToolStripMenuItem.Text = "Tenant dues"
+        'ReportsToolStripMenuItem
+        '
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TenantDueDatesToolStripMenuItem, Me.FinancialPositionToolStripMenuItem, Me.SummaryFinancialPositionToolStripMenuItem})
+        Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
+        Me.ReportsToolStripMenuItem.Text = "Reports"
+        '
+        'TenantDueDatesToolStripMenuItem
+        '
+        Me.TenantDueDatesToolStripMenuItem.Name = "TenantDueDatesToolStripMenuItem"
+        Me.TenantDueDatesToolStripMenuItem.Tag = "rpt_track"
+        Me.TenantDueDatesToolStripMenuItem.Text = "Tenant due dates"
+        '
+        'FinancialPositionToolStripMenuItem
+        '
+        Me.FinancialPositionToolStripMenuItem.Name = "FinancialPositionToolStripMenuItem"
+        Me.FinancialPositionToolStripMenuItem.Tag = "rpt_fposition"
+        Me.FinancialPositionToolStripMenuItem.Text = "Financial position"
+        '
+        'SummaryFinancialPositionToolStripMenuItem
+        '
+        Me.SummaryFinancialPositionToolStripMenuItem.Name = "SummaryFinancialPositionToolStripMenuItem"
+        Me.SummaryFinancialPositionToolStripMenuItem.Tag = "Srpt_fposition"
+        Me.SummaryFinancialPositionToolStripMenuItem.Text = "Summary financial position"
+        '
+        'VendorsToolStripMenuItem
+        '
+        Me.VendorsToolStripMenuItem.Name = "VendorsToolStripMenuItem"
+        Me.VendorsToolStripMenuItem.Text = "Vendors"
         '
         'TreeView1
         '
@@ -101,5 +134,10 @@ Partial Class frm_masterv1
     Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TenantDuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TenantDueDatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FinancialPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SummaryFinancialPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 End Class

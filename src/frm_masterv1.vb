@@ -74,4 +74,15 @@ Public Class frm_masterv1
     Private Sub TenantDuesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TenantDuesToolStripMenuItem.Click
         ShowChild(tenant_dues)
     End Sub
+
+    ''' <summary>Opens the report filters for the report in the item's Tag; an open one is closed first, as its Load reads Reportname.</summary>
+    Private Sub ReportFilters_Click(sender As Object, e As EventArgs) Handles TenantDueDatesToolStripMenuItem.Click, FinancialPositionToolStripMenuItem.Click, SummaryFinancialPositionToolStripMenuItem.Click
+        Reportname = sender.Tag
+        frm_rpt_filters.Close()
+        ShowChild(frm_rpt_filters)
+    End Sub
+
+    Private Sub VendorsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VendorsToolStripMenuItem.Click
+        ShowChild(frm_vendors)
+    End Sub
 End Class

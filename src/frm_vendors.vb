@@ -55,8 +55,9 @@ Public Class frm_vendors
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        frm_Action_type.MdiParent = frm_masterv1
-        frm_Action_type.Show()
+        ' No event reaches this handler (Button1_Click_1 handles Button1); there is no frm_Action_type.
+        'frm_Action_type.MdiParent = frm_masterv1
+        'frm_Action_type.Show()
     End Sub
 
     Private Sub TblvendoraccountttpDataRepeater_CurrentItemIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -120,9 +121,10 @@ Public Class frm_vendors
 
     Private Sub Tblfile_fileDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Tblfile_fileDataGridView.CellContentClick
         Dim s As String
-        ' Cells(1) is the location column. A relative path there resolves against the current
-        ' directory, so it must match the one used when the file was added.
-        s = Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(1).Value
+        ' Cells(0) is the Address column, where Button2 records the path (location stays empty).
+        ' A relative path there resolves against the current directory, so it must match the one
+        ' used when the file was added.
+        s = Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(0).Value
         Process.Start(s)
 
     End Sub
