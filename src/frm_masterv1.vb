@@ -65,8 +65,9 @@ Public Class frm_masterv1
         ShowChild(frm_search)
     End Sub
 
-    ''' <summary>Opens the unit picked in the tree (frm_Units reads Units_filter as it loads).</summary>
+    ''' <summary>Opens the unit picked in the tree; an open one is closed first, as its Load reads Units_filter.</summary>
     Private Sub UnitsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnitsToolStripMenuItem.Click
+        frm_Units.Close()
         frm_Units.Units_filter = CInt(last_select_Unit)
         ShowChild(frm_Units)
     End Sub

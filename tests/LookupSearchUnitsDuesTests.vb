@@ -151,6 +151,10 @@ Public Class UnitsTests
         screen.Flat_NumberTextBox.Text = "A1-east"
         screen.Tbl_unitsBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("A1-east", db.Scalar("SELECT Flat_Number FROM tbl_units WHERE pkunits = 1"))
+
+        main.TreeView1.SelectedNode = main.TreeView1.Nodes(1).Nodes(0).Nodes(0)
+        main.UnitsToolStripMenuItem.PerformClick()
+        Assert.Equal("B1", TestDb.Forms.frm_Units.Flat_NumberTextBox.Text)
     End Sub
 
     <Fact>
