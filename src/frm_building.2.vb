@@ -103,7 +103,7 @@ Partial Public Class frm_building
 
     End Sub
 
-    Private Sub TblbuildingsBindingNavigatorSaveItem_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TblbuildingsBindingNavigatorSaveItem_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
         ' A building is saved only when it has a property name, and attaching is enabled again
         ' only after that save.
         If Property_nameTextBox.Text = "" Then
@@ -118,9 +118,10 @@ Partial Public Class frm_building
 
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblbuildingsBindingSource.AddingNew
         ' Both attach buttons link files by building ID, so they stay disabled until the new
         ' building is saved.
+        addnewbuilding = "New"
         Button1.Enabled = False
         Button2.Enabled = False
     End Sub
@@ -251,5 +252,21 @@ Partial Public Class frm_building
 
     End Sub
 
-
+    ''' <summary>
+    ''' Shows the building, unit, contract (with its schedule) and tenant picked in the main
+    ''' window's tree: frm_masterv1.last_select_building, last_select_Unit, last_select_contract.
+    ''' </summary>
+    Public Sub showselected()
+        Me.Tbl_contractTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_contract, CInt(frm_masterv1.last_select_contract))
+        Me.Tbl_unitsTableAdapter.Fill(Me.SyvatiadbDataSet.tbl_units)
+        Me.TblttpTableAdapter.FillBycontractID(Me.SyvatiadbDataSet.tblttp, CInt(frm_masterv1.last_select_contract))
+        Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
+        Me.Tblfile_imgTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_img)
+        Me.TblttpBindingSource.Filter = "FK2Contracts= " & frm_masterv1.last_select_contract
+        Me.TblbuildingsBindingSource.Position = Me.TblbuildingsBindingSource.Find("ID", Val(frm_masterv1.last_select_building))
+        Me.Tbl_unitsBindingSource.Position = Me.Tbl_unitsBindingSource.Find("pkunits", Val(frm_masterv1.last_select_Unit))
+        If Me.Tbl_contractBindingSource.Current IsNot Nothing Then
+            Me.TbltenantsBindingSource.Position = Me.TbltenantsBindingSource.Find("Pktenants", Me.Tbl_contractBindingSource.Current("fK2Custmer"))
+        End If
+    End Sub
 End Class

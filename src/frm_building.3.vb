@@ -1,6 +1,6 @@
 Imports syvatia.Num2Text
 Imports syvatia.syvatiadbDataSet
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 Imports System.Math
 Partial Public Class frm_building
     Inherits System.Windows.Forms.Form
@@ -64,10 +64,10 @@ Partial Public Class frm_building
 
                 Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
 
-                Dim connenction As New OleDbConnection
+                Dim connenction As New SqliteConnection
                 connenction.ConnectionString = connstr
                 Dim Str As String = "Update tbl_units   SET  Unit_status='Occupied'  where pkunits = ?"
-                Dim command As New OleDbCommand(Str, connenction)
+                Dim command As New SqliteCommand(Str, connenction)
                 command.Parameters.AddWithValue("@pkunits", CInt(TextBox1.Text))
                 connenction.Open()
                 command.ExecuteNonQuery()
@@ -144,10 +144,10 @@ Partial Public Class frm_building
         If StatusComboBoxx.SelectedValue = 9 Then
             Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
 
-            Dim connenction As New OleDbConnection
+            Dim connenction As New SqliteConnection
             connenction.ConnectionString = connstr
             Dim Str As String = "Update tbl_units   SET  Unit_status='Occupied'  where pkunits = ?"
-            Dim command As New OleDbCommand(Str, connenction)
+            Dim command As New SqliteCommand(Str, connenction)
             command.Parameters.AddWithValue("@pkunits", CInt(TextBox1.Text))
             connenction.Open()
             command.ExecuteNonQuery()
@@ -464,7 +464,7 @@ Partial Public Class frm_building
 
     Private Sub Tblfile_fileDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Tblfile_fileDataGridView.CellContentClick
 
-        Dim x As String = Me.Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(1).Value
+        Dim x As String = Me.Tblfile_fileDataGridView.Rows(e.RowIndex).Cells(0).Value
 
         ' Opens the stored path with the program the shell associates with it.
         System.Diagnostics.Process.Start(x)
@@ -476,5 +476,91 @@ Partial Public Class frm_building
 
         System.Diagnostics.Process.Start(x)
 
+    End Sub
+
+    Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
+        System.Diagnostics.Process.Start(Me.DataGridView3.Rows(e.RowIndex).Cells(0).Value)
+    End Sub
+
+    Private Sub DataGridView4_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
+        System.Diagnostics.Process.Start(Me.DataGridView4.Rows(e.RowIndex).Cells(0).Value)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the file picked in the dialog into fil_img and records it for the key, as Button6 and
+    ''' Button7 do for a unit: file_type "images" or "files", file_kind "contracts" or "tenants".
+    ''' </summary>
+    Private Sub attachfile(ByVal file_type As String, ByVal file_kind As String, ByVal key As Object)
+        Dim openfile As New OpenFileDialog
+        openfile.InitialDirectory = "C:\My Documents"
+        openfile.ShowDialog()
+        If openfile.SafeFileName = "" Then Exit Sub
+        If Not System.IO.File.Exists(IO.Directory.GetCurrentDirectory() & "/fil_img/" & openfile.SafeFileName) Then
+            FileCopy(openfile.FileName, IO.Directory.GetCurrentDirectory() & "/fil_img/" & openfile.SafeFileName)
+        End If
+        Dim adp As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
+        adp.Insert(file_type, 0, ".\fil_img\" & openfile.SafeFileName, "", file_kind, key)
+        Tblfile_fileTableAdapter.Fill(SyvatiadbDataSet.tblfile_file)
+        Tblfile_imgTableAdapter.Fill(SyvatiadbDataSet.tblfile_img)
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        attachfile("images", "contracts", PKcontractTextBox.Text)
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        attachfile("files", "contracts", PKcontractTextBox.Text)
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        attachfile("images", "tenants", PktenantsTextBox.Text)
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        attachfile("files", "tenants", PktenantsTextBox.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Renews the contract for another term of the same length, starting at its end date, and
+    ''' gives it its schedule through Button3's path.
+    ''' </summary>
+    Public Sub renewcont()
+        Dim r As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
+        Dim termdays As Long = DateDiff(DateInterval.Day, r("Start_Date"), r("End_Date"))
+        r.BeginEdit()
+        r("Start_Date") = r("End_Date")
+        r("End_Date") = DateAdd(DateInterval.Day, termdays, r("End_Date"))
+        r.EndEdit()
+        Button3_Click(Button12, EventArgs.Empty)
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        renewcont()
+    End Sub
+
+    ''' <summary>The receipt voucher: the payments recorded for this contract.</summary>
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        frm_paymenttrk.MdiParent = MdiParent
+        frm_paymenttrk.Show()
+        frm_paymenttrk.Payment_TrkBindingSource.Filter = "contractID = " & PKcontractTextBox.Text
+    End Sub
+
+    ''' <summary>One voucher a visit: the button is on again when another contract is current.</summary>
+    Private Sub Button13_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Leave
+        Button13.Enabled = False
+    End Sub
+
+    Private Sub FK2insurance_lookComboBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FK2insurance_lookComboBox.Click
+        ComboBoxoldvalue = FK2insurance_lookComboBox.SelectedValue
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the status as loaded, so that a save closes the contract only on a change to 2; a
+    ''' saved contract can have its receipt voucher (Button5 turns it off for a new one).
+    ''' </summary>
+    Private Sub Tbl_contractBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbl_contractBindingSource.CurrentChanged
+        Dim row As DataRowView = Tbl_contractBindingSource.Current
+        Statusoldvalue = If(row Is Nothing OrElse IsDBNull(row("Status")), Nothing, row("Status"))
+        Button13.Enabled = row IsNot Nothing AndAlso Not row.IsNew
     End Sub
 End Class

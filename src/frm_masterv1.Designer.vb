@@ -22,13 +22,15 @@ Partial Class frm_masterv1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.PaymentTrackingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportGeneratorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuildingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CompaniesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.BuildingsToolStripMenuItem, Me.CompaniesToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
@@ -43,6 +45,16 @@ Partial Class frm_masterv1
         '
         Me.ReportGeneratorToolStripMenuItem.Name = "ReportGeneratorToolStripMenuItem"
         Me.ReportGeneratorToolStripMenuItem.Text = "Report generator"
+        '
+        'BuildingsToolStripMenuItem
+        '
+        Me.BuildingsToolStripMenuItem.Name = "BuildingsToolStripMenuItem"
+        Me.BuildingsToolStripMenuItem.Text = "Buildings"
+        '
+        'CompaniesToolStripMenuItem
+        '
+        Me.CompaniesToolStripMenuItem.Name = "CompaniesToolStripMenuItem"
+        Me.CompaniesToolStripMenuItem.Text = "Companies"
         '
         'TreeView1
         '
@@ -73,5 +85,7 @@ Partial Class frm_masterv1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents PaymentTrackingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportGeneratorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuildingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompaniesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 End Class

@@ -56,4 +56,19 @@ Public Class frm_masterv1
     Private Sub ReportGeneratorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReportGeneratorToolStripMenuItem.Click
         ShowChild(frm_rpt_paymenttrk)
     End Sub
+
+    ''' <summary>Opens the building screen on the building, unit and contract picked in the tree.</summary>
+    Private Sub BuildingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BuildingsToolStripMenuItem.Click
+        ShowChild(frm_building)
+        frm_building.showselected()
+    End Sub
+
+    Private Sub TreeView1_NodeMouseDoubleClick(sender As Object, e As TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseDoubleClick
+        TreeView1.SelectedNode = e.Node
+        BuildingsToolStripMenuItem.PerformClick()
+    End Sub
+
+    Private Sub CompaniesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompaniesToolStripMenuItem.Click
+        ShowChild(frm_company_info)
+    End Sub
 End Class

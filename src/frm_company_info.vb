@@ -1,0 +1,24 @@
+''' <summary>
+''' The company screen: picks, adds and saves companies. The company picked here (companylast)
+''' is the one a new building takes when it is saved on frm_building.
+''' </summary>
+Public Class frm_company_info
+    Public companylast As Integer
+
+    Private Sub frm_company_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblcompanyinfoTableAdapter.Fill(Me.SyvatiadbDataSet.tblcompanyinfo)
+    End Sub
+
+    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+        Me.Validate()
+        Me.TblcompanyinfoBindingSource.EndEdit()
+        Me.TblcompanyinfoTableAdapter.Update(Me.SyvatiadbDataSet.tblcompanyinfo)
+    End Sub
+
+    Private Sub TblcompanyinfoBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblcompanyinfoBindingSource.CurrentItemChanged
+        ' A new company has no key until it is saved; the save gives it one.
+        If TblcompanyinfoBindingSource.Current IsNot Nothing AndAlso Not IsDBNull(TblcompanyinfoBindingSource.Current("PKcompanyInfo")) Then
+            companylast = TblcompanyinfoBindingSource.Current("PKcompanyInfo")
+        End If
+    End Sub
+End Class
