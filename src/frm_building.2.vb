@@ -4,6 +4,11 @@ Partial Public Class frm_building
     Inherits System.Windows.Forms.Form
 
 
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        EnableFormatting(Me)
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub frm_building_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TbllookupTableAdapter.Fill(Me.SyvatiadbDataSet.tbllookup)
 

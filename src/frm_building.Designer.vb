@@ -2372,7 +2372,7 @@ Partial Class frm_building
         '
         'AutorenewCheckBox
         '
-        Me.AutorenewCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Tbl_contractBindingSource, "Autorenew", True))
+        Me.AutorenewCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Tbl_contractBindingSource, "Autorenew", True))
         Me.AutorenewCheckBox.Location = New System.Drawing.Point(516, 245)
         Me.AutorenewCheckBox.Name = "AutorenewCheckBox"
         Me.AutorenewCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -2476,9 +2476,9 @@ Partial Class frm_building
         '
         Me.DataGridView2.AllowUserToOrderColumns = True
         Me.DataGridView2.AutoGenerateColumns = False
-        Me.DataGridView2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DescriptionDataGridViewTextBoxColumn, Me.PKTTPDataGridViewTextBoxColumn, Me.FK2ContractsDataGridViewTextBoxColumn, Me.DuedateDataGridViewTextBoxColumn, Me.PaymnetvalueDataGridViewTextBoxColumn, Me.StatusDataGridViewTextBoxColumn, Me.PaymentDateDataGridViewTextBoxColumn, Me.AccountDataGridViewTextBoxColumn})
+        Me.DataGridView2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.DataGridView2.DataSource = Me.TblttpBindingSource
         Me.DataGridView2.Location = New System.Drawing.Point(3, 3)
         Me.DataGridView2.Name = "DataGridView2"

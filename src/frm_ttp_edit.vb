@@ -15,6 +15,11 @@ Public Class frm_ttp_edit
 
     End Sub
 
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        EnableFormatting(Me)
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub frm_ttp_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' frm_building.editttp selects the row to edit. A negative key stops the load below before
         ' the current row is read.
