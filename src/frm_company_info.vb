@@ -6,6 +6,7 @@ Public Class frm_company_info
     Public companylast As Integer
 
     Private Sub frm_company_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        EnableFormatting(Me)
         Me.TblcompanyinfoTableAdapter.Fill(Me.SyvatiadbDataSet.tblcompanyinfo)
     End Sub
 
@@ -15,7 +16,7 @@ Public Class frm_company_info
         Me.TblcompanyinfoTableAdapter.Update(Me.SyvatiadbDataSet.tblcompanyinfo)
     End Sub
 
-    Private Sub TblcompanyinfoBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblcompanyinfoBindingSource.CurrentItemChanged
+    Private Sub TblcompanyinfoBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblcompanyinfoBindingSource.CurrentItemChanged, TblcompanyinfoBindingSource.ListChanged
         ' A new company has no key until it is saved; the save gives it one.
         If TblcompanyinfoBindingSource.Current IsNot Nothing AndAlso Not IsDBNull(TblcompanyinfoBindingSource.Current("PKcompanyInfo")) Then
             companylast = TblcompanyinfoBindingSource.Current("PKcompanyInfo")

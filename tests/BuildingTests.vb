@@ -1,0 +1,72 @@
+''' <summary>
+''' The building screen (frm_building) opened from the main window, the company screen and the
+''' instalment editor (frm_ttp_edit), driven as a user does.
+''' </summary>
+Public Class BuildingTests
+    Implements IDisposable
+
+    Private ReadOnly db As New TestDb
+    Private ReadOnly main As frm_masterv1
+
+    Public Sub New()
+        db.SeedTwoCompanies()
+        Directory.CreateDirectory("fil_img")
+        main = TestDb.Forms.frm_masterv1
+        TestDb.Show(main)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        db.Dispose()
+    End Sub
+
+    ''' <summary>The tree node at the path of texts, e.g. "Alpha", "Tower", "A1 Occupied".</summary>
+    Private Function Node(ParamArray texts() As String) As TreeNode
+        Dim nodes = main.TreeView1.Nodes
+        Dim found As TreeNode = Nothing
+        For Each label In texts
+            found = nodes.Cast(Of TreeNode).First(Function(n) n.Text = label)
+            nodes = found.Nodes
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Double-clicks the node: the building screen opens on it.</summary>
+    Private Function Open(ParamArray texts() As String) As frm_building
+        GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(main.TreeView1, {New TreeNodeMouseClickEventArgs(Node(texts), MouseButtons.Left, 2, 0, 0)})
+        Application.DoEvents()
+        Return TestDb.Forms.frm_building
+    End Function
+
+    ''' <summary>Gives the control the value and leaves it, as a user does: its bindings take it.</summary>
+    Private Shared Sub Enter(control As Control, propertyName As String, value As Object)
+        CallByName(control, propertyName, CallType.Set, value)
+        For Each b As Binding In control.DataBindings
+            If b.PropertyName = propertyName Then b.WriteValue()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub A_new_building_takes_the_company_picked_and_shows_under_it()
+        main.CompaniesToolStripMenuItem.PerformClick()
+        Dim companies = TestDb.Forms.frm_company_info
+        companies.AddNewToolStripButton.PerformClick()
+        Enter(companies.CompanynameTextBox, "Text", "Gamma")
+        companies.SaveToolStripButton.PerformClick()
+        Assert.Equal(3, companies.companylast)
+
+        main.BuildingsToolStripMenuItem.PerformClick()
+        Dim screen = TestDb.Forms.frm_building
+        Assert.True(screen.MdiParent Is main)
+        screen.ToolStripButton7.PerformClick()
+        Assert.False(screen.Button2.Enabled)
+        Enter(screen.Property_nameTextBox, "Text", "Villa")
+        Enter(screen.LocationTextBox, "Text", "North")
+        screen.ToolStripButton14.PerformClick()
+
+        Assert.Equal(3L, db.Scalar("SELECT fkcompany FROM tblbuildings WHERE Property_name = ? AND Location = ?", "Villa", "North"))
+        Assert.True(screen.Button2.Enabled)
+        App_classes.treeviewupdate(0, 0)
+        Assert.NotNull(Node("Gamma", "Villa"))
+    End Sub
+End Class
