@@ -2,7 +2,9 @@
 ''' Where Mono's Windows Forms differ from .NET's in what the forms rely on. Mono's Binding drops
 ''' the formattingEnabled argument of its constructors, so a value that a control can't show (a
 ''' DBNull date in a DateTimePicker) throws where .NET passes over it; and Mono's
-''' BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row.
+''' BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row;
+''' Mono's Validate does nothing and its EndEdit writes no control's value to the row, where .NET's
+''' EndEdit writes the values of all the controls bound to it.
 ''' </summary>
 Friend Module MonoBindings
     ''' <summary>
@@ -20,6 +22,16 @@ Friend Module MonoBindings
         Next
         For Each child As Control In control.Controls
             EnableFormatting(child)
+        Next
+    End Sub
+
+    ''' <summary>Writes the value of every bound control in the control to its data source.</summary>
+    Friend Sub WriteValues(ByVal control As Control)
+        For Each b As Binding In control.DataBindings
+            If b.IsBinding Then b.WriteValue()
+        Next
+        For Each child As Control In control.Controls
+            WriteValues(child)
         Next
     End Sub
 

@@ -4,6 +4,12 @@ Partial Public Class frm_building
     Inherits System.Windows.Forms.Form
 
 
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         EnableFormatting(Me)
         MyBase.OnLoad(e)

@@ -5,6 +5,12 @@
 Public Class frm_company_info
     Public companylast As Integer
 
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
     Private Sub frm_company_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EnableFormatting(Me)
         Me.TblcompanyinfoTableAdapter.Fill(Me.SyvatiadbDataSet.tblcompanyinfo)

@@ -15,6 +15,12 @@ Public Class frm_ttp_edit
 
     End Sub
 
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         EnableFormatting(Me)
         MyBase.OnLoad(e)

@@ -69,4 +69,39 @@ Public Class BuildingTests
         App_classes.treeviewupdate(0, 0)
         Assert.NotNull(Node("Gamma", "Villa"))
     End Sub
+
+    <Fact>
+    Public Sub A_unit_is_added_to_the_building_picked_and_needs_a_number()
+        Dim screen = Open("Alpha", "Tower")
+        screen.Button4.PerformClick()
+        Dim texts = TestDb.Answering(Sub() screen.ToolStripButton13.PerformClick())
+        Assert.Equal({"Unit Number is invalid"}, texts)
+        Assert.Equal(3L, db.Scalar("SELECT COUNT(*) FROM tbl_units"))
+
+        Enter(screen.Flat_NumberTextBox, "Text", "A3")
+        Enter(screen.Unit_statusComboBox, "Text", "Vacant")
+        screen.ToolStripButton13.PerformClick()
+        Assert.Equal(1L, db.Scalar("SELECT PropertyID FROM tbl_units WHERE Flat_Number = ? AND Unit_status = ?", "A3", "Vacant"))
+        Assert.True(screen.Button5.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub A_contract_on_a_vacant_unit_needs_a_tenant_and_a_number_and_links_the_tenant()
+        Dim screen = Open("Alpha", "Tower", "A2 Vacant")
+        screen.TabControl1.SelectedTab = screen.TabPage2
+        screen.Button5.PerformClick()
+        Assert.Equal({"Gone"}, screen.TbltenantsBindingSourceAll.Cast(Of DataRowView).Select(Function(r) r("Telants_Name")))
+        Enter(screen.ComboBox1, "SelectedIndex", -1)
+        Enter(screen.Contract_NumberTextBox, "Text", "C-4")
+        Assert.Equal({"you should select tenant before save"}, TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick()))
+        Enter(screen.ComboBox1, "SelectedValue", 3)
+        Enter(screen.Contract_NumberTextBox, "Text", "")
+        Assert.Equal({"Contract Number is invalid"}, TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick()))
+        Assert.Equal(3L, db.Scalar("SELECT COUNT(*) FROM tbl_contract"))
+
+        Enter(screen.Contract_NumberTextBox, "Text", "C-4")
+        screen.ToolStripButton28.PerformClick()
+        Assert.Equal({2L, 3L, 50L}, {db.Scalar("SELECT fk2unit FROM tbl_contract WHERE Contract_Number = 'C-4'"), db.Scalar("SELECT fK2Custmer FROM tbl_contract WHERE Contract_Number = 'C-4'"), db.Scalar("SELECT Status FROM tbl_contract WHERE Contract_Number = 'C-4'")})
+        Assert.Equal(2L, db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3"))
+    End Sub
 End Class
