@@ -38,20 +38,12 @@ Public Class BuildingTests
         Return TestDb.Forms.frm_building
     End Function
 
-    ''' <summary>Gives the control the value and leaves it, as a user does: its bindings take it.</summary>
-    Private Shared Sub Enter(control As Control, propertyName As String, value As Object)
-        CallByName(control, propertyName, CallType.Set, value)
-        For Each b As Binding In control.DataBindings
-            If b.PropertyName = propertyName Then b.WriteValue()
-        Next
-    End Sub
-
     <Fact>
     Public Sub A_new_building_takes_the_company_picked_and_shows_under_it()
         main.CompaniesToolStripMenuItem.PerformClick()
         Dim companies = TestDb.Forms.frm_company_info
         companies.AddNewToolStripButton.PerformClick()
-        Enter(companies.CompanynameTextBox, "Text", "Gamma")
+        companies.CompanynameTextBox.Text = "Gamma"
         companies.SaveToolStripButton.PerformClick()
         Assert.Equal(3, companies.companylast)
 
@@ -60,8 +52,8 @@ Public Class BuildingTests
         Assert.True(screen.MdiParent Is main)
         screen.ToolStripButton7.PerformClick()
         Assert.False(screen.Button2.Enabled)
-        Enter(screen.Property_nameTextBox, "Text", "Villa")
-        Enter(screen.LocationTextBox, "Text", "North")
+        screen.Property_nameTextBox.Text = "Villa"
+        screen.LocationTextBox.Text = "North"
         screen.ToolStripButton14.PerformClick()
 
         Assert.Equal(3L, db.Scalar("SELECT fkcompany FROM tblbuildings WHERE Property_name = ? AND Location = ?", "Villa", "North"))
@@ -78,8 +70,8 @@ Public Class BuildingTests
         Assert.Equal({"Unit Number is invalid"}, texts)
         Assert.Equal(3L, db.Scalar("SELECT COUNT(*) FROM tbl_units"))
 
-        Enter(screen.Flat_NumberTextBox, "Text", "A3")
-        Enter(screen.Unit_statusComboBox, "Text", "Vacant")
+        screen.Flat_NumberTextBox.Text = "A3"
+        screen.Unit_statusComboBox.Text = "Vacant"
         screen.ToolStripButton13.PerformClick()
         Assert.Equal(1L, db.Scalar("SELECT PropertyID FROM tbl_units WHERE Flat_Number = ? AND Unit_status = ?", "A3", "Vacant"))
         Assert.True(screen.Button5.Enabled)
@@ -91,17 +83,39 @@ Public Class BuildingTests
         screen.TabControl1.SelectedTab = screen.TabPage2
         screen.Button5.PerformClick()
         Assert.Equal({"Gone"}, screen.TbltenantsBindingSourceAll.Cast(Of DataRowView).Select(Function(r) r("Telants_Name")))
-        Enter(screen.ComboBox1, "SelectedIndex", -1)
-        Enter(screen.Contract_NumberTextBox, "Text", "C-4")
+        screen.ComboBox1.SelectedIndex = -1
+        screen.Contract_NumberTextBox.Text = "C-4"
         Assert.Equal({"you should select tenant before save"}, TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick()))
-        Enter(screen.ComboBox1, "SelectedValue", 3)
-        Enter(screen.Contract_NumberTextBox, "Text", "")
+        screen.ComboBox1.SelectedValue = 3
+        screen.Contract_NumberTextBox.Text = ""
         Assert.Equal({"Contract Number is invalid"}, TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick()))
         Assert.Equal(3L, db.Scalar("SELECT COUNT(*) FROM tbl_contract"))
 
-        Enter(screen.Contract_NumberTextBox, "Text", "C-4")
+        screen.Contract_NumberTextBox.Text = "C-4"
         screen.ToolStripButton28.PerformClick()
         Assert.Equal({2L, 3L, 50L}, {db.Scalar("SELECT fk2unit FROM tbl_contract WHERE Contract_Number = 'C-4'"), db.Scalar("SELECT fK2Custmer FROM tbl_contract WHERE Contract_Number = 'C-4'"), db.Scalar("SELECT Status FROM tbl_contract WHERE Contract_Number = 'C-4'")})
         Assert.Equal(2L, db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3"))
+    End Sub
+
+    <Fact>
+    Public Sub An_active_contract_occupies_its_unit_and_closing_it_waits_for_the_instalments()
+        db.Execute("INSERT INTO tbl_contract (PKcontract, fk2unit, fK2Custmer, Contract_Number, Status) VALUES (4, 2, 3, 'C-4', 50)")
+        db.Execute("UPDATE tbltenants SET fk_flat = 2 WHERE Pktenants = 3")
+        db.Execute("INSERT INTO tblttp (FK2Contracts, Status, ContractItem) VALUES (4, 'pending', 'Yes')")
+        App_classes.treeviewupdate(0, 0)
+        Dim screen = Open("Alpha", "Tower", "A2 Vacant", "C-4")
+        screen.TabControl1.SelectedTab = screen.TabPage3
+        screen.StatusComboBoxx.SelectedValue = 9
+        screen.ToolStripButton28.PerformClick()
+        Assert.Equal("Occupied", db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"))
+
+        screen.StatusComboBoxx.SelectedValue = 2
+        Dim texts = TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick())
+        Assert.Equal({"You can not close the contract because till you have pending payment please solve this issue"}, texts)
+        Assert.Equal({"Occupied", "2"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
+
+        db.Execute("UPDATE tblttp SET Status = 'paid' WHERE FK2Contracts = 4")
+        screen.ToolStripButton28.PerformClick()
+        Assert.Equal({"Under maintenace", "0"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
     End Sub
 End Class
