@@ -118,4 +118,36 @@ Public Class BuildingTests
         screen.ToolStripButton28.PerformClick()
         Assert.Equal({"Under maintenace", "0"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
     End Sub
+    ''' <summary>Contract 4 on unit A2 for tenant 3, active, its schedule not generated yet.</summary>
+    Private Function OpenNewActiveContract(termType As String, startDate As Date, endDate As Date) As frm_building
+        db.Execute("INSERT INTO tbl_contract (PKcontract, fk2unit, fK2Custmer, Contract_Number, Status, recur, type_of_term, Start_Date, End_Date, Term_Cost, OtherCosts, Insurance, Opening_contract) VALUES (4, 2, 3, 'C-4', 9, 1, ?, ?, ?, 100, 20, 50, 10)", termType, startDate, endDate)
+        db.Execute("UPDATE tbltenants SET fk_flat = 2 WHERE Pktenants = 3")
+        App_classes.treeviewupdate(0, 0)
+        Dim screen = Open("Alpha", "Tower", "A2 Vacant", "C-4")
+        screen.TabControl1.SelectedTab = screen.TabPage3
+        Return screen
+    End Function
+
+    ''' <summary>The contract's schedule as "description status due-date" lines.</summary>
+    Private Shared Function Schedule(contract As Integer) As String()
+        Dim rows As New syvatiadbDataSet.tblttpDataTable
+        Call New syvatiadbDataSetTableAdapters.tblttpTableAdapter().FillBycontractID(rows, contract)
+        Return rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Description") & " " & r("Status") & " " & CDate(r("Duedate")).ToString("yyyy-MM-dd"))).ToArray()
+    End Function
+
+    <Theory>
+    <InlineData("Dailly", "2026-01-04", "2026-01-02", "2026-01-03")>
+    <InlineData("Weekly", "2026-01-22", "2026-01-08", "2026-01-15")>
+    <InlineData("Monthly", "2026-04-01", "2026-02-01", "2026-03-01")>
+    <InlineData("Quarterly", "2026-10-01", "2026-04-01", "2026-07-01")>
+    <InlineData("Half year", "2027-07-01", "2026-07-01", "2027-01-01")>
+    <InlineData("Yearly", "2029-01-01", "2027-01-01", "2028-01-01")>
+    Public Sub The_schedule_has_a_rent_row_a_term_and_the_fees(termType As String, endDate As String, secondRent As String, thirdRent As String)
+        Dim screen = OpenNewActiveContract(termType, #2026-01-01#, CDate(endDate))
+        screen.Button3.PerformClick()
+        Assert.Equal({"Rental fee payment pending 2026-01-01", "Other Fees pending 2026-01-01", "Insurance Fee pending 2026-01-01",
+                      "Insurance Fee Payable_from " & endDate, "Contract openning fee pending 2026-01-01",
+                      "Rental fee payment pending " & secondRent, "Rental fee payment pending " & thirdRent}, Schedule(4))
+        Assert.Equal({"Occupied", "1"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT Noofrenew FROM tbl_contract WHERE PKcontract = 4")})
+    End Sub
 End Class
