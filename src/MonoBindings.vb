@@ -4,7 +4,8 @@
 ''' DBNull date in a DateTimePicker) throws where .NET passes over it; and Mono's
 ''' BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row;
 ''' Mono's Validate does nothing and its EndEdit writes no control's value to the row, where .NET's
-''' EndEdit writes the values of all the controls bound to it.
+''' EndEdit writes the values of all the controls bound to it; and Mono's DataGridView loses count
+''' of its rows when its list is refilled while it holds a new row (AllowUserToAddRows).
 ''' </summary>
 Friend Module MonoBindings
     ''' <summary>
@@ -20,9 +21,28 @@ Friend Module MonoBindings
                 AddHandler source.ListChanged, AddressOf FollowNewRow
             End If
         Next
+        If TypeOf control Is DataGridView Then RebindOnReset(control)
         For Each child As Control In control.Controls
             EnableFormatting(child)
         Next
+    End Sub
+
+    Private ReadOnly rebinding As New HashSet(Of DataGridView)
+
+    ''' <summary>After its list is reset (a Fill), the grid is bound again to show the rows it now has.</summary>
+    Private Sub RebindOnReset(ByVal grid As DataGridView)
+        Dim source = TryCast(grid.DataSource, BindingSource)
+        If source Is Nothing Then Exit Sub
+        AddHandler source.ListChanged,
+            Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                If e.ListChangedType <> System.ComponentModel.ListChangedType.Reset OrElse Not grid.IsHandleCreated OrElse Not rebinding.Add(grid) Then Exit Sub
+                grid.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        rebinding.Remove(grid)
+                        grid.DataSource = Nothing
+                        grid.DataSource = source
+                    End Sub))
+            End Sub
     End Sub
 
     ''' <summary>Writes the value of every bound control in the control to its data source.</summary>

@@ -531,6 +531,7 @@ Partial Public Class frm_building
         r("Start_Date") = r("End_Date")
         r("End_Date") = DateAdd(DateInterval.Day, termdays, r("End_Date"))
         r.EndEdit()
+        Tbl_contractBindingSource.ResetBindings(False)
         Button3_Click(Button12, EventArgs.Empty)
     End Sub
 

@@ -150,4 +150,64 @@ Public Class BuildingTests
                       "Rental fee payment pending " & secondRent, "Rental fee payment pending " & thirdRent}, Schedule(4))
         Assert.Equal({"Occupied", "1"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT Noofrenew FROM tbl_contract WHERE PKcontract = 4")})
     End Sub
+    ''' <summary>Double-clicks the instalment in the schedule: frm_ttp_edit opens on it.</summary>
+    Private Shared Function EditInstalment(screen As frm_building, pkttp As Integer) As frm_ttp_edit
+        Application.DoEvents()
+        Dim row = screen.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) pkttp.Equals(r.Cells(1).Value))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, row.Index)})
+        Application.DoEvents()
+        Return TestDb.Forms.frm_ttp_edit
+    End Function
+
+    ''' <summary>Sets the instalment paid (on the date, if any) and saves it; returns the messages shown.</summary>
+    Private Shared Function Pay(screen As frm_building, pkttp As Integer, paidOn As Date?) As List(Of String)
+        Dim editor = EditInstalment(screen, pkttp)
+        editor.StatusComboBox.SelectedItem = "paid"
+        editor.DuedateDateTimePicker.Checked = True
+        editor.Payment_DateDateTimePicker.Checked = paidOn.HasValue
+        If paidOn.HasValue Then editor.Payment_DateDateTimePicker.Value = paidOn.Value
+        Dim texts = TestDb.Answering(Sub() editor.Button1.PerformClick())
+        editor.Button2.PerformClick()
+        Return texts
+    End Function
+
+    <Fact>
+    Public Sub Paying_an_instalment_records_an_income_or_an_insurance_expense_and_needs_a_date()
+        Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
+        screen.Button3.PerformClick()
+        Assert.Equal({"payment date is empty , please fill it before saving"}, Pay(screen, 6, Nothing))
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
+
+        Assert.Empty(Pay(screen, 1, #2026-01-05#))
+        Assert.Empty(Pay(screen, 4, #2026-01-06#))
+        Dim track As New syvatiadbDataSet.tbl_paymenttrackDataTable
+        Call New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter().Fill(track)
+        Assert.Equal({"100 Incomes Rental fee payment  contract Number  C-4 1 2 4", "50 Expenses Insurance Fee  contract Number  C-4 1 2 4"},
+                     track.Rows.Cast(Of DataRow).Select(Function(r) CStr(CInt(r("Cost")) & " " & r("Action_type") & " " & r("Action_Details") & " " & r("Cost_Center_ID") & " " & r("Subcost_center") & " " & r("contractID"))))
+        Assert.Equal("paid", db.Scalar("SELECT Status FROM tblttp WHERE PKTTP = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Settling_the_schedule_of_an_autorenewed_contract_renews_it()
+        Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
+        screen.Button3.PerformClick()
+        screen.AutorenewCheckBox.Checked = True
+        screen.ToolStripButton28.PerformClick()
+        db.Execute("UPDATE tblttp SET Status = 'paid' WHERE PKTTP <> 7")
+        Assert.Empty(Pay(screen, 7, #2026-03-02#))
+        Assert.Equal({"2026-04-01", "2026-06-30"}, {CDate(db.Scalar("SELECT Start_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"), CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd")})
+        Assert.Equal({"Rental fee payment pending 2026-04-01", "Other Fees pending 2026-04-01", "Insurance Fee pending 2026-04-01",
+                      "Insurance Fee Payable_from 2026-06-30", "Contract openning fee pending 2026-04-01",
+                      "Rental fee payment pending 2026-05-01", "Rental fee payment pending 2026-06-01"}, Schedule(4).Skip(7))
+    End Sub
+
+    <Fact>
+    Public Sub Renew_contract_gives_the_next_term_its_schedule()
+        Dim screen = OpenNewActiveContract("Yearly", #2026-01-01#, #2027-01-01#)
+        screen.Button3.PerformClick()
+        screen.Button12.PerformClick()
+        Assert.Equal("2028-01-01", CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"))
+        Assert.Equal({"Rental fee payment pending 2027-01-01", "Insurance Fee Payable_from 2028-01-01", "Rental fee payment pending 2028-01-01"}, Schedule(4).Skip(6).Where(Function(line) line.StartsWith("Rental") OrElse line.Contains("Payable")))
+    End Sub
 End Class
