@@ -210,4 +210,63 @@ Public Class BuildingTests
         Assert.Equal("2028-01-01", CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"))
         Assert.Equal({"Rental fee payment pending 2027-01-01", "Insurance Fee Payable_from 2028-01-01", "Rental fee payment pending 2028-01-01"}, Schedule(4).Skip(6).Where(Function(line) line.StartsWith("Rental") OrElse line.Contains("Payable")))
     End Sub
+    ''' <summary>Runs the action, answering the file dialog that it opens with the path.</summary>
+    Private Shared Sub Picking(action As Action, path As String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                    Dim controls = dialog.Controls.Cast(Of Control).ToList()
+                    controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                    controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Shows the tab pages named (each in its own tab control) and clicks the button named.</summary>
+    Private Shared Sub ClickOn(screen As frm_building, pages As String, button As String, path As String)
+        For Each name In pages.Split(","c)
+            Dim page = screen.Controls.Find(name, True)(0)
+            CType(page.Parent, TabControl).SelectedTab = page
+        Next
+        Application.DoEvents()
+        Picking(Sub() CType(screen.Controls.Find(button, True)(0), Button).PerformClick(), path)
+        Application.DoEvents()
+    End Sub
+
+    <Theory>
+    <InlineData("Buildings", "TabPage1,TabPage5", "Button1", "TabPage1,TabPage6", "Button2", "DataGridView1", 1)>
+    <InlineData("units", "TabPage2,TabPage10", "Button6", "TabPage2,TabPage11", "Button7", "Tblfile_fileDataGridView", 0)>
+    <InlineData("contracts", "TabPage3,TabPage14", "Button8", "TabPage3,TabPage13", "Button9", "DataGridView3", 0)>
+    <InlineData("tenants", "TabPage4,TabPage15", "Button10", "TabPage4,TabPage16", "Button11", "DataGridView4", 0)>
+    Public Sub An_image_and_a_file_are_attached_and_the_file_opens_from_its_link(kind As String, imagePages As String, imageButton As String, filePages As String, fileButton As String, grid As String, linkColumn As Integer)
+        Dim source = Directory.CreateDirectory(Path.Combine(db.Folder, "papers")).FullName
+        Call New Drawing.Bitmap(2, 2).Save(Path.Combine(source, "plan.png"), Drawing.Imaging.ImageFormat.Png)
+        File.WriteAllText(Path.Combine(source, "deed.sh"), "#!/bin/sh" & vbLf & "echo opened > """ & Path.Combine(db.Folder, "opened") & """" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(source, "deed.sh")).WaitForExit()
+        Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1", "John")
+
+        ClickOn(screen, imagePages, imageButton, Path.Combine(source, "plan.png"))
+        ClickOn(screen, filePages, fileButton, Path.Combine(source, "deed.sh"))
+        Assert.Equal({"images " & kind & " 1 .\fil_img\plan.png", "files " & kind & " 1 .\fil_img\deed.sh"},
+                     New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter().GetData().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("file_type") & " " & r("file_kind") & " " & r("fk2key") & " " & r("Address"))))
+        Assert.True(File.Exists(Path.Combine("fil_img", "plan.png")) AndAlso File.Exists(Path.Combine("fil_img", "deed.sh")))
+
+        Dim links As DataGridView = screen.Controls.Find(grid, True)(0)
+        Dim row = links.Rows.Cast(Of DataGridViewRow).First(Function(r) ".\fil_img\deed.sh".Equals(r.Cells(linkColumn).Value))
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(links, {New DataGridViewCellEventArgs(linkColumn, row.Index)})
+        Dim opened = Path.Combine(db.Folder, "opened")
+        For wait = 1 To 50
+            If File.Exists(opened) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(File.Exists(opened))
+    End Sub
 End Class
