@@ -269,4 +269,18 @@ Public Class BuildingTests
         Next
         Assert.True(File.Exists(opened))
     End Sub
+    <Fact>
+    Public Sub Tenants_are_edited_added_and_saved()
+        Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1", "John")
+        screen.TabControl1.SelectedTab = screen.TabPage4
+        Assert.Equal("John", screen.Telants_NameTextBox.Text)
+        screen.Telants_MobileTextBox.Text = "555"
+        screen.ToolStripButton27.PerformClick()
+        screen.ToolStripButton21.PerformClick()
+        screen.Telants_NameTextBox.Text = "Paul"
+        screen.NationalityTextBox.Text = "Irish"
+        screen.ToolStripButton27.PerformClick()
+        Assert.Equal({"John 555", "Mary ", "Gone ", "Paul "}, New syvatiadbDataSetTableAdapters.tbltenantsTableAdapter().GetData().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Telants_Name") & " " & r("Telants_Mobile"))))
+        Assert.Equal("Irish", db.Scalar("SELECT Nationality FROM tbltenants WHERE Telants_Name = 'Paul'"))
+    End Sub
 End Class
