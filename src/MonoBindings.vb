@@ -41,17 +41,38 @@ Friend Module MonoBindings
                         rebinding.Remove(grid)
                         grid.DataSource = Nothing
                         grid.DataSource = source
+                        DropBlankRows(grid)
                     End Sub))
             End Sub
     End Sub
 
-    ''' <summary>Writes the value of every bound control in the control to its data source.</summary>
+    ''' <summary>
+    ''' Writes the value of every bound control in the control to its data source; then drops the
+    ''' blank row that Mono's grids add to their lists for their new row (a save would keep it).
+    ''' </summary>
     Friend Sub WriteValues(ByVal control As Control)
+        WriteBindings(control)
+        DropBlankRows(control)
+    End Sub
+
+    Private Sub WriteBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
             If b.IsBinding Then b.WriteValue()
         Next
         For Each child As Control In control.Controls
-            WriteValues(child)
+            WriteBindings(child)
+        Next
+    End Sub
+
+    Private Sub DropBlankRows(ByVal control As Control)
+        Dim grid = TryCast(control, DataGridView)
+        If grid IsNot Nothing AndAlso TypeOf grid.DataSource Is BindingSource Then
+            For Each blank In CType(grid.DataSource, BindingSource).List.OfType(Of DataRowView).Where(Function(row) (row.IsNew OrElse row.Row.RowState = DataRowState.Added) AndAlso Enumerable.Range(0, row.Row.Table.Columns.Count).All(Function(i) IsDBNull(row(i)))).ToList()
+                If blank.IsNew Then blank.CancelEdit() Else blank.Row.Delete()
+            Next
+        End If
+        For Each child As Control In control.Controls
+            DropBlankRows(child)
         Next
     End Sub
 

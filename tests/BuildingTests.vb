@@ -192,8 +192,10 @@ Public Class BuildingTests
     Public Sub Settling_the_schedule_of_an_autorenewed_contract_renews_it()
         Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
         screen.Button3.PerformClick()
+        Application.DoEvents()
         screen.AutorenewCheckBox.Checked = True
         screen.ToolStripButton28.PerformClick()
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE FK2Contracts IS NULL"))
         db.Execute("UPDATE tblttp SET Status = 'paid' WHERE PKTTP <> 7")
         Assert.Empty(Pay(screen, 7, #2026-03-02#))
         Assert.Equal({"2026-04-01", "2026-06-30"}, {CDate(db.Scalar("SELECT Start_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"), CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd")})
