@@ -1,18 +1,21 @@
 ''' <summary>
-''' Where Mono's Windows Forms differ from .NET's in what the forms rely on. Mono's Binding drops
-''' the formattingEnabled argument of its constructors, so a value that a control can't show (a
-''' DBNull date in a DateTimePicker) throws where .NET passes over it; and Mono's
-''' BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row;
-''' Mono's Validate does nothing and its EndEdit writes no control's value to the row, where .NET's
-''' EndEdit writes the values of all the controls bound to it; and Mono's DataGridView loses count
-''' of its rows when its list is refilled while it holds a new row (AllowUserToAddRows).
+''' Where Mono's Windows Forms differ from .NET's in what the forms rely on:
+''' - Binding drops the formattingEnabled argument of its constructors, so a value that a control
+'''   can't show (a DBNull date in a DateTimePicker) throws where .NET passes over it;
+''' - BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row;
+''' - Validate does nothing and EndEdit writes no control's value to the row, where .NET's EndEdit
+'''   writes the values of all the controls bound to it;
+''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
+'''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
+''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
 Friend Module MonoBindings
     ''' <summary>
     ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
-    ''' designer asked for, and makes their binding sources move to a row that AddNew adds.
+    ''' designer asked for, makes their binding sources move to a row that AddNew adds, and binds
+    ''' its grids again after a refill.
     ''' </summary>
-    Friend Sub EnableFormatting(ByVal control As Control)
+    Friend Sub FixBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
             b.FormattingEnabled = True
             Dim source = TryCast(b.DataSource, BindingSource)
@@ -23,7 +26,7 @@ Friend Module MonoBindings
         Next
         If TypeOf control Is DataGridView Then RebindOnReset(control)
         For Each child As Control In control.Controls
-            EnableFormatting(child)
+            FixBindings(child)
         Next
     End Sub
 

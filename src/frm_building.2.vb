@@ -11,7 +11,7 @@ Partial Public Class frm_building
     End Function
 
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
-        EnableFormatting(Me)
+        FixBindings(Me)
         MyBase.OnLoad(e)
     End Sub
 

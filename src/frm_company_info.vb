@@ -12,7 +12,7 @@ Public Class frm_company_info
     End Function
 
     Private Sub frm_company_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        EnableFormatting(Me)
+        FixBindings(Me)
         Me.TblcompanyinfoTableAdapter.Fill(Me.SyvatiadbDataSet.tblcompanyinfo)
     End Sub
 

@@ -22,7 +22,7 @@ Public Class frm_ttp_edit
     End Function
 
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
-        EnableFormatting(Me)
+        FixBindings(Me)
         MyBase.OnLoad(e)
     End Sub
 
