@@ -63,6 +63,13 @@ Public Class BuildingTests
     End Sub
 
     <Fact>
+    Public Sub A_double_click_on_a_node_shows_its_building_unit_contract_and_tenant()
+        Dim screen = Open("Beta", "Block", "B1 Occupied", "C-2", "Mary")
+        Assert.True(screen.MdiParent Is main)
+        Assert.Equal({"Block", "B1", "C-2", "Mary"}, {screen.Property_nameTextBox.Text, screen.Flat_NumberTextBox.Text, screen.Contract_NumberTextBox.Text, screen.Telants_NameTextBox.Text})
+    End Sub
+
+    <Fact>
     Public Sub A_unit_is_added_to_the_building_picked_and_needs_a_number()
         Dim screen = Open("Alpha", "Tower")
         screen.Button4.PerformClick()
