@@ -58,6 +58,11 @@ Public Class BuildingTests
 
         Assert.Equal(3L, db.Scalar("SELECT fkcompany FROM tblbuildings WHERE Property_name = ? AND Location = ?", "Villa", "North"))
         Assert.True(screen.Button2.Enabled)
+        screen.ToolStripButton12.PerformClick()
+        screen.Property_addressTextBox.Text = "1 Hill Road"
+        screen.ToolStripButton14.PerformClick()
+        Assert.Equal("1 Hill Road", db.Scalar("SELECT Property_address FROM tblbuildings WHERE Property_name = ?", "Villa"))
+        Assert.Equal(3L, db.Scalar("SELECT COUNT(*) FROM tblbuildings"))
         App_classes.treeviewupdate(0, 0)
         Assert.NotNull(Node("Gamma", "Villa"))
     End Sub
