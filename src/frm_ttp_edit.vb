@@ -15,6 +15,17 @@ Public Class frm_ttp_edit
 
     End Sub
 
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        FixBindings(Me)
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub frm_ttp_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' frm_building.editttp selects the row to edit. A negative key stops the load below before
         ' the current row is read.

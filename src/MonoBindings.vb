@@ -1,0 +1,89 @@
+''' <summary>
+''' Where Mono's Windows Forms differ from .NET's in what the forms rely on:
+''' - Binding drops the formattingEnabled argument of its constructors, so a value that a control
+'''   can't show (a DBNull date in a DateTimePicker) throws where .NET passes over it;
+''' - BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row;
+''' - Validate does nothing and EndEdit writes no control's value to the row, where .NET's EndEdit
+'''   writes the values of all the controls bound to it;
+''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
+'''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
+''' A form calls FixBindings before its Load, and WriteValues from its Validate.
+''' </summary>
+Friend Module MonoBindings
+    ''' <summary>
+    ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
+    ''' designer asked for, makes their binding sources move to a row that AddNew adds, and binds
+    ''' its grids again after a refill.
+    ''' </summary>
+    Friend Sub FixBindings(ByVal control As Control)
+        For Each b As Binding In control.DataBindings
+            b.FormattingEnabled = True
+            Dim source = TryCast(b.DataSource, BindingSource)
+            If source IsNot Nothing Then
+                RemoveHandler source.ListChanged, AddressOf FollowNewRow
+                AddHandler source.ListChanged, AddressOf FollowNewRow
+            End If
+        Next
+        If TypeOf control Is DataGridView Then RebindOnReset(control)
+        For Each child As Control In control.Controls
+            FixBindings(child)
+        Next
+    End Sub
+
+    Private ReadOnly rebinding As New HashSet(Of DataGridView)
+
+    ''' <summary>After its list is reset (a Fill), the grid is bound again to show the rows it now has.</summary>
+    Private Sub RebindOnReset(ByVal grid As DataGridView)
+        Dim source = TryCast(grid.DataSource, BindingSource)
+        If source Is Nothing Then Exit Sub
+        AddHandler source.ListChanged,
+            Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                If e.ListChangedType <> System.ComponentModel.ListChangedType.Reset OrElse Not grid.IsHandleCreated OrElse Not rebinding.Add(grid) Then Exit Sub
+                grid.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        rebinding.Remove(grid)
+                        grid.DataSource = Nothing
+                        grid.DataSource = source
+                        DropBlankRows(grid)
+                    End Sub))
+            End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Writes the value of every bound control in the control to its data source; then drops the
+    ''' blank row that Mono's grids add to their lists for their new row (a save would keep it).
+    ''' </summary>
+    Friend Sub WriteValues(ByVal control As Control)
+        WriteBindings(control)
+        DropBlankRows(control)
+    End Sub
+
+    Private Sub WriteBindings(ByVal control As Control)
+        For Each b As Binding In control.DataBindings
+            If b.IsBinding Then b.WriteValue()
+        Next
+        For Each child As Control In control.Controls
+            WriteBindings(child)
+        Next
+    End Sub
+
+    Private Sub DropBlankRows(ByVal control As Control)
+        Dim grid = TryCast(control, DataGridView)
+        If grid IsNot Nothing AndAlso TypeOf grid.DataSource Is BindingSource Then
+            For Each blank In CType(grid.DataSource, BindingSource).List.OfType(Of DataRowView).Where(Function(row) (row.IsNew OrElse row.Row.RowState = DataRowState.Added) AndAlso Enumerable.Range(0, row.Row.Table.Columns.Count).All(Function(i) IsDBNull(row(i)))).ToList()
+                If blank.IsNew Then blank.CancelEdit() Else blank.Row.Delete()
+            Next
+        End If
+        For Each child As Control In control.Controls
+            DropBlankRows(child)
+        Next
+    End Sub
+
+    Private Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        Dim source As BindingSource = sender
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex < source.Count AndAlso
+           TypeOf source(e.NewIndex) Is DataRowView AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then
+            source.Position = e.NewIndex
+        End If
+    End Sub
+End Module
