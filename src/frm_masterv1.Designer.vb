@@ -31,13 +31,15 @@ Partial Class frm_masterv1
         Me.FinancialPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SummaryFinancialPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuildingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CompaniesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.LookupListsToolStripMenuItem, Me.SearchToolStripMenuItem, Me.UnitsToolStripMenuItem, Me.TenantDuesToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.VendorsToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PaymentTrackingToolStripMenuItem, Me.ReportGeneratorToolStripMenuItem, Me.LookupListsToolStripMenuItem, Me.SearchToolStripMenuItem, Me.UnitsToolStripMenuItem, Me.TenantDuesToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.VendorsToolStripMenuItem, Me.BuildingsToolStripMenuItem, Me.CompaniesToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
@@ -101,6 +103,16 @@ Partial Class frm_masterv1
         Me.VendorsToolStripMenuItem.Name = "VendorsToolStripMenuItem"
         Me.VendorsToolStripMenuItem.Text = "Vendors"
         '
+        'BuildingsToolStripMenuItem
+        '
+        Me.BuildingsToolStripMenuItem.Name = "BuildingsToolStripMenuItem"
+        Me.BuildingsToolStripMenuItem.Text = "Buildings"
+        '
+        'CompaniesToolStripMenuItem
+        '
+        Me.CompaniesToolStripMenuItem.Name = "CompaniesToolStripMenuItem"
+        Me.CompaniesToolStripMenuItem.Text = "Companies"
+        '
         'TreeView1
         '
         Me.TreeView1.Dock = System.Windows.Forms.DockStyle.Left
@@ -139,5 +151,7 @@ Partial Class frm_masterv1
     Friend WithEvents FinancialPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SummaryFinancialPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuildingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompaniesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 End Class
