@@ -50,4 +50,15 @@ Public Class frm_Units
         Me.Tblfile_fileDataGridView.AllowUserToAddRows = True
 
     End Sub
+
+    ''' <summary>
+    ''' Opens the building screen on the unit shown, as the main window does for the unit picked in
+    ''' its tree, and starts a new contract there with that screen's Button5, on its Units tab.
+    ''' </summary>
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        frm_masterv1.TreeView1.SelectedNode = frm_masterv1.TreeView1.Nodes.Find(PkunitsTextBox.Text, True).First(Function(node) node.Tag = "unit")
+        frm_masterv1.BuildingsToolStripMenuItem.PerformClick()
+        frm_building.TabControl1.SelectedTab = frm_building.TabPage2
+        frm_building.Button5.PerformClick()
+    End Sub
 End Class

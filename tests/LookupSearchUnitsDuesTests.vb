@@ -158,6 +158,26 @@ Public Class UnitsTests
     End Sub
 
     <Fact>
+    Public Sub Add_new_contract_starts_a_contract_for_the_unit_shown_on_the_building_screen()
+        Dim main = TestDb.Forms.frm_masterv1
+        TestDb.Show(main)
+        main.TreeView1.SelectedNode = main.TreeView1.Nodes(1).Nodes(0).Nodes(0)
+        main.UnitsToolStripMenuItem.PerformClick()
+        Dim screen = TestDb.Forms.frm_Units
+        screen.PkunitsToolStripTextBox.Text = "2"
+        screen.FillBy1ToolStripButton.PerformClick()
+        screen.Button1.PerformClick()
+
+        Dim building = TestDb.Forms.frm_building
+        Assert.Same(main, building.MdiParent)
+        Assert.Equal({"2", "1"}, {main.last_select_Unit, main.last_select_building})
+        Assert.Equal({"Tower", "A2"}, {building.Property_nameTextBox.Text, building.Flat_NumberTextBox.Text})
+        Assert.Same(building.TabPage3, building.TabControl1.SelectedTab)
+        Assert.Equal(50, building.StatusComboBoxx.SelectedValue)
+        Assert.True(CType(building.Tbl_contractBindingSource.Current, DataRowView).IsNew)
+    End Sub
+
+    <Fact>
     Public Sub A_key_typed_in_the_toolbar_loads_that_unit_and_one_that_is_not_a_number_is_refused()
         Dim screen = TestDb.Forms.frm_Units
         screen.Units_filter = 1
