@@ -54,16 +54,27 @@ Friend Module MonoBindings
     ''' blank row that Mono's grids add to their lists for their new row (a save would keep it).
     ''' </summary>
     Friend Sub WriteValues(ByVal control As Control)
-        WriteBindings(control)
+        Dim held As New List(Of BindingSource)
+        WriteBindings(control, held)
+        held.ForEach(Sub(source) source.RaiseListChangedEvents = True)
         DropBlankRows(control)
     End Sub
 
-    Private Sub WriteBindings(ByVal control As Control)
+    ''' <summary>
+    ''' Mono puts the item back into every control each time one value is written: each binding
+    ''' source is held (its list changes not raised) until all are written.
+    ''' </summary>
+    Private Sub WriteBindings(ByVal control As Control, ByVal held As List(Of BindingSource))
         For Each b As Binding In control.DataBindings
+            Dim source = TryCast(b.DataSource, BindingSource)
+            If source IsNot Nothing AndAlso source.RaiseListChangedEvents Then
+                source.RaiseListChangedEvents = False
+                held.Add(source)
+            End If
             If b.IsBinding Then b.WriteValue()
         Next
         For Each child As Control In control.Controls
-            WriteBindings(child)
+            WriteBindings(child, held)
         Next
     End Sub
 
@@ -87,3 +98,36 @@ Friend Module MonoBindings
         End If
     End Sub
 End Module
+
+''' <summary>
+''' A DataGridView for a list that its screen refills and filters, whose new row stays a
+''' placeholder: Mono's grid adds a row to the data source whenever its current cell lands on the
+''' new row, also when a refill moves the position there, and a blank row that a filter hides
+''' makes it add again without end.
+''' </summary>
+Public Class ListDataGridView
+    Inherits DataGridView
+
+    Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+    End Sub
+End Class
+
+''' <summary>
+''' A ComboBox that raises TextChanged for each change of its text: once the code has set the
+''' text of Mono's to "", a pick from the list changes the text without raising it.
+''' </summary>
+Public Class TextChangedComboBox
+    Inherits ComboBox
+
+    Private raised As String = ""
+
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        raised = Text
+        MyBase.OnTextChanged(e)
+    End Sub
+
+    Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+        If Text <> raised Then OnTextChanged(EventArgs.Empty)
+        MyBase.OnSelectedIndexChanged(e)
+    End Sub
+End Class

@@ -40,7 +40,7 @@ Partial Class frm_Edit_ttp_vendor
         Dim TtpvendorRemarksLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_Edit_ttp_vendor))
         Me.SyvatiadbDataSet = New syvatia.syvatiadbDataSet()
-        Me.TblvendoraccountttpBindingSource = New PullingBindingSource(Me.components)
+        Me.TblvendoraccountttpBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblvendoraccountttpTableAdapter = New syvatia.syvatiadbDataSetTableAdapters.tblvendoraccountttpTableAdapter()
         Me.TableAdapterManager = New syvatia.syvatiadbDataSetTableAdapters.TableAdapterManager()
         Me.Tbl_contractTableAdapter = New syvatia.syvatiadbDataSetTableAdapters.tbl_contractTableAdapter()
@@ -698,7 +698,7 @@ Partial Class frm_Edit_ttp_vendor
 
     End Sub
     Friend WithEvents SyvatiadbDataSet As syvatia.syvatiadbDataSet
-    Friend WithEvents TblvendoraccountttpBindingSource As PullingBindingSource
+    Friend WithEvents TblvendoraccountttpBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblvendoraccountttpTableAdapter As syvatia.syvatiadbDataSetTableAdapters.tblvendoraccountttpTableAdapter
     Friend WithEvents TableAdapterManager As syvatia.syvatiadbDataSetTableAdapters.TableAdapterManager
     Friend WithEvents TblvendoraccountttpBindingNavigator As System.Windows.Forms.BindingNavigator

@@ -6,6 +6,17 @@ Public Class frm_Edit_ttp_vendor
     Dim Form_status As String
     Public form2status As String
 
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        FixBindings(Me)
+        MyBase.OnLoad(e)
+    End Sub
+
 
     Private Sub frm_Edit_ttp_vendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Tbl_contractTableAdapter.Fill(Me.SyvatiadbDataSet.tbl_contract)

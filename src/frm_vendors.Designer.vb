@@ -44,7 +44,7 @@ Partial Class frm_vendors
         Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_vendors))
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.Pk_tblvendorsTextBox = New System.Windows.Forms.TextBox()
-        Me.TblvendorsBindingSource = New PullingBindingSource(Me.components)
+        Me.TblvendorsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SyvatiadbDataSet = New syvatia.syvatiadbDataSet()
         Me.VendornameTextBox = New System.Windows.Forms.TextBox()
         Me.PmtTextBox = New System.Windows.Forms.TextBox()
@@ -1082,7 +1082,7 @@ Partial Class frm_vendors
     Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents VendordsDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents TblvendorsBindingSource As PullingBindingSource
+    Friend WithEvents TblvendorsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblvendorsTableAdapter As syvatia.syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

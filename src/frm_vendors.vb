@@ -1,5 +1,16 @@
 Public Class frm_vendors
     Public sn As Integer
+
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        FixBindings(Me)
+        MyBase.OnLoad(e)
+    End Sub
     Private Sub frm_vendors_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.GotFocus
         ' The flag is reset after one reload, so later focus events don't refill the work orders
         ' again.

@@ -60,14 +60,6 @@ Public Class VendorTests
         End Try
     End Sub
 
-    ''' <summary>Gives the control the value and leaves it, as a user does: its bindings take it.</summary>
-    Private Shared Sub Enter(control As Control, propertyName As String, value As Object)
-        CallByName(control, propertyName, CallType.Set, value)
-        For Each bound As Binding In control.DataBindings
-            bound.WriteValue()
-        Next
-    End Sub
-
     ''' <summary>Opens a work order in the edit screen as a double-click on its row does (the last row: a new one).</summary>
     Private Function OpenWorkOrder(row As Integer) As frm_Edit_ttp_vendor
         ' The first click of the two makes the cell current as well, the second begins to edit it.
