@@ -101,15 +101,21 @@ End Module
 
 ''' <summary>
 ''' A DataGridView for a list that its screen refills and filters, whose new row stays a
-''' placeholder: Mono's grid adds a row to the data source whenever its current cell lands on the
-''' new row, also when a refill moves the position there, and a blank row that a filter hides
-''' makes it add again without end.
+''' placeholder and whose cells are not edited in place (there an edit is never saved): Mono's
+''' grid adds a row to the data source whenever its current cell lands on the new row, also when
+''' a refill moves the position there, a blank row that a filter hides makes it add again without
+''' end, and a refill while a cell is edited (a double-click begins to edit it) leaves it without
+''' rows.
 ''' </summary>
 Public Class ListDataGridView
     Inherits DataGridView
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
     End Sub
+
+    Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+        Return False
+    End Function
 End Class
 
 ''' <summary>
