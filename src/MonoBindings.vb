@@ -81,9 +81,16 @@ Friend Module MonoBindings
     Private Sub DropBlankRows(ByVal control As Control)
         Dim grid = TryCast(control, DataGridView)
         If grid IsNot Nothing AndAlso TypeOf grid.DataSource Is BindingSource Then
-            For Each blank In CType(grid.DataSource, BindingSource).List.OfType(Of DataRowView).Where(Function(row) (row.IsNew OrElse row.Row.RowState = DataRowState.Added) AndAlso Enumerable.Range(0, row.Row.Table.Columns.Count).All(Function(i) IsDBNull(row(i)))).ToList()
-                If blank.IsNew Then blank.CancelEdit() Else blank.Row.Delete()
+            Dim list = CType(grid.DataSource, BindingSource).List
+            For Each blank In list.OfType(Of DataRowView).Where(Function(row) row.IsNew AndAlso row.Row.ItemArray.All(Function(value) IsDBNull(value))).ToList()
+                blank.CancelEdit()
             Next
+            ' Also the added rows that the list's filter hides.
+            If TypeOf list Is DataView Then
+                For Each blank In CType(list, DataView).Table.Select("", "", DataViewRowState.Added).Where(Function(row) row.ItemArray.All(Function(value) IsDBNull(value)))
+                    blank.Delete()
+                Next
+            End If
         End If
         For Each child As Control In control.Controls
             DropBlankRows(child)
@@ -116,6 +123,19 @@ Public Class ListDataGridView
     Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
         Return False
     End Function
+End Class
+
+''' <summary>
+''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
+''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
+''' or a filter moves it there, and a blank row that a filter hides makes it add again without end.
+''' </summary>
+Public Class NewRowDataGridView
+    Inherits DataGridView
+
+    Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+        If ContainsFocus Then MyBase.OnUserAddedRow(e)
+    End Sub
 End Class
 
 ''' <summary>

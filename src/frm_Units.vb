@@ -4,11 +4,23 @@ Imports Telerik.WinControls
 Public Class frm_Units
     Public Units_filter As Integer
     Public form_status As String
+
+    ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
+    Public Shadows Function Validate() As Boolean
+        WriteValues(Me)
+        Return True
+    End Function
+
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        FixBindings(Me)
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub Tbl_unitsBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingNavigatorSaveItem.Click
 
-        ' ValidateChildren and EndEdit push the focused box's pending edit into the row; without them
-        ' the last typed value is not saved (Mono's Validate does nothing).
-        Me.ValidateChildren()
+        ' Validate and EndEdit push the focused box's pending edit into the row; without them the
+        ' last typed value is not saved.
+        Me.Validate()
         Me.Tbl_unitsBindingSource.EndEdit()
         ' Only the tbl_units adapter is set on the manager, so only unit rows are written.
         Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
@@ -42,12 +54,8 @@ Public Class frm_Units
     End Sub
 
     Private Sub Tbl_unitsBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingSource.CurrentChanged
-        ' Under Mono a fill or a new filter moves the grid's current cell onto its new-item row,
-        ' which adds a blank row to the files: that row is off meanwhile.
-        Me.Tblfile_fileDataGridView.AllowUserToAddRows = False
         Me.Tblfile_fileBindingSource.Filter = "fk2key=" & CStr(Units_filter) & " and file_type ='files' and file_kind='units'"
         Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
-        Me.Tblfile_fileDataGridView.AllowUserToAddRows = True
 
     End Sub
 

@@ -24,7 +24,7 @@ Partial Class Frm_Lookup
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_Lookup))
-        Me.TbllookupDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TbllookupDataGridView = New NewRowDataGridView()
         Me.TbllookupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SyvatiadbDataSet = New syvatia.syvatiadbDataSet()
         Me.TbllookupTableAdapter = New syvatia.syvatiadbDataSetTableAdapters.tbllookupTableAdapter()
