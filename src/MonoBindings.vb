@@ -24,7 +24,7 @@ Friend Module MonoBindings
                 AddHandler source.ListChanged, AddressOf FollowNewRow
             End If
         Next
-        If TypeOf control Is DataGridView Then RebindOnReset(control)
+        If TypeOf control Is DataGridView AndAlso Not TypeOf control Is NewRowDataGridView Then RebindOnReset(control)
         For Each child As Control In control.Controls
             FixBindings(child)
         Next
@@ -129,6 +129,8 @@ End Class
 ''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
 ''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
 ''' or a filter moves it there, and a blank row that a filter hides makes it add again without end.
+''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
+''' while one is edited empties a cell of the row then current.
 ''' </summary>
 Public Class NewRowDataGridView
     Inherits DataGridView

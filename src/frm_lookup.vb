@@ -24,6 +24,7 @@ Public Class Frm_Lookup
     End Sub
 
     Private Sub TbllookupBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbllookupBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit put the grid's last edit, a new item too, into its row.
         ' Saves only tbllookup; tbllookup1 only feeds the filter list.
         Me.Validate()
         Me.TbllookupBindingSource.EndEdit()
