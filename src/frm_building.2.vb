@@ -190,6 +190,8 @@ Partial Public Class frm_building
 
     End Sub
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
+        ' The same button's TblbuildingsBindingNavigatorSaveItem_Click_3 refuses a building with no name.
+        If Property_nameTextBox.Text = "" Then Exit Sub
         Dim buildrow As tblbuildingsRow
         buildrow = CType(TblbuildingsBindingSource.Current, DataRowView).Row
 

@@ -52,6 +52,8 @@ Public Class BuildingTests
         Assert.True(screen.MdiParent Is main)
         screen.ToolStripButton7.PerformClick()
         Assert.False(screen.Button2.Enabled)
+        Assert.Equal({"Property_name should not equal Null"}, TestDb.Answering(Sub() screen.ToolStripButton14.PerformClick()))
+        Assert.Equal(2L, db.Scalar("SELECT COUNT(*) FROM tblbuildings"))
         screen.Property_nameTextBox.Text = "Villa"
         screen.LocationTextBox.Text = "North"
         screen.ToolStripButton14.PerformClick()
