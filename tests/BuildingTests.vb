@@ -226,25 +226,6 @@ Public Class BuildingTests
         Assert.Equal("2028-01-01", CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"))
         Assert.Equal({"Rental fee payment pending 2027-01-01", "Insurance Fee Payable_from 2028-01-01", "Rental fee payment pending 2028-01-01"}, Schedule(4).Skip(6).Where(Function(line) line.StartsWith("Rental") OrElse line.Contains("Payable")))
     End Sub
-    ''' <summary>Runs the action, answering the file dialog that it opens with the path.</summary>
-    Private Shared Sub Picking(action As Action, path As String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
-                    Dim controls = dialog.Controls.Cast(Of Control).ToList()
-                    controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                    controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>Shows the tab pages named (each in its own tab control) and clicks the button named.</summary>
     Private Shared Sub ClickOn(screen As frm_building, pages As String, button As String, path As String)
         For Each name In pages.Split(","c)
@@ -252,7 +233,7 @@ Public Class BuildingTests
             CType(page.Parent, TabControl).SelectedTab = page
         Next
         Application.DoEvents()
-        Picking(Sub() CType(screen.Controls.Find(button, True)(0), Button).PerformClick(), path)
+        TestDb.Picking(Sub() CType(screen.Controls.Find(button, True)(0), Button).PerformClick(), path)
         Application.DoEvents()
     End Sub
 

@@ -80,13 +80,32 @@ Public Class TestDb
     ''' </summary>
     Public Shared Function Answering(action As Action, Optional answer As String = "OK") As List(Of String)
         Dim shown As New List(Of String)
+        WhileRunning(action, "MessageBoxForm",
+            Sub(box)
+                shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                Dim button = box.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = answer)
+                If button IsNot Nothing Then button.PerformClick() Else box.Close()
+            End Sub)
+        Return shown
+    End Function
+
+    ''' <summary>Runs the action, answering each file dialog that it opens with the path.</summary>
+    Public Shared Sub Picking(action As Action, path As String)
+        WhileRunning(action, "DialogForm",
+            Sub(dialog)
+                Dim controls = dialog.Controls.Cast(Of Control).ToList()
+                controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Runs the action; each modal form of the named type that it opens is given to answer.</summary>
+    Private Shared Sub WhileRunning(action As Action, formType As String, answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                    Dim button = box.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = answer)
-                    If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                For Each form As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = formType).ToList()
+                    answer(form)
                 Next
             End Sub
         timer.Start()
@@ -95,8 +114,7 @@ Public Class TestDb
         Finally
             timer.Dispose()
         End Try
-        Return shown
-    End Function
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()

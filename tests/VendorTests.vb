@@ -40,26 +40,6 @@ Public Class VendorTests
             Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
-    ''' <summary>Runs the action, choosing the file in each file dialog that it opens.</summary>
-    Private Shared Sub Choosing(action As Action, file As String)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
-                    Dim dialog As Object = box.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
-                    Dim field = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
-                    field("fileNameComboBox").Text = file
-                    field("openSaveButton").PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>Opens a work order in the edit screen as a double-click on its row does (the last row: a new one).</summary>
     Private Function OpenWorkOrder(row As Integer) As frm_Edit_ttp_vendor
         ' The first click of the two makes the cell current as well, the second begins to edit it.
@@ -104,7 +84,7 @@ Public Class VendorTests
         Directory.CreateDirectory(Path.Combine(db.Folder, "fil_img"))
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         screen.TabControl1.SelectedTab = screen.TabPage2
-        Choosing(Sub() screen.Button2.PerformClick(), chosen)
+        TestDb.Picking(Sub() screen.Button2.PerformClick(), chosen)
         File.Delete(chosen)
 
         Dim name = Path.GetFileName(chosen)
