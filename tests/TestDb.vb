@@ -19,24 +19,22 @@ Public Class TestDb
     End Sub
 
     Public Function Execute(sql As String, ParamArray values() As Object) As Integer
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "syvatiadb.sqlite"))
-            connection.Open()
-            Dim command As New SqliteCommand(sql, connection)
-            For Each value In values
-                command.Parameters.Add(New SqliteParameter With {.Value = value})
-            Next
-            Return command.ExecuteNonQuery()
-        End Using
+        Return Run(sql, values, Function(command) command.ExecuteNonQuery())
     End Function
 
     Public Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Return Run(sql, values, Function(command) command.ExecuteScalar())
+    End Function
+
+    ''' <summary>Runs the SQL with the values as its parameters on the test's database.</summary>
+    Private Function Run(sql As String, values() As Object, execute As Func(Of SqliteCommand, Object)) As Object
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "syvatiadb.sqlite"))
             connection.Open()
             Dim command As New SqliteCommand(sql, connection)
             For Each value In values
                 command.Parameters.Add(New SqliteParameter With {.Value = value})
             Next
-            Return command.ExecuteScalar()
+            Return execute(command)
         End Using
     End Function
 
