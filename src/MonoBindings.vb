@@ -6,18 +6,29 @@
 ''' - Validate does nothing and EndEdit writes no control's value to the row, where .NET's EndEdit
 '''   writes the values of all the controls bound to it;
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
-'''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
+'''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep;
+''' - a Binding can't parse an empty text into a number or date column, where .NET's gives DBNull
+'''   (formatting enabled): a form holding such a box isn't closed, as its validation fails;
+''' - a PictureBox's ImageLocation with backslashes (.\fil_img\a.png) is no path to Mono's, and its
+'''   load in the background fails when the address is given again before it is done (a refill).
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
 Friend Module MonoBindings
     ''' <summary>
     ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
-    ''' designer asked for, makes their binding sources move to a row that AddNew adds, and binds
-    ''' its grids again after a refill.
+    ''' designer asked for (an empty text is the column's null), makes their binding sources move to a row that AddNew adds, and binds
+    ''' its grids again after a refill; a picture box's address is given with this system's separator
+    ''' (and not written back), its image loaded at once.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
             b.FormattingEnabled = True
+            AddHandler b.Parse, AddressOf EmptyIsNull
+            If b.PropertyName = "ImageLocation" Then
+                AddHandler b.Format, AddressOf LocalPath
+                b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                CType(b.Control, PictureBox).WaitOnLoad = True
+            End If
             Dim source = TryCast(b.DataSource, BindingSource)
             If source IsNot Nothing Then
                 RemoveHandler source.ListChanged, AddressOf FollowNewRow
@@ -71,7 +82,7 @@ Friend Module MonoBindings
                 source.RaiseListChangedEvents = False
                 held.Add(source)
             End If
-            If b.IsBinding Then b.WriteValue()
+            If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
         Next
         For Each child As Control In control.Controls
             WriteBindings(child, held)
@@ -95,6 +106,14 @@ Friend Module MonoBindings
         For Each child As Control In control.Controls
             DropBlankRows(child)
         Next
+    End Sub
+
+    Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+
+    Private Sub LocalPath(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String Then e.Value = CStr(e.Value).Replace("\"c, IO.Path.DirectorySeparatorChar)
     End Sub
 
     Private Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)

@@ -61,10 +61,15 @@ Public Class frm_Units
 
     ''' <summary>
     ''' Opens the building screen on the unit shown, as the main window does for the unit picked in
-    ''' its tree, and starts a new contract there with that screen's Button5, on its Units tab.
+    ''' its tree, and starts a new contract there with that screen's Button5, on its Units tab (an
+    ''' open building screen is closed first: a contract started there left that tab disabled).
+    ''' With no unit shown there is no contract to start.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        frm_masterv1.TreeView1.SelectedNode = frm_masterv1.TreeView1.Nodes.Find(PkunitsTextBox.Text, True).First(Function(node) node.Tag = "unit")
+        Dim unit = frm_masterv1.TreeView1.Nodes.Find(PkunitsTextBox.Text, True).FirstOrDefault(Function(node) node.Tag = "unit")
+        If unit Is Nothing Then Exit Sub
+        frm_building.Close()
+        frm_masterv1.TreeView1.SelectedNode = unit
         frm_masterv1.BuildingsToolStripMenuItem.PerformClick()
         frm_building.TabControl1.SelectedTab = frm_building.TabPage2
         frm_building.Button5.PerformClick()

@@ -521,15 +521,18 @@ Partial Public Class frm_building
     End Sub
 
     ''' <summary>
-    ''' Renews the contract for another term of the same length, starting at its end date, and
-    ''' gives it its schedule through Button3's path.
+    ''' Renews the contract for another term of the same calendar length (its whole months, then
+    ''' the days left over), starting at its end date, and gives it its schedule through Button3's
+    ''' path.
     ''' </summary>
     Public Sub renewcont()
         Dim r As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
-        Dim termdays As Long = DateDiff(DateInterval.Day, r("Start_Date"), r("End_Date"))
+        Dim months As Long = DateDiff(DateInterval.Month, r("Start_Date"), r("End_Date"))
+        If DateAdd(DateInterval.Month, months, r("Start_Date")) > r("End_Date") Then months -= 1
+        Dim rest As TimeSpan = CDate(r("End_Date")) - DateAdd(DateInterval.Month, months, r("Start_Date"))
         r.BeginEdit()
         r("Start_Date") = r("End_Date")
-        r("End_Date") = DateAdd(DateInterval.Day, termdays, r("End_Date"))
+        r("End_Date") = DateAdd(DateInterval.Month, months, r("End_Date")) + rest
         r.EndEdit()
         Tbl_contractBindingSource.ResetBindings(False)
         Button3_Click(Button12, EventArgs.Empty)

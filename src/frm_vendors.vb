@@ -82,6 +82,8 @@ Public Class frm_vendors
         ' The placeholder row opens the edit form in add mode. A real row puts its hidden key into
         ' sn.
         If VendordsDataGridView.CurrentRow.IsNewRow Then
+            ' No key of an order opened before: the edit form shows the new order alone.
+            Me.sn = 0
             frm_Edit_ttp_vendor.form2status = "Add_new"
             frm_Edit_ttp_vendor.Show()
             frm_Edit_ttp_vendor.TblvendoraccountttpBindingSource.AddNew()

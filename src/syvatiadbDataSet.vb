@@ -17,6 +17,15 @@ Partial Public Class syvatiadbDataSet
     End Sub
 
     ''' <summary>
+    ''' The value as the database keeps it: a date to the millisecond, as an OLE Automation date (the
+    ''' program's first database) holds it.
+    ''' </summary>
+    Friend Shared Function Stored(value As Object) As Object
+        If TypeOf value Is Date Then Return Date.FromOADate(CDate(value).ToOADate())
+        Return If(value, DBNull.Value)
+    End Function
+
+    ''' <summary>
     ''' A typed table: its columns come from a list such as "ID:Int32, Property_name", where a
     ''' column with no type holds text; its rows are TRow.
     ''' </summary>
@@ -36,6 +45,12 @@ Partial Public Class syvatiadbDataSet
                 Return Rows(index)
             End Get
         End Property
+
+        ''' <summary>A date given to a row is kept as the database keeps it.</summary>
+        Protected Overrides Sub OnColumnChanging(e As DataColumnChangeEventArgs)
+            If TypeOf e.ProposedValue Is Date Then e.ProposedValue = Stored(e.ProposedValue)
+            MyBase.OnColumnChanging(e)
+        End Sub
 
         Protected Overrides Function GetRowType() As Type
             Return GetType(TRow)
@@ -79,7 +94,7 @@ Namespace syvatiadbDataSetTableAdapters
         Protected Function Command(sql As String, values() As Object) As SqliteCommand
             Dim cmd As New SqliteCommand(sql, Connection)
             For Each value As Object In values
-                cmd.Parameters.Add(New SqliteParameter With {.Value = If(value, DBNull.Value)})
+                cmd.Parameters.Add(New SqliteParameter With {.Value = syvatiadbDataSet.Stored(value)})
             Next
             Return cmd
         End Function

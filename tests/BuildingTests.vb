@@ -164,6 +164,26 @@ Public Class BuildingTests
                       "Rental fee payment pending " & secondRent, "Rental fee payment pending " & thirdRent}, Schedule(4))
         Assert.Equal({"Occupied", "1"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT Noofrenew FROM tbl_contract WHERE PKcontract = 4")})
     End Sub
+    <Fact>
+    Public Sub A_new_contract_s_dates_are_kept_to_the_millisecond_so_its_schedule_has_a_rent_row_a_month()
+        Dim screen = Open("Alpha", "Tower", "A2 Vacant")
+        screen.TabControl1.SelectedTab = screen.TabPage2
+        screen.Button5.PerformClick()
+        screen.ComboBox1.SelectedValue = 3
+        screen.Contract_NumberTextBox.Text = "C-4"
+        screen.Type_of_termComboBox.Text = "Monthly"
+        screen.sStart_DateDateTimePicker.Value = #2026-12-01 21:40:14#.AddTicks(9036430)
+        screen.End_DateDateTimePicker.Value = #2027-03-01 21:40:14#.AddTicks(9037290)
+        screen.Term_CostTextBox.Text = "100"
+        screen.OtherCostsTextBox.Text = "0"
+        screen.InsuranceTextBox.Text = "0"
+        screen.ToolStripButton28.PerformClick()
+        screen.StatusComboBoxx.SelectedValue = 9
+        screen.ToolStripButton28.PerformClick()
+        screen.Button3.PerformClick()
+        Assert.Equal({"Rental fee payment pending 2026-12-01", "Rental fee payment pending 2027-01-01", "Rental fee payment pending 2027-02-01"}, Schedule(4).Where(Function(line) line.StartsWith("Rental")))
+    End Sub
+
     ''' <summary>Double-clicks the instalment in the schedule: frm_ttp_edit opens on it.</summary>
     Private Shared Function EditInstalment(screen As frm_building, pkttp As Integer) As frm_ttp_edit
         Application.DoEvents()
@@ -212,9 +232,9 @@ Public Class BuildingTests
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE FK2Contracts IS NULL"))
         db.Execute("UPDATE tblttp SET Status = 'paid' WHERE PKTTP <> 7")
         Assert.Empty(Pay(screen, 7, #2026-03-02#))
-        Assert.Equal({"2026-04-01", "2026-06-30"}, {CDate(db.Scalar("SELECT Start_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"), CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd")})
+        Assert.Equal({"2026-04-01", "2026-07-01"}, {CDate(db.Scalar("SELECT Start_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd"), CDate(db.Scalar("SELECT End_Date FROM tbl_contract WHERE PKcontract = 4")).ToString("yyyy-MM-dd")})
         Assert.Equal({"Rental fee payment pending 2026-04-01", "Other Fees pending 2026-04-01", "Insurance Fee pending 2026-04-01",
-                      "Insurance Fee Payable_from 2026-06-30", "Contract openning fee pending 2026-04-01",
+                      "Insurance Fee Payable_from 2026-07-01", "Contract openning fee pending 2026-04-01",
                       "Rental fee payment pending 2026-05-01", "Rental fee payment pending 2026-06-01"}, Schedule(4).Skip(7))
     End Sub
 
@@ -265,6 +285,15 @@ Public Class BuildingTests
             Threading.Thread.Sleep(100)
         Next
         Assert.True(File.Exists(opened))
+    End Sub
+    <Fact>
+    Public Sub The_building_s_image_shows_from_its_stored_address()
+        Call New Drawing.Bitmap(2, 2).Save(Path.Combine("fil_img", "tower.png"), Drawing.Imaging.ImageFormat.Png)
+        db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES ('images', 0, ?, '', 'Buildings', 1)", ".\fil_img\tower.png")
+        Dim screen = Open("Alpha", "Tower")
+        Assert.Equal(New Drawing.Size(2, 2), screen.AddressPictureBox.Image.Size)
+        screen.ToolStripButton14.PerformClick()
+        Assert.Equal(".\fil_img\tower.png", db.Scalar("SELECT Address FROM tblfile_file"))
     End Sub
     <Fact>
     Public Sub Tenants_are_edited_added_and_saved()

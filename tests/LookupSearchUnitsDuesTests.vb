@@ -161,12 +161,17 @@ Public Class UnitsTests
     Public Sub Add_new_contract_starts_a_contract_for_the_unit_shown_on_the_building_screen()
         Dim main = TestDb.Forms.frm_masterv1
         TestDb.Show(main)
-        main.TreeView1.SelectedNode = main.TreeView1.Nodes(1).Nodes(0).Nodes(0)
+        main.TreeView1.SelectedNode = main.TreeView1.Nodes(1)
         main.UnitsToolStripMenuItem.PerformClick()
         Dim screen = TestDb.Forms.frm_Units
-        screen.PkunitsToolStripTextBox.Text = "2"
-        screen.FillBy1ToolStripButton.PerformClick()
         screen.Button1.PerformClick()
+        Assert.DoesNotContain(TestDb.Forms.frm_building, Application.OpenForms.Cast(Of Form))
+
+        For Each unit In {"3", "2"}
+            screen.PkunitsToolStripTextBox.Text = unit
+            screen.FillBy1ToolStripButton.PerformClick()
+            screen.Button1.PerformClick()
+        Next
 
         Dim building = TestDb.Forms.frm_building
         Assert.Same(main, building.MdiParent)

@@ -147,6 +147,23 @@ Public Class VendorTests
     End Sub
 
     <Fact>
+    Public Sub A_new_work_order_saved_paid_after_a_paid_one_was_opened_records_its_expense()
+        db.Execute("UPDATE tblvendoraccountttp SET payment_Status = 'paid' WHERE Pk2vendoraccountttp = 1")
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        OpenWorkOrder(0).Button2.PerformClick()
+        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
+        Enter(edit.CostTextBox, "Text", "80")
+        Enter(edit.Action_DetailsTextBox, "Text", "boiler")
+        Enter(edit.Cost_Center_IDComboBox, "SelectedValue", 1)
+        Enter(edit.SubCost_CenterComboBox, "SelectedValue", 1)
+        Enter(edit.Payment_StatusComboBox, "SelectedItem", "paid")
+        Enter(edit.Action_DateDateTimePicker, "Checked", True)
+        Enter(edit.Due_paidDateTimePicker, "Checked", True)
+        edit.Button1.PerformClick()
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 80 AND Action_Details LIKE 'boiler  contract Number%'"))
+    End Sub
+
+    <Fact>
     Public Sub A_work_order_on_account_of_the_tenant_charges_the_contract_a_pending_instalment()
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
