@@ -6,7 +6,8 @@
 ''' - Validate does nothing and EndEdit writes no control's value to the row, where .NET's EndEdit
 '''   writes the values of all the controls bound to it;
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
-'''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
+'''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep;
+''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse).
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
 Friend Module MonoBindings
@@ -96,6 +97,14 @@ Friend Module MonoBindings
             DropBlankRows(child)
         Next
     End Sub
+
+    ''' <summary>
+    ''' True while Nodes.Clear runs: Mono collapses each expanded node that it removes, where .NET
+    ''' raises no AfterCollapse; a tree's handler passes over these, no user's choice.
+    ''' </summary>
+    Friend Function ClearingNodes() As Boolean
+        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "Clear")
+    End Function
 
     Private Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = sender

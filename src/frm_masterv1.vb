@@ -15,8 +15,7 @@ Public Class frm_masterv1
     End Sub
 
     Private Sub TreeView1_AfterCollapse(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterCollapse
-        ' Mono collapses each expanded node that Nodes.Clear removes (treeviewupdate): no user's choice.
-        If New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "Clear") Then Exit Sub
+        If ClearingNodes() Then Exit Sub
         arr(e.Node.Level, CInt(e.Node.Name)) = "No"
     End Sub
 

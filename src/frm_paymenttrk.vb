@@ -12,6 +12,7 @@ Public Class frm_paymenttrk
     Private Sub TreeView1_AfterCollapse(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterCollapse
         ' Node Name is parsed as an integer and, with the node Level, indexes arr, so both must
         ' fall within 0 to 20. A non-numeric Name throws.
+        If ClearingNodes() Then Exit Sub
         arr(e.Node.Level, CInt(e.Node.Name)) = "No"
     End Sub
 

@@ -40,6 +40,16 @@ Public Class PaymentTests
         Assert.Equal(2L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
     End Sub
 
+    <Fact>
+    Public Sub The_expanded_company_stays_expanded_after_a_delete_rebuilds_the_tree()
+        Dim screen = TestDb.Forms.frm_paymenttrk
+        TestDb.Show(screen)
+        screen.TreeView1.Nodes(1).Expand()
+        screen.Payment_TrkDataGridView.Rows(0).Selected = True
+        screen.Button1.PerformClick()
+        Assert.True(screen.TreeView1.Nodes(1).IsExpanded)
+    End Sub
+
     ''' <summary>Runs a report of the report screen for a tree node; returns what its viewer shows.</summary>
     Private Shared Function Report(screen As frm_rpt_paymenttrk, name As String, node As TreeNode) As BindingSource
         screen.ComboBox1.Text = name
