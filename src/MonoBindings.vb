@@ -137,7 +137,8 @@ End Class
 ''' <summary>
 ''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
 ''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
-''' or a filter moves it there, and a blank row that a filter hides makes it add again without end.
+''' or a filter moves it there (Mono's CurrencyManager moves the position before the grid has the
+''' refilled rows), and a blank row that a filter hides makes it add again without end.
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
 ''' while one is edited empties a cell of the row then current.
 ''' </summary>

@@ -11,7 +11,7 @@ Partial Class frm_building
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As NewRowDataGridView
     Friend WithEvents TblbuildingsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SyvatiadbDataSet As syvatia.syvatiadbDataSet
     Friend WithEvents TblbuildingstblfilefileBindingSource As System.Windows.Forms.BindingSource

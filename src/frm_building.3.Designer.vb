@@ -11,7 +11,7 @@ Partial Class frm_building
     Friend WithEvents TabControl4 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
-    Friend WithEvents Tblfile_fileDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Tblfile_fileDataGridView As NewRowDataGridView
     Friend WithEvents Tbl_contractTableAdapter As syvatia.syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
     Friend WithEvents Tbl_contractBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TbltenantsBindingSource As System.Windows.Forms.BindingSource

@@ -40,7 +40,7 @@ Partial Public Class frm_building
     Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
     Friend WithEvents StatusComboBoxx As System.Windows.Forms.ComboBox
-    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView2 As NewRowDataGridView
     Friend WithEvents DescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents DataRepeater1 As Microsoft.VisualBasic.PowerPacks.DataRepeater
@@ -69,7 +69,7 @@ Partial Public Class frm_building
     Friend WithEvents DataRepeater2 As Microsoft.VisualBasic.PowerPacks.DataRepeater
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView3 As NewRowDataGridView
     Friend WithEvents DataGridViewLinkColumn1 As System.Windows.Forms.DataGridViewLinkColumn
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -85,7 +85,7 @@ Partial Public Class frm_building
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
     Friend WithEvents Button11 As System.Windows.Forms.Button
-    Friend WithEvents DataGridView4 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView4 As NewRowDataGridView
     Friend WithEvents DataGridViewLinkColumn2 As System.Windows.Forms.DataGridViewLinkColumn
     Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn

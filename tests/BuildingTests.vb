@@ -186,6 +186,42 @@ Public Class BuildingTests
         Return texts
     End Function
 
+    ''' <summary>Clicks the grid's cell (column 0) of the row as the mouse does; returns the row then current.</summary>
+    Private Shared Function ClickRow(grid As DataGridView, row As Integer) As DataGridViewRow
+        Dim cell = grid.GetCellDisplayRectangle(0, row, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
+        For Each handler In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {e})
+        Next
+        Return grid.CurrentRow
+    End Function
+
+    <Fact>
+    Public Sub A_click_on_the_schedule_after_an_instalment_was_saved_selects_its_row()
+        Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
+        screen.Button3.PerformClick()
+        Dim editor = EditInstalment(screen, 2)
+        editor.Button1.PerformClick()
+        editor.Button2.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(3, ClickRow(screen.DataGridView2, 2).Cells(1).Value)
+    End Sub
+
+    <Fact>
+    Public Sub The_schedule_shows_the_open_contracts_instalments_also_after_a_renewal()
+        db.Execute("INSERT INTO tblttp (FK2Contracts, Status, Description) VALUES (1, 'pending', 'rent'), (1, 'pending', 'rent')")
+        db.Execute("UPDATE tbl_contract SET recur = 1, type_of_term = 'Monthly', Start_Date = '2026-01-01', End_Date = '2026-03-01', Term_Cost = 70, OtherCosts = 0, Insurance = 0 WHERE PKcontract = 2")
+        Open("Alpha", "Tower", "A1 Occupied", "C-1").TabControl1.SelectedTab = TestDb.Forms.frm_building.TabPage3
+        Application.DoEvents()
+        Dim screen = Open("Beta", "Block", "B1 Occupied", "C-2")
+        screen.Button3.PerformClick()
+        Application.DoEvents()
+        screen.Button12.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(db.Scalar("SELECT group_concat(PKTTP, ' ') FROM tblttp WHERE FK2Contracts = 2"),
+                     String.Join(" ", screen.DataGridView2.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value)))
+    End Sub
+
     <Fact>
     Public Sub Paying_an_instalment_records_an_income_or_an_insurance_expense_and_needs_a_date()
         Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
@@ -266,6 +302,18 @@ Public Class BuildingTests
         Next
         Assert.True(File.Exists(opened))
     End Sub
+    <Fact>
+    Public Sub A_click_on_a_units_file_selects_it()
+        For Each name In {"a.pdf", "b.pdf", "c.pdf"}
+            db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES ('files', 0, ?, '', 'units', 1)", name)
+        Next
+        Dim screen = Open("Alpha", "Tower", "A1 Occupied")
+        screen.TabControl1.SelectedTab = screen.TabPage2
+        screen.TabControl4.SelectedTab = screen.TabPage11
+        Application.DoEvents()
+        Assert.Equal("b.pdf", ClickRow(screen.Tblfile_fileDataGridView, 1).Cells(0).Value)
+    End Sub
+
     <Fact>
     Public Sub Tenants_are_edited_added_and_saved()
         Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1", "John")
