@@ -10,15 +10,16 @@
 ''' - a Binding can't parse an empty text into a number or date column, where .NET's gives DBNull
 '''   (formatting enabled): a form holding such a box isn't closed, as its validation fails;
 ''' - a PictureBox's ImageLocation with backslashes (.\fil_img\a.png) is no path to Mono's, and its
-'''   load in the background fails when the address is given again before it is done (a refill).
+'''   load in the background fails when the address is given again before it is done (a refill);
+''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse).
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
 Friend Module MonoBindings
     ''' <summary>
     ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
-    ''' designer asked for (an empty text is the column's null), makes their binding sources move to a row that AddNew adds, and binds
-    ''' its grids again after a refill; a picture box's address is given with this system's separator
-    ''' (and not written back), its image loaded at once.
+    ''' designer asked for (an empty text is the column's null), makes their binding sources move to
+    ''' a row that AddNew adds, and binds its grids again after a refill; a picture box's address is
+    ''' given with this system's separator (and not written back), its image loaded at once.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
@@ -116,6 +117,14 @@ Friend Module MonoBindings
         If TypeOf e.Value Is String Then e.Value = CStr(e.Value).Replace("\"c, IO.Path.DirectorySeparatorChar)
     End Sub
 
+    ''' <summary>
+    ''' True while Nodes.Clear runs: Mono collapses each expanded node that it removes, where .NET
+    ''' raises no AfterCollapse; a tree's handler passes over these, no user's choice.
+    ''' </summary>
+    Friend Function ClearingNodes() As Boolean
+        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "Clear")
+    End Function
+
     Private Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = sender
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex < source.Count AndAlso
@@ -147,7 +156,8 @@ End Class
 ''' <summary>
 ''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
 ''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
-''' or a filter moves it there, and a blank row that a filter hides makes it add again without end.
+''' or a filter moves it there (Mono's CurrencyManager moves the position before the grid has the
+''' refilled rows), and a blank row that a filter hides makes it add again without end.
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
 ''' while one is edited empties a cell of the row then current.
 ''' </summary>
