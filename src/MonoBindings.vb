@@ -62,8 +62,9 @@ Friend Module MonoBindings
     End Sub
 
     ''' <summary>
-    ''' Writes the value of every bound control in the control to its data source; then drops the
-    ''' blank row that Mono's grids add to their lists for their new row (a save would keep it).
+    ''' Writes the value of every bound control in the control to its data source, and a grid's cell
+    ''' being edited to its row, as .NET's Validate does; then drops the blank row that Mono's grids
+    ''' add to their lists for their new row (a save would keep it).
     ''' </summary>
     Friend Sub WriteValues(ByVal control As Control)
         Dim held As New List(Of BindingSource)
@@ -77,6 +78,7 @@ Friend Module MonoBindings
     ''' source is held (its list changes not raised) until all are written.
     ''' </summary>
     Private Sub WriteBindings(ByVal control As Control, ByVal held As List(Of BindingSource))
+        If TypeOf control Is DataGridView Then CType(control, DataGridView).EndEdit()
         For Each b As Binding In control.DataBindings
             Dim source = TryCast(b.DataSource, BindingSource)
             If source IsNot Nothing AndAlso source.RaiseListChangedEvents Then
@@ -122,7 +124,12 @@ Friend Module MonoBindings
     ''' raises no AfterCollapse; a tree's handler passes over these, no user's choice.
     ''' </summary>
     Friend Function ClearingNodes() As Boolean
-        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "Clear")
+        Return Running("Clear")
+    End Function
+
+    ''' <summary>True while a method of the name runs further up the call stack.</summary>
+    Friend Function Running(ByVal method As String) As Boolean
+        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = method)
     End Function
 
     Private Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
@@ -157,15 +164,36 @@ End Class
 ''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
 ''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
 ''' or a filter moves it there (Mono's CurrencyManager moves the position before the grid has the
-''' refilled rows), and a blank row that a filter hides makes it add again without end.
+''' refilled rows) or EndEdit moves it there once the new item's edit is ended, and a blank row
+''' that a filter hides makes it add again without end.
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
 ''' while one is edited empties a cell of the row then current.
 ''' </summary>
 Public Class NewRowDataGridView
     Inherits DataGridView
 
+    Private manager As CurrencyManager
+
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-        If ContainsFocus Then MyBase.OnUserAddedRow(e)
+        If ContainsFocus AndAlso Not Running("EndEdit") Then MyBase.OnUserAddedRow(e)
+    End Sub
+
+    ''' <summary>Once bound, the grid's list changes are followed after the grid's own handler.</summary>
+    Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
+        If manager IsNot Nothing Then RemoveHandler manager.ListChanged, AddressOf DropSecondRow
+        manager = TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
+        If manager IsNot Nothing Then AddHandler manager.ListChanged, AddressOf DropSecondRow
+        MyBase.OnDataBindingComplete(e)
+    End Sub
+
+    ''' <summary>
+    ''' A DataView raises ItemAdded a second time for a new item when it is committed: Mono's grid
+    ''' then adds a second row for it, past the list's items, which .NET's passes over.
+    ''' </summary>
+    Private Sub DropSecondRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso RowCount - If(AllowUserToAddRows, 1, 0) > manager.Count Then
+            Rows.RemoveAt(manager.Count)
+        End If
     End Sub
 End Class
 

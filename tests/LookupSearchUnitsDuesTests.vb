@@ -33,18 +33,19 @@ Public Class LookupTests
                        grid.BeginEdit(True)
                        grid.EditingControl.Text = text
                    End Sub
+        ' Stepping onto the new-item row adds the new item; its cells are left for the next cell.
+        type(2, 0, "Plumbing")
+        type(2, 1, "Action_Subtype")
         type(0, 0, "Fixing")
         type(1, 2, "")
-        ' Stepping onto the new-item row adds the new item (under Mono also blank ones, not saved).
-        grid.CurrentCell = grid.Rows(2).Cells(0)
-        Dim added As DataRowView = screen.TbllookupBindingSource.Current
-        added("Lookupitem") = "Plumbing"
-        added("category") = "Action_Subtype"
+        ' The last edit is still in its cell at Save.
+        type(1, 0, "Deep painting")
         screen.TbllookupBindingNavigatorSaveItem.PerformClick()
 
-        Assert.Equal("Fixing", db.Scalar("SELECT Lookupitem FROM tbllookup WHERE PKLookup = 60"))
+        Assert.Equal({"Fixing", "Deep painting"}, {db.Scalar("SELECT Lookupitem FROM tbllookup WHERE PKLookup = 60"), db.Scalar("SELECT Lookupitem FROM tbllookup WHERE PKLookup = 61")})
         Assert.Equal("Action_Subtype", db.Scalar("SELECT category FROM tbllookup WHERE Lookupitem = 'Plumbing'"))
         Assert.Equal(7L, db.Scalar("SELECT COUNT(*) FROM tbllookup"))
+        Assert.Equal({"Fixing", "Deep painting", "Plumbing"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
     End Sub
 End Class
 
