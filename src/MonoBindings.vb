@@ -5,6 +5,8 @@
 ''' - BindingSource.AddNew leaves Position on the row it was on, where .NET moves to the new row;
 ''' - Validate does nothing and EndEdit writes no control's value to the row, where .NET's EndEdit
 '''   writes the values of all the controls bound to it;
+''' - a ComboBox bound by SelectedValue selects the item at its list's position when the list
+'''   changes, where the row may hold another value or none;
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
 '''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
@@ -12,8 +14,9 @@
 Friend Module MonoBindings
     ''' <summary>
     ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
-    ''' designer asked for, makes their binding sources move to a row that AddNew adds, and binds
-    ''' its grids again after a refill.
+    ''' designer asked for, makes their binding sources move to a row that AddNew adds, makes combo
+    ''' boxes bound by SelectedValue show their row's value after their list changes, and binds its
+    ''' grids again after a refill.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
@@ -23,11 +26,21 @@ Friend Module MonoBindings
                 RemoveHandler source.ListChanged, AddressOf FollowNewRow
                 AddHandler source.ListChanged, AddressOf FollowNewRow
             End If
+            If TypeOf control Is ComboBox AndAlso b.PropertyName = "SelectedValue" Then ShowRowValue(control, b)
         Next
         If TypeOf control Is DataGridView AndAlso Not TypeOf control Is NewRowDataGridView Then RebindOnReset(control)
         For Each child As Control In control.Controls
             FixBindings(child)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' After its list changes (a Fill, a filter), the combo box shows its row's value again, and
+    ''' nothing when the row holds none.
+    ''' </summary>
+    Private Sub ShowRowValue(ByVal combo As ComboBox, ByVal b As Binding)
+        Dim list = TryCast(combo.DataSource, BindingSource)
+        If list IsNot Nothing Then AddHandler list.ListChanged, Sub() b.ReadValue()
     End Sub
 
     Private ReadOnly rebinding As New HashSet(Of DataGridView)

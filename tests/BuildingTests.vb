@@ -97,7 +97,7 @@ Public Class BuildingTests
         screen.TabControl1.SelectedTab = screen.TabPage2
         screen.Button5.PerformClick()
         Assert.Equal({"Gone"}, screen.TbltenantsBindingSourceAll.Cast(Of DataRowView).Select(Function(r) r("Telants_Name")))
-        screen.ComboBox1.SelectedIndex = -1
+        Assert.Equal("", screen.ComboBox1.Text)
         screen.Contract_NumberTextBox.Text = "C-4"
         Assert.Equal({"you should select tenant before save"}, TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick()))
         screen.ComboBox1.SelectedValue = 3
