@@ -6,7 +6,8 @@
 ''' - Validate does nothing and EndEdit writes no control's value to the row, where .NET's EndEdit
 '''   writes the values of all the controls bound to it;
 ''' - a ComboBox bound by SelectedValue selects the item at its list's position when the list
-'''   changes, where the row may hold another value or none;
+'''   changes, where the row may hold another value or none, and keeps the text of an item once
+'''   its list is refilled (none selected then);
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
 '''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
@@ -36,11 +37,15 @@ Friend Module MonoBindings
 
     ''' <summary>
     ''' After its list changes (a Fill, a filter), the combo box shows its row's value again, and
-    ''' nothing when the row holds none.
+    ''' nothing when the row holds none (its text too, once the value has been put in).
     ''' </summary>
     Private Sub ShowRowValue(ByVal combo As ComboBox, ByVal b As Binding)
         Dim list = TryCast(combo.DataSource, BindingSource)
         If list IsNot Nothing Then AddHandler list.ListChanged, Sub() b.ReadValue()
+        AddHandler b.BindingComplete,
+            Sub(sender As Object, e As BindingCompleteEventArgs)
+                If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso combo.SelectedIndex = -1 Then combo.Text = ""
+            End Sub
     End Sub
 
     Private ReadOnly rebinding As New HashSet(Of DataGridView)

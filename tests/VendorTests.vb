@@ -126,6 +126,13 @@ Public Class VendorTests
     End Sub
 
     <Fact>
+    Public Sub A_new_work_order_shows_no_action_type_or_cost_center_until_they_are_picked()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(1)
+        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
+        Assert.Equal({"", ""}, {edit.Action_typeComboBox.Text, edit.Cost_Center_IDComboBox.Text})
+    End Sub
+
+    <Fact>
     Public Sub Paying_a_work_order_records_the_expense_but_not_without_its_action_date()
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         Dim edit = OpenWorkOrder(0)
