@@ -8,6 +8,8 @@
 ''' - a ComboBox bound by SelectedValue selects the item at its list's position when the list
 '''   changes, where the row may hold another value or none, and keeps the text of an item once
 '''   its list is refilled (none selected then);
+''' - a ComboBox keeps the text that the code gave it (e.g. "") when the item picked from its list
+'''   is the one selected already, where .NET shows the item picked;
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
 '''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep.
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
@@ -16,8 +18,8 @@ Friend Module MonoBindings
     ''' <summary>
     ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
     ''' designer asked for, makes their binding sources move to a row that AddNew adds, makes combo
-    ''' boxes bound by SelectedValue show their row's value after their list changes, and binds its
-    ''' grids again after a refill.
+    ''' boxes bound by SelectedValue show their row's value after their list changes, makes a pick
+    ''' from a combo box's list show the item picked, and binds its grids again after a refill.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
@@ -29,6 +31,10 @@ Friend Module MonoBindings
             End If
             If TypeOf control Is ComboBox AndAlso b.PropertyName = "SelectedValue" Then ShowRowValue(control, b)
         Next
+        If TypeOf control Is ComboBox Then
+            RemoveHandler CType(control, ComboBox).SelectionChangeCommitted, AddressOf ShowPick
+            AddHandler CType(control, ComboBox).SelectionChangeCommitted, AddressOf ShowPick
+        End If
         If TypeOf control Is DataGridView AndAlso Not TypeOf control Is NewRowDataGridView Then RebindOnReset(control)
         For Each child As Control In control.Controls
             FixBindings(child)
@@ -46,6 +52,12 @@ Friend Module MonoBindings
             Sub(sender As Object, e As BindingCompleteEventArgs)
                 If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso combo.SelectedIndex = -1 Then combo.Text = ""
             End Sub
+    End Sub
+
+    ''' <summary>A pick from the list shows the item picked, also the one that was selected already.</summary>
+    Private Sub ShowPick(ByVal sender As Object, ByVal e As EventArgs)
+        Dim combo As ComboBox = sender
+        If combo.SelectedIndex >= 0 Then combo.Text = combo.GetItemText(combo.SelectedItem)
     End Sub
 
     Private ReadOnly rebinding As New HashSet(Of DataGridView)

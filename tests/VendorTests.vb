@@ -133,6 +133,20 @@ Public Class VendorTests
     End Sub
 
     <Fact>
+    Public Sub A_pick_of_the_unit_already_selected_shows_it_and_offers_its_tenant()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(1)
+        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
+        Pick(edit.Cost_Center_IDComboBox, "Block")
+        Pick(edit.SubCost_CenterComboBox, "B1")
+        ' Picked again, the building empties the unit box.
+        Pick(edit.Cost_Center_IDComboBox, "Block")
+        Pick(edit.SubCost_CenterComboBox, "B1")
+        Pick(edit.OnAccountComboBox, "Tenant")
+        Assert.Equal({"B1", "Tenant"}, {edit.SubCost_CenterComboBox.Text, edit.OnAccountComboBox.Text})
+        Assert.Equal({"C-2"}, edit.TblcontractBindingSource.Cast(Of DataRowView).Select(Function(r) r("Contract_Number")))
+    End Sub
+
+    <Fact>
     Public Sub Paying_a_work_order_records_the_expense_but_not_without_its_action_date()
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         Dim edit = OpenWorkOrder(0)
