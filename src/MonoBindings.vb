@@ -16,6 +16,8 @@
 '''   (formatting enabled): a form holding such a box isn't closed, as its validation fails;
 ''' - a PictureBox's ImageLocation with backslashes (.\fil_img\a.png) is no path to Mono's, and its
 '''   load in the background fails when the address is given again before it is done (a refill);
+''' - a DateTimePicker with a check box is left unchecked when its Value is set, where .NET's is
+'''   checked once it shows a date;
 ''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse).
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
@@ -43,6 +45,8 @@ Friend Module MonoBindings
                 AddHandler source.ListChanged, AddressOf FollowNewRow
             End If
             If TypeOf control Is ComboBox AndAlso b.PropertyName = "SelectedValue" Then ShowRowValue(control, b)
+            WriteWhenChanged(b)
+            If TypeOf control Is DateTimePicker AndAlso b.PropertyName = "Value" Then AddHandler b.BindingComplete, AddressOf CheckShownDate
         Next
         If TypeOf control Is ComboBox Then
             RemoveHandler CType(control, ComboBox).SelectionChangeCommitted, AddressOf ShowPick
@@ -71,6 +75,28 @@ Friend Module MonoBindings
     Private Sub ShowPick(ByVal sender As Object, ByVal e As EventArgs)
         Dim combo As ComboBox = sender
         If combo.SelectedIndex >= 0 Then combo.Text = combo.GetItemText(combo.SelectedItem)
+    End Sub
+
+    Private ReadOnly unchanged As New HashSet(Of Binding)
+
+    ''' <summary>
+    ''' A control's value is written only once it has changed since the row's value was put in, as
+    ''' .NET's Validate does: a date picker that can't show an empty date keeps one of its own.
+    ''' </summary>
+    Private Sub WriteWhenChanged(ByVal b As Binding)
+        Dim value = System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
+        If value Is Nothing OrElse Not value.SupportsChangeEvents Then Exit Sub
+        value.AddValueChanged(b.Control, Sub() unchanged.Remove(b))
+        AddHandler b.BindingComplete,
+            Sub(sender As Object, e As BindingCompleteEventArgs)
+                If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then unchanged.Add(b)
+            End Sub
+    End Sub
+
+    ''' <summary>A date picker with a check box is checked once it shows its row's date, as .NET's.</summary>
+    Private Sub CheckShownDate(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+        Dim picker As DateTimePicker = e.Binding.Control
+        If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso e.Exception Is Nothing AndAlso picker.ShowCheckBox Then picker.Checked = True
     End Sub
 
     Private ReadOnly rebinding As New HashSet(Of DataGridView)
@@ -116,7 +142,7 @@ Friend Module MonoBindings
                 source.RaiseListChangedEvents = False
                 held.Add(source)
             End If
-            If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+            If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso Not unchanged.Contains(b) Then b.WriteValue()
         Next
         For Each child As Control In control.Controls
             WriteBindings(child, held)

@@ -198,7 +198,6 @@ Public Class BuildingTests
     Private Shared Function Pay(screen As frm_building, pkttp As Integer, paidOn As Date?) As List(Of String)
         Dim editor = EditInstalment(screen, pkttp)
         editor.StatusComboBox.SelectedItem = "paid"
-        editor.DuedateDateTimePicker.Checked = True
         editor.Payment_DateDateTimePicker.Checked = paidOn.HasValue
         If paidOn.HasValue Then editor.Payment_DateDateTimePicker.Value = paidOn.Value
         Dim texts = TestDb.Answering(Sub() editor.Button1.PerformClick())
@@ -248,6 +247,7 @@ Public Class BuildingTests
         screen.Button3.PerformClick()
         Assert.Equal({"payment date is empty , please fill it before saving"}, Pay(screen, 6, Nothing))
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE Payment_Date IS NOT NULL"))
 
         Assert.Empty(Pay(screen, 1, #2026-01-05#))
         Assert.Empty(Pay(screen, 4, #2026-01-06#))

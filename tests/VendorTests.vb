@@ -148,6 +148,7 @@ Public Class VendorTests
 
     <Fact>
     Public Sub Paying_a_work_order_records_the_expense_but_not_without_its_action_date()
+        db.Execute("UPDATE tblvendoraccountttp SET Action_Date = NULL WHERE Pk2vendoraccountttp = 1")
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         Dim edit = OpenWorkOrder(0)
         Assert.Equal("tap", edit.Action_DetailsTextBox.Text)
