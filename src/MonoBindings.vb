@@ -9,7 +9,7 @@
 '''   changes, where the row may hold another value or none, and keeps the text of an item once
 '''   its list is refilled (none selected then);
 ''' - a ComboBox keeps the text that the code gave it (e.g. "") when the item picked from its list
-'''   is the one selected already, where .NET shows the item picked;
+'''   is the one selected already, where .NET shows the item picked (and raises TextChanged);
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
 '''   (AllowUserToAddRows), and that new row is a blank row in the list, which a save would keep;
 ''' - a Binding can't parse an empty text into a number or date column, where .NET's gives DBNull
@@ -18,6 +18,8 @@
 '''   load in the background fails when the address is given again before it is done (a refill);
 ''' - a DateTimePicker with a check box is left unchecked when its Value is set, where .NET's is
 '''   checked once it shows a date;
+''' - a CurrencyManager puts a change of its current row into the controls only while the row is
+'''   being edited, where .NET's does also after its EndEdit;
 ''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse).
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
@@ -43,6 +45,7 @@ Friend Module MonoBindings
             If source IsNot Nothing Then
                 RemoveHandler source.ListChanged, AddressOf FollowNewRow
                 AddHandler source.ListChanged, AddressOf FollowNewRow
+                ShowItemChange(source, b)
             End If
             If TypeOf control Is ComboBox AndAlso b.PropertyName = "SelectedValue" Then ShowRowValue(control, b)
             WriteWhenChanged(b)
@@ -58,6 +61,14 @@ Friend Module MonoBindings
         Next
     End Sub
 
+    ''' <summary>A change of the current row is shown by the control, also once its edit has ended.</summary>
+    Private Sub ShowItemChange(ByVal source As BindingSource, ByVal b As Binding)
+        AddHandler source.ListChanged,
+            Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                If e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso e.NewIndex = source.Position Then b.ReadValue()
+            End Sub
+    End Sub
+
     ''' <summary>
     ''' After its list changes (a Fill, a filter), the combo box shows its row's value again, and
     ''' nothing when the row holds none (its text too, once the value has been put in).
@@ -71,10 +82,14 @@ Friend Module MonoBindings
             End Sub
     End Sub
 
-    ''' <summary>A pick from the list shows the item picked, also the one that was selected already.</summary>
+    ''' <summary>
+    ''' A pick from the list shows the item picked, also the one that was selected already, and is
+    ''' written by the next save (Mono raises no TextChanged for it).
+    ''' </summary>
     Private Sub ShowPick(ByVal sender As Object, ByVal e As EventArgs)
         Dim combo As ComboBox = sender
         If combo.SelectedIndex >= 0 Then combo.Text = combo.GetItemText(combo.SelectedItem)
+        unchanged.ExceptWith(combo.DataBindings.Cast(Of Binding))
     End Sub
 
     Private ReadOnly unchanged As New HashSet(Of Binding)

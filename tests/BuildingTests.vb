@@ -78,6 +78,7 @@ Public Class BuildingTests
 
     <Fact>
     Public Sub A_unit_is_added_to_the_building_picked_and_needs_a_number()
+        db.Execute("UPDATE tbl_units SET Unit_status = 'Vacant', Unit_type = 'Home' WHERE pkunits = 1")
         Dim screen = Open("Alpha", "Tower")
         screen.Button4.PerformClick()
         Dim texts = TestDb.Answering(Sub() screen.ToolStripButton13.PerformClick())
@@ -85,9 +86,10 @@ Public Class BuildingTests
         Assert.Equal(3L, db.Scalar("SELECT COUNT(*) FROM tbl_units"))
 
         screen.Flat_NumberTextBox.Text = "A3"
-        screen.Unit_statusComboBox.Text = "Vacant"
+        Pick(screen.Unit_statusComboBox, "Vacant")
+        Pick(screen.Unit_typeComboBox, "Home")
         screen.ToolStripButton13.PerformClick()
-        Assert.Equal(1L, db.Scalar("SELECT PropertyID FROM tbl_units WHERE Flat_Number = ? AND Unit_status = ?", "A3", "Vacant"))
+        Assert.Equal(1L, db.Scalar("SELECT PropertyID FROM tbl_units WHERE Flat_Number = ? AND Unit_status = ? AND Unit_type = ?", "A3", "Vacant", "Home"))
         Assert.True(screen.Button5.Enabled)
     End Sub
 
@@ -214,6 +216,14 @@ Public Class BuildingTests
         Next
         Return grid.CurrentRow
     End Function
+
+    <Fact>
+    Public Sub A_schedule_is_made_once_also_for_a_contract_saved_first()
+        Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
+        screen.ToolStripButton28.PerformClick()
+        screen.Button3.PerformClick()
+        Assert.False(screen.Button3.Enabled)
+    End Sub
 
     <Fact>
     Public Sub A_click_on_the_schedule_after_an_instalment_was_saved_selects_its_row()

@@ -8,14 +8,11 @@ Friend Module UserInput
         Next
     End Sub
 
-    ''' <summary>Picks the item from the combo box's list with the mouse and leaves the box: its bindings take it.</summary>
+    ''' <summary>Picks the item from the combo box's list with the mouse, as a user does before a toolbar's Save.</summary>
     Friend Sub Pick(combo As ComboBox, item As String)
         combo.DroppedDown = True
         Dim list = GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(combo)
         GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, 5, (combo.FindStringExact(item) + 0.5) * combo.ItemHeight, 0)})
-        For Each bound As Binding In combo.DataBindings
-            bound.WriteValue()
-        Next
     End Sub
 End Module
