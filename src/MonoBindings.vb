@@ -18,8 +18,14 @@
 '''   load in the background fails when the address is given again before it is done (a refill);
 ''' - a DateTimePicker with a check box is left unchecked when its Value is set, where .NET's is
 '''   checked once it shows a date;
-''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse).
-''' A form calls FixBindings before its Load, and WriteValues from its Validate.
+''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse);
+''' - a DataGridView's step from an item being added onto its new row cancels that item (its
+'''   CurrencyManager's position can't pass the list's end, so the item's edit was never ended);
+''' - a DateTimePicker takes its time of day from a fine clock, so pickers made together hold
+'''   times apart, where .NET's coarse clock gives them one; a date picked keeps that time.
+''' A form calls FixBindings before its Load, and WriteValues from its Validate. (An exception that
+''' a handler leaves, on which Mono's default ends the program, is shown by the program's start:
+''' My Project/ApplicationEvents.vb.)
 ''' </summary>
 Friend Module MonoBindings
     ''' <summary>
@@ -28,9 +34,11 @@ Friend Module MonoBindings
     ''' a row that AddNew adds, makes combo boxes bound by SelectedValue show their row's value after
     ''' their list changes, makes a pick from a combo box's list show the item picked, and binds its
     ''' grids again after a refill; a picture box's address is given with this system's separator
-    ''' (and not written back), its image loaded at once.
+    ''' (and not written back), its image loaded at once; a form's date pickers hold one time.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
+        If TypeOf control Is Form Then madeAt = Now
+        If TypeOf control Is DateTimePicker Then ReadOneTick(control)
         For Each b As Binding In control.DataBindings
             b.FormattingEnabled = True
             AddHandler b.Parse, AddressOf EmptyIsNull
@@ -69,6 +77,17 @@ Friend Module MonoBindings
             Sub(sender As Object, e As BindingCompleteEventArgs)
                 If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso combo.SelectedIndex = -1 Then combo.Text = ""
             End Sub
+    End Sub
+
+    Private madeAt As Date
+
+    ''' <summary>
+    ''' The picker holds the time that its form's pickers share, as .NET's made together do: two
+    ''' dates picked then lie whole days apart. Set without ValueChanged, which the forms take for
+    ''' a user's pick.
+    ''' </summary>
+    Private Sub ReadOneTick(ByVal picker As DateTimePicker)
+        GetType(DateTimePicker).GetField("date_value", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(picker, madeAt)
     End Sub
 
     ''' <summary>A pick from the list shows the item picked, also the one that was selected already.</summary>
@@ -222,7 +241,9 @@ End Class
 ''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
 ''' or a filter moves it there (Mono's CurrencyManager moves the position before the grid has the
 ''' refilled rows) or EndEdit moves it there once the new item's edit is ended, and a blank row
-''' that a filter hides makes it add again without end.
+''' that a filter hides makes it add again without end. The item being added on the row left is
+''' ended first, as .NET's grid does when its position leaves it: Mono's, stepping onto the new
+''' row, cancelled it (an item left by Enter or Tab was lost and the program ended).
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
 ''' while one is edited empties a cell of the row then current.
 ''' </summary>
@@ -232,7 +253,10 @@ Public Class NewRowDataGridView
     Private manager As CurrencyManager
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-        If ContainsFocus AndAlso Not Running("EndEdit") Then MyBase.OnUserAddedRow(e)
+        If ContainsFocus AndAlso Not Running("EndEdit") Then
+            manager?.EndCurrentEdit()
+            MyBase.OnUserAddedRow(e)
+        End If
     End Sub
 
     ''' <summary>Once bound, the grid's list changes are followed after the grid's own handler.</summary>

@@ -164,16 +164,24 @@ Public Class BuildingTests
                       "Rental fee payment pending " & secondRent, "Rental fee payment pending " & thirdRent}, Schedule(4))
         Assert.Equal({"Occupied", "1"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT Noofrenew FROM tbl_contract WHERE PKcontract = 4")})
     End Sub
-    <Fact>
-    Public Sub A_new_contract_s_dates_are_kept_to_the_millisecond_so_its_schedule_has_a_rent_row_a_month()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub A_new_contract_s_dates_kept_to_the_millisecond_or_picked_give_its_schedule_a_rent_row_a_month(picked As Boolean)
         Dim screen = Open("Alpha", "Tower", "A2 Vacant")
         screen.TabControl1.SelectedTab = screen.TabPage2
         screen.Button5.PerformClick()
         screen.ComboBox1.SelectedValue = 3
         screen.Contract_NumberTextBox.Text = "C-4"
         screen.Type_of_termComboBox.Text = "Monthly"
-        screen.sStart_DateDateTimePicker.Value = #2026-12-01 21:40:14#.AddTicks(9036430)
-        screen.End_DateDateTimePicker.Value = #2027-03-01 21:40:14#.AddTicks(9037290)
+        If picked Then
+            PickDate(screen.sStart_DateDateTimePicker, #2026-12-01#)
+            PickDate(screen.End_DateDateTimePicker, #2027-03-01#)
+            Assert.Equal(90.0, (screen.End_DateDateTimePicker.Value - screen.sStart_DateDateTimePicker.Value).TotalDays)
+        Else
+            screen.sStart_DateDateTimePicker.Value = #2026-12-01 21:40:14#.AddTicks(9036430)
+            screen.End_DateDateTimePicker.Value = #2027-03-01 21:40:14#.AddTicks(9037290)
+        End If
         screen.Term_CostTextBox.Text = "100"
         screen.OtherCostsTextBox.Text = "0"
         screen.InsuranceTextBox.Text = "0"

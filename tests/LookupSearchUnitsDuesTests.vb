@@ -47,6 +47,26 @@ Public Class LookupTests
         Assert.Equal(7L, db.Scalar("SELECT COUNT(*) FROM tbllookup"))
         Assert.Equal({"Fixing", "Deep painting", "Plumbing"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
     End Sub
+
+    <Fact>
+    Public Sub New_items_left_by_Enter_or_by_Tab_out_of_the_last_cell_are_kept()
+        Dim screen = TestDb.Forms.Frm_Lookup
+        TestDb.Show(screen)
+        Dim grid = screen.TbllookupDataGridView
+        Dim press = Sub(key As Keys) GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {key})
+        grid.Focus()
+        For Each item In {"Plumbing", "Wiring"}
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = item
+            press(Keys.Tab)
+            CType(grid.EditingControl, ComboBox).SelectedIndex = 0
+            If item = "Wiring" Then press(Keys.Tab)
+            press(If(item = "Wiring", Keys.Tab, Keys.Enter))
+        Next
+        screen.TbllookupBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("Plumbing Action_Subtype Wiring Action_Subtype", db.Scalar("SELECT group_concat(Lookupitem || ' ' || category, ' ') FROM tbllookup WHERE PKLookup > 70"))
+    End Sub
 End Class
 
 Public Class SearchTests

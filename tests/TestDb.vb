@@ -98,7 +98,7 @@ Public Class TestDb
     End Sub
 
     ''' <summary>Runs the action; each modal form of the named type that it opens is given to answer.</summary>
-    Private Shared Sub WhileRunning(action As Action, formType As String, answer As Action(Of Form))
+    Friend Shared Sub WhileRunning(action As Action, formType As String, answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()

@@ -18,4 +18,12 @@ Friend Module UserInput
             bound.WriteValue()
         Next
     End Sub
+
+    ''' <summary>Picks the day from the picker's drop-down calendar (the picker keeps its time of day).</summary>
+    Friend Sub PickDate(picker As DateTimePicker, day As Date)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(DateTimePicker).GetMethod("DropDownMonthCalendar", flags).Invoke(picker, Nothing)
+        CType(GetType(DateTimePicker).GetField("month_calendar", flags).GetValue(picker), MonthCalendar).SetDate(day)
+        GetType(DateTimePicker).GetMethod("HideMonthCalendar", flags).Invoke(picker, Nothing)
+    End Sub
 End Module

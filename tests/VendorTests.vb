@@ -40,6 +40,15 @@ Public Class VendorTests
             Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
+    ''' <summary>Clicks the grid's cell with the mouse, through the window's own handling of the messages.</summary>
+    Private Shared Sub Click(grid As DataGridView, row As Integer, column As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(column, row, False)
+        Dim send = GetType(NativeWindow).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        For Each message In {&H201, &H202}
+            send.Invoke(Nothing, {grid.Handle, [Enum].ToObject(send.GetParameters()(1).ParameterType, message), New IntPtr(1), New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + 5))})
+        Next
+    End Sub
+
     ''' <summary>Opens a work order in the edit screen as a double-click on its row does (the last row: a new one).</summary>
     Private Function OpenWorkOrder(row As Integer) As frm_Edit_ttp_vendor
         ' The first click of the two makes the cell current as well, the second begins to edit it.
@@ -93,10 +102,19 @@ Public Class VendorTests
         Dim grid = screen.Tblfile_fileDataGridView
         Application.DoEvents()
         Assert.Equal({".\fil_img\offer.pdf", ".\fil_img\" & name}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
-        ' Mono hands no document to a program here: the system's refusal of the named file is
-        ' what shows (an empty name fails before, with InvalidOperationException).
-        Dim opening = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Raise(grid, "OnCellContentClick", 1, 0))
-        Assert.IsType(Of ComponentModel.Win32Exception)(opening.InnerException)
+        ' Mono hands no document to a program here: the system's refusal of the named file shows
+        ' as .NET's default shows an exception that a handler leaves, once the program has started,
+        ' and the program goes on.
+        Dim app As New syvatia.My.MyApplication
+        Dim shown As New List(Of String)
+        TestDb.WhileRunning(Sub() Click(grid, 1, 0), "ThreadExceptionDialog",
+            Sub(dialog)
+                shown.AddRange(dialog.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "&Ignore").PerformClick()
+            End Sub)
+        Assert.Contains("Access denied", shown)
+        Assert.False(screen.IsDisposed)
+        RemoveHandler app.UnhandledException, [Delegate].CreateDelegate(GetType(ApplicationServices.UnhandledExceptionEventHandler), app, app.GetType().GetMethod("MyApplication_UnhandledException", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
     End Sub
 
     <Fact>
