@@ -8,6 +8,11 @@
 ''' - a ComboBox bound by SelectedValue selects the item at its list's position when the list
 '''   changes, where the row may hold another value or none, and keeps the text of an item once
 '''   its list is refilled (none selected then);
+''' - a ComboBox given a DataSource has no item selected once its list is refilled (it follows the
+'''   list's position before it takes the new items), where .NET's selects the item at the list's
+'''   position;
+''' - a Binding puts nothing in its control when its list is empty (the control keeps the last
+'''   row's value), where .NET's puts a null value in (the control shows nothing);
 ''' - a ComboBox keeps the text that the code gave it (e.g. "") when the item picked from its list
 '''   is the one selected already, where .NET shows the item picked;
 ''' - a DataGridView loses count of its rows when its list is refilled while it holds a new row
@@ -18,7 +23,8 @@
 '''   load in the background fails when the address is given again before it is done (a refill);
 ''' - a DateTimePicker with a check box is left unchecked when its Value is set, where .NET's is
 '''   checked once it shows a date;
-''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse).
+''' - TreeNodeCollection.Clear collapses each expanded node that it removes (AfterCollapse) and
+'''   selects the node after a selected one that it removes (AfterSelect).
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate.
 ''' </summary>
 Friend Module MonoBindings
@@ -26,9 +32,11 @@ Friend Module MonoBindings
     ''' Gives the bindings of the control and of every control in it the FormattingEnabled that the
     ''' designer asked for (an empty text is the column's null), makes their binding sources move to
     ''' a row that AddNew adds, makes combo boxes bound by SelectedValue show their row's value after
-    ''' their list changes, makes a pick from a combo box's list show the item picked, and binds its
-    ''' grids again after a refill; a picture box's address is given with this system's separator
-    ''' (and not written back), its image loaded at once.
+    ''' their list changes, makes a pick from a combo box's list show the item picked and a combo box
+    ''' select the item at its list's position after the list changes, makes bound controls show
+    ''' nothing when their list is empty, and binds its grids again after a refill; a picture box's
+    ''' address is given with this system's separator (and not written back), its image loaded at
+    ''' once.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
         For Each b As Binding In control.DataBindings
@@ -46,11 +54,13 @@ Friend Module MonoBindings
             End If
             If TypeOf control Is ComboBox AndAlso b.PropertyName = "SelectedValue" Then ShowRowValue(control, b)
             WriteWhenChanged(b)
+            AddHandler b.BindingManagerBase.PositionChanged, Sub() If b.BindingManagerBase.Count = 0 Then ShowNothing(b)
             If TypeOf control Is DateTimePicker AndAlso b.PropertyName = "Value" Then AddHandler b.BindingComplete, AddressOf CheckShownDate
         Next
         If TypeOf control Is ComboBox Then
             RemoveHandler CType(control, ComboBox).SelectionChangeCommitted, AddressOf ShowPick
             AddHandler CType(control, ComboBox).SelectionChangeCommitted, AddressOf ShowPick
+            If CType(control, ComboBox).DataSource IsNot Nothing Then FollowPosition(control)
         End If
         If TypeOf control Is DataGridView AndAlso Not TypeOf control Is NewRowDataGridView Then RebindOnReset(control)
         For Each child As Control In control.Controls
@@ -69,6 +79,24 @@ Friend Module MonoBindings
             Sub(sender As Object, e As BindingCompleteEventArgs)
                 If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso combo.SelectedIndex = -1 Then combo.Text = ""
             End Sub
+    End Sub
+
+    ''' <summary>After its list changes, the combo box selects the item at the list's position, as .NET's.</summary>
+    Private Sub FollowPosition(ByVal combo As ComboBox)
+        Dim manager As CurrencyManager = combo.BindingContext(combo.DataSource)
+        AddHandler manager.ItemChanged, Sub(sender As Object, e As ItemChangedEventArgs) If e.Index = -1 Then combo.SelectedIndex = manager.Position
+    End Sub
+
+    ''' <summary>
+    ''' With its list empty, the control shows nothing, as .NET's Binding puts a null value in then
+    ''' (DBNull in an Object property; a value the control refuses is passed over).
+    ''' </summary>
+    Private Sub ShowNothing(ByVal b As Binding)
+        Dim value = System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
+        Try
+            value.SetValue(b.Control, If(value.PropertyType Is GetType(Object), DBNull.Value, Nothing))
+        Catch ex As ArgumentException
+        End Try
     End Sub
 
     ''' <summary>A pick from the list shows the item picked, also the one that was selected already.</summary>
@@ -177,8 +205,9 @@ Friend Module MonoBindings
     End Sub
 
     ''' <summary>
-    ''' True while Nodes.Clear runs: Mono collapses each expanded node that it removes, where .NET
-    ''' raises no AfterCollapse; a tree's handler passes over these, no user's choice.
+    ''' True while Nodes.Clear runs: Mono collapses each expanded node that it removes and selects
+    ''' the node after a selected one, where .NET raises no AfterCollapse or AfterSelect; a tree's
+    ''' handler passes over these, no user's choice.
     ''' </summary>
     Friend Function ClearingNodes() As Boolean
         Return Running("Clear")

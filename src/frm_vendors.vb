@@ -39,6 +39,7 @@ Public Class frm_vendors
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        If ClearingNodes() Then Exit Sub
         Me.TblvendorsTableAdapter.Fill(Me.SyvatiadbDataSet.tblvendors)
         ' Node Name holds the vendor key set when the tree was built. The full table is refilled
         ' and then narrowed to that one vendor.

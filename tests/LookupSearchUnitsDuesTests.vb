@@ -184,6 +184,19 @@ Public Class UnitsTests
     End Sub
 
     <Fact>
+    Public Sub A_key_that_finds_no_unit_empties_the_boxes_and_starts_no_contract()
+        TestDb.Show(TestDb.Forms.frm_masterv1)
+        Dim screen = TestDb.Forms.frm_Units
+        screen.Units_filter = 1
+        TestDb.Show(screen)
+        screen.PkunitsToolStripTextBox.Text = "9"
+        screen.FillBy1ToolStripButton.PerformClick()
+        screen.Button1.PerformClick()
+        Assert.Equal("", screen.Flat_NumberTextBox.Text)
+        Assert.Equal({"frm_masterv1", "frm_Units"}, Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name))
+    End Sub
+
+    <Fact>
     Public Sub A_key_typed_in_the_toolbar_loads_that_unit_and_one_that_is_not_a_number_is_refused()
         Dim screen = TestDb.Forms.frm_Units
         screen.Units_filter = 1

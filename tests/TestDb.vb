@@ -118,6 +118,11 @@ Public Class TestDb
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
             form.Dispose()
         Next
+        ' Also the default forms never shown (made when the code reads one's field): finalized at the
+        ' end, Mono's tool strip text boxes would reach a closed display.
+        For Each field In Forms.GetType().GetFields()
+            CType(field.GetValue(Forms), Form)?.Dispose()
+        Next
         SqliteConnection.ClearAllPools()
     End Sub
 End Class

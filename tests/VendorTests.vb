@@ -78,6 +78,24 @@ Public Class VendorTests
     End Sub
 
     <Fact>
+    Public Sub The_vendor_shown_stays_shown_after_a_save_or_a_filter()
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        screen.VendornameTextBox.Text = "Pipes Co"
+        screen.Tbl_contractBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("Pipes Co", screen.VendornameTextBox.Text)
+        screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        Pick(screen.ComboBox1, "All")
+        screen.Button3.PerformClick()
+        Assert.Equal("Pipes Co", screen.VendornameTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Filter_at_start_lists_the_vendors_of_the_type_shown()
+        screen.Button3.PerformClick()
+        Assert.Equal({"Plumbing", "Pipes"}, {screen.ComboBox1.Text, Names().Single})
+    End Sub
+
+    <Fact>
     Public Sub An_attached_file_is_copied_recorded_and_opened_from_the_grid()
         Dim chosen = Path.Combine(Path.GetTempPath(), "quote-" & Guid.NewGuid().ToString("N") & ".txt")
         File.WriteAllText(chosen, "quote")
