@@ -183,7 +183,8 @@ Friend Module MonoBindings
     ''' <summary>
     ''' Writes the value of every bound control in the control to its data source, and a grid's cell
     ''' being edited to its row, as .NET's Validate does; then drops the blank row that Mono's grids
-    ''' add to their lists for their new row (a save would keep it).
+    ''' add to their lists for their new row (a save would keep it), its values null, or empty where
+    ''' its cell being edited was written.
     ''' </summary>
     Friend Sub WriteValues(ByVal control As Control)
         Dim held As New List(Of BindingSource)
@@ -215,12 +216,12 @@ Friend Module MonoBindings
         Dim grid = TryCast(control, DataGridView)
         If grid IsNot Nothing AndAlso TypeOf grid.DataSource Is BindingSource Then
             Dim list = CType(grid.DataSource, BindingSource).List
-            For Each blank In list.OfType(Of DataRowView).Where(Function(row) row.IsNew AndAlso row.Row.ItemArray.All(Function(value) IsDBNull(value))).ToList()
+            For Each blank In list.OfType(Of DataRowView).Where(Function(row) row.IsNew AndAlso row.Row.ItemArray.All(Function(value) IsDBNull(value) OrElse "".Equals(value))).ToList()
                 blank.CancelEdit()
             Next
             ' Also the added rows that the list's filter hides.
             If TypeOf list Is DataView Then
-                For Each blank In CType(list, DataView).Table.Select("", "", DataViewRowState.Added).Where(Function(row) row.ItemArray.All(Function(value) IsDBNull(value)))
+                For Each blank In CType(list, DataView).Table.Select("", "", DataViewRowState.Added).Where(Function(row) row.ItemArray.All(Function(value) IsDBNull(value) OrElse "".Equals(value)))
                     blank.Delete()
                 Next
             End If

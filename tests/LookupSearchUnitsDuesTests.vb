@@ -49,13 +49,13 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub New_items_left_by_Enter_or_by_Tab_out_of_the_last_cell_are_kept()
+    Public Sub New_items_left_by_Tab_out_of_the_last_cell_or_by_Enter_are_kept_and_no_blank_one()
         Dim screen = TestDb.Forms.Frm_Lookup
         TestDb.Show(screen)
         Dim grid = screen.TbllookupDataGridView
         Dim press = Sub(key As Keys) GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {key})
         grid.Focus()
-        For Each item In {"Plumbing", "Wiring"}
+        For Each item In {"Wiring", "Plumbing"}
             grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
             grid.BeginEdit(True)
             grid.EditingControl.Text = item
@@ -65,7 +65,7 @@ Public Class LookupTests
             press(If(item = "Wiring", Keys.Tab, Keys.Enter))
         Next
         screen.TbllookupBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal("Plumbing Action_Subtype Wiring Action_Subtype", db.Scalar("SELECT group_concat(Lookupitem || ' ' || category, ' ') FROM tbllookup WHERE PKLookup > 70"))
+        Assert.Equal("Wiring Action_Subtype Plumbing Action_Subtype", db.Scalar("SELECT group_concat(ifnull(Lookupitem, '') || ' ' || category, ' ') FROM tbllookup WHERE PKLookup > 70"))
     End Sub
 End Class
 
