@@ -216,12 +216,12 @@ Friend Module MonoBindings
         Dim grid = TryCast(control, DataGridView)
         If grid IsNot Nothing AndAlso TypeOf grid.DataSource Is BindingSource Then
             Dim list = CType(grid.DataSource, BindingSource).List
-            For Each blank In list.OfType(Of DataRowView).Where(Function(row) row.IsNew AndAlso row.Row.ItemArray.All(Function(value) IsDBNull(value) OrElse "".Equals(value))).ToList()
+            For Each blank In list.OfType(Of DataRowView).Where(Function(row) row.IsNew AndAlso IsBlank(row.Row)).ToList()
                 blank.CancelEdit()
             Next
             ' Also the added rows that the list's filter hides.
             If TypeOf list Is DataView Then
-                For Each blank In CType(list, DataView).Table.Select("", "", DataViewRowState.Added).Where(Function(row) row.ItemArray.All(Function(value) IsDBNull(value) OrElse "".Equals(value)))
+                For Each blank In CType(list, DataView).Table.Select("", "", DataViewRowState.Added).Where(AddressOf IsBlank)
                     blank.Delete()
                 Next
             End If
@@ -230,6 +230,11 @@ Friend Module MonoBindings
             DropBlankRows(child)
         Next
     End Sub
+
+    ''' <summary>Its values null, or empty where a cell being edited was written.</summary>
+    Private Function IsBlank(ByVal row As DataRow) As Boolean
+        Return row.ItemArray.All(Function(value) IsDBNull(value) OrElse "".Equals(value))
+    End Function
 
     Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
