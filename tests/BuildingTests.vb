@@ -318,7 +318,9 @@ Public Class BuildingTests
     <InlineData("tenants", "TabPage4,TabPage15", "Button10", "TabPage4,TabPage16", "Button11", "DataGridView4", 0)>
     Public Sub An_image_and_a_file_are_attached_and_the_file_opens_from_its_link(kind As String, imagePages As String, imageButton As String, filePages As String, fileButton As String, grid As String, linkColumn As Integer)
         Dim source = Directory.CreateDirectory(Path.Combine(db.Folder, "papers")).FullName
-        Call New Drawing.Bitmap(2, 2).Save(Path.Combine(source, "plan.png"), Drawing.Imaging.ImageFormat.Png)
+        Using image As New Drawing.Bitmap(2, 2)
+            image.Save(Path.Combine(source, "plan.png"), Drawing.Imaging.ImageFormat.Png)
+        End Using
         File.WriteAllText(Path.Combine(source, "deed.sh"), "#!/bin/sh" & vbLf & "echo opened > """ & Path.Combine(db.Folder, "opened") & """" & vbLf)
         Process.Start("chmod", "+x " & Path.Combine(source, "deed.sh")).WaitForExit()
         Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1", "John")
@@ -342,7 +344,9 @@ Public Class BuildingTests
     End Sub
     <Fact>
     Public Sub The_building_s_image_shows_from_its_stored_address()
-        Call New Drawing.Bitmap(2, 2).Save(Path.Combine("fil_img", "tower.png"), Drawing.Imaging.ImageFormat.Png)
+        Using image As New Drawing.Bitmap(2, 2)
+            image.Save(Path.Combine("fil_img", "tower.png"), Drawing.Imaging.ImageFormat.Png)
+        End Using
         db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES ('images', 0, ?, '', 'Buildings', 1)", ".\fil_img\tower.png")
         Dim screen = Open("Alpha", "Tower")
         Assert.Equal(New Drawing.Size(2, 2), screen.AddressPictureBox.Image.Size)
