@@ -9,7 +9,7 @@ dotnet build tests/syvatia.Tests.vbproj -nologo -v q
 cd tests/bin/Debug
 for run in 1 2; do
   status=0
-  MONO_IOMAP=all timeout -s KILL 300 mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" syvatia.Tests.dll || status=$?
+  MONO_IOMAP=all timeout -s KILL 120 mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" syvatia.Tests.dll || status=$?
   if [ "$status" -lt 128 ]; then exit "$status"; fi
   echo "test.sh: mono ended by signal $((status - 128)); the suite runs again" >&2
 done
