@@ -59,6 +59,16 @@ Public Class VendorTests
         Return TestDb.Forms.frm_Edit_ttp_vendor
     End Function
 
+    ''' <summary>Opens a new work order from the new row and enters its cost and details, on cost center 1 and its sub center 1.</summary>
+    Private Function NewWorkOrder(cost As String, details As String) As frm_Edit_ttp_vendor
+        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
+        Enter(edit.CostTextBox, "Text", cost)
+        Enter(edit.Action_DetailsTextBox, "Text", details)
+        Enter(edit.Cost_Center_IDComboBox, "SelectedValue", 1)
+        Enter(edit.SubCost_CenterComboBox, "SelectedValue", 1)
+        Return edit
+    End Function
+
     <Fact>
     Public Sub The_tree_lists_the_vendors_shows_the_picked_one_and_filters_by_type()
         Assert.Same(main, screen.MdiParent)
@@ -209,11 +219,7 @@ Public Class VendorTests
         db.Execute("UPDATE tblvendoraccountttp SET payment_Status = 'paid' WHERE Pk2vendoraccountttp = 1")
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         OpenWorkOrder(0).Button2.PerformClick()
-        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
-        Enter(edit.CostTextBox, "Text", "80")
-        Enter(edit.Action_DetailsTextBox, "Text", "boiler")
-        Enter(edit.Cost_Center_IDComboBox, "SelectedValue", 1)
-        Enter(edit.SubCost_CenterComboBox, "SelectedValue", 1)
+        Dim edit = NewWorkOrder("80", "boiler")
         Enter(edit.Payment_StatusComboBox, "SelectedItem", "paid")
         Enter(edit.Action_DateDateTimePicker, "Checked", True)
         Enter(edit.Due_paidDateTimePicker, "Checked", True)
@@ -224,11 +230,7 @@ Public Class VendorTests
     <Fact>
     Public Sub A_work_order_on_account_of_the_tenant_charges_the_contract_a_pending_instalment()
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
-        Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
-        Enter(edit.CostTextBox, "Text", "60")
-        Enter(edit.Action_DetailsTextBox, "Text", "paint")
-        Enter(edit.Cost_Center_IDComboBox, "SelectedValue", 1)
-        Enter(edit.SubCost_CenterComboBox, "SelectedValue", 1)
+        Dim edit = NewWorkOrder("60", "paint")
         Enter(edit.OnAccountComboBox, "SelectedItem", "Tenant")
         Assert.True(edit.ContractIDComboBox.Enabled)
         Enter(edit.ContractIDComboBox, "SelectedValue", 1)
