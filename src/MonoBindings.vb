@@ -29,6 +29,8 @@
 '''   selects the node after a selected one that it removes (AfterSelect);
 ''' - a DataGridView's step from an item being added onto its new row cancels that item (its
 '''   CurrencyManager's position can't pass the list's end, so the item's edit was never ended);
+''' - a BindingSource raises CurrentChanged after a reset (a refill) only when its list has rows,
+'''   where .NET's raises it also when the list is left empty (no row is current then);
 ''' - a DateTimePicker takes its time of day from a fine clock, so pickers made together hold
 '''   times apart, where .NET's coarse clock gives them one; a date picked keeps that time.
 ''' A form calls FixBindings before its Load, and WriteValues from its Validate. (An exception that
@@ -42,7 +44,8 @@ Friend Module MonoBindings
     ''' a row that AddNew adds, makes combo boxes bound by SelectedValue show their row's value after
     ''' their list changes, makes a pick from a combo box's list show the item picked and a combo box
     ''' select the item at its list's position after the list changes, makes bound controls show
-    ''' nothing when their list is empty, and binds its grids again after a refill; a picture box's
+    ''' nothing when their list is empty (their binding sources raise CurrentChanged when a refill
+    ''' empties it), and binds its grids again after a refill; a picture box's
     ''' address is given with this system's separator (and not written back), its image loaded at
     ''' once; a form's date pickers hold one time.
     ''' </summary>
@@ -61,6 +64,8 @@ Friend Module MonoBindings
             If source IsNot Nothing Then
                 RemoveHandler source.ListChanged, AddressOf FollowNewRow
                 AddHandler source.ListChanged, AddressOf FollowNewRow
+                RemoveHandler source.ListChanged, AddressOf RaiseCurrentChanged
+                AddHandler source.ListChanged, AddressOf RaiseCurrentChanged
                 ShowItemChange(source, b)
             End If
             If TypeOf control Is ComboBox AndAlso b.PropertyName = "SelectedValue" Then ShowRowValue(control, b)
@@ -258,6 +263,14 @@ Friend Module MonoBindings
         Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = method)
     End Function
 
+    ''' <summary>A reset (a refill) that leaves the list empty raises CurrentChanged, as .NET's: no row is current now.</summary>
+    Private Sub RaiseCurrentChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        Dim source As BindingSource = sender
+        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso source.Count = 0 Then
+            GetType(BindingSource).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(source, {EventArgs.Empty})
+        End If
+    End Sub
+
     Private Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = sender
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex < source.Count AndAlso
@@ -308,6 +321,34 @@ Public Class NewRowDataGridView
             MyBase.OnUserAddedRow(e)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Mono's grid keeps the current cell's old address when a row before it is removed (a blank
+    ''' item dropped before a save): the next key moved from a row that no longer existed.
+    ''' </summary>
+    Protected Overrides Sub OnRowsRemoved(e As DataGridViewRowsRemovedEventArgs)
+        If CurrentCell IsNot Nothing AndAlso CurrentCellAddress.Y <> CurrentCell.RowIndex Then CurrentCell = CurrentCell
+        MyBase.OnRowsRemoved(e)
+    End Sub
+
+    ''' <summary>
+    ''' A move onto the new row ends the item left (see above), which the list's filter can hide:
+    ''' its row is removed, and Mono's grid then selects the row index it moved to, past the end.
+    ''' The current cell, one row up, is selected then.
+    ''' </summary>
+    Protected Overrides Sub SetSelectedCellCore(columnIndex As Integer, rowIndex As Integer, selected As Boolean)
+        MyBase.SetSelectedCellCore(columnIndex, If(rowIndex < RowCount, rowIndex, CurrentCellAddress.Y), selected)
+    End Sub
+
+    ''' <summary>
+    ''' An edit begun on the new row adds its item when the row holds none, as after a save: its
+    ''' EndEdit moved the cursor onto a new row and added no item (see above), and the blank item
+    ''' that the cursor had been on was dropped.
+    ''' </summary>
+    Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+        If manager IsNot Nothing AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso RowCount > manager.Count Then OnUserAddedRow(New DataGridViewRowEventArgs(CurrentRow))
+        Return MyBase.BeginEdit(selectAll)
+    End Function
 
     ''' <summary>Once bound, the grid's list changes are followed after the grid's own handler.</summary>
     Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)

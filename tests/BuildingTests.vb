@@ -74,6 +74,11 @@ Public Class BuildingTests
         Dim screen = Open("Beta", "Block", "B1 Occupied", "C-2", "Mary")
         Assert.True(screen.MdiParent Is main)
         Assert.Equal({"Block", "B1", "C-2", "Mary"}, {screen.Property_nameTextBox.Text, screen.Flat_NumberTextBox.Text, screen.Contract_NumberTextBox.Text, screen.Telants_NameTextBox.Text})
+        Assert.True(screen.Button13.Enabled)
+        ' A unit with no open contract leaves none current, and no receipt voucher to show.
+        Open("Alpha", "Tower", "A2 Vacant")
+        Assert.Equal({"A2", ""}, {screen.Flat_NumberTextBox.Text, screen.Contract_NumberTextBox.Text})
+        Assert.False(screen.Button13.Enabled)
     End Sub
 
     <Fact>

@@ -49,23 +49,41 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub New_items_left_by_Tab_out_of_the_last_cell_or_by_Enter_are_kept_and_no_blank_one()
+    Public Sub New_items_left_by_Tab_out_of_the_last_cell_or_by_Enter_are_kept_also_after_a_save_and_no_blank_one()
         Dim screen = TestDb.Forms.Frm_Lookup
         TestDb.Show(screen)
         Dim grid = screen.TbllookupDataGridView
-        Dim press = Sub(key As Keys) GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {key})
         grid.Focus()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
         For Each item In {"Wiring", "Plumbing"}
-            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
             grid.BeginEdit(True)
             grid.EditingControl.Text = item
-            press(Keys.Tab)
+            Press(grid, Keys.Tab)
             CType(grid.EditingControl, ComboBox).SelectedIndex = 0
-            If item = "Wiring" Then press(Keys.Tab)
-            press(If(item = "Wiring", Keys.Tab, Keys.Enter))
+            If item = "Wiring" Then Press(grid, Keys.Tab)
+            Press(grid, If(item = "Wiring", Keys.Tab, Keys.Enter))
+            ' The cursor is on the new row: the next item is typed there after a save.
+            screen.TbllookupBindingNavigatorSaveItem.PerformClick()
         Next
-        screen.TbllookupBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("Wiring Action_Subtype Plumbing Action_Subtype", db.Scalar("SELECT group_concat(ifnull(Lookupitem, '') || ' ' || category, ' ') FROM tbllookup WHERE PKLookup > 70"))
+    End Sub
+
+    <Fact>
+    Public Sub A_new_item_left_without_the_category_shown_is_hidden_and_kept()
+        Dim screen = TestDb.Forms.Frm_Lookup
+        TestDb.Show(screen)
+        Dim grid = screen.TbllookupDataGridView
+        screen.Tbllookup1ComboBox.Focus()
+        Pick(screen.Tbllookup1ComboBox, "Vendortype")
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "Paver"
+        Press(grid, Keys.Tab)
+        Press(grid, Keys.Enter)
+        Assert.Equal({"Cleaning"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
+        screen.TbllookupBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbllookup WHERE Lookupitem = 'Paver'"))
     End Sub
 End Class
 
@@ -204,15 +222,17 @@ Public Class UnitsTests
     End Sub
 
     <Fact>
-    Public Sub A_key_that_finds_no_unit_empties_the_boxes_and_starts_no_contract()
+    Public Sub A_key_that_finds_no_unit_empties_the_boxes_and_files_and_starts_no_contract()
         TestDb.Show(TestDb.Forms.frm_masterv1)
         Dim screen = TestDb.Forms.frm_Units
         screen.Units_filter = 1
         TestDb.Show(screen)
+        Assert.Equal({".\fil_img\a1.pdf"}, Files(screen))
         screen.PkunitsToolStripTextBox.Text = "9"
         screen.FillBy1ToolStripButton.PerformClick()
         screen.Button1.PerformClick()
         Assert.Equal("", screen.Flat_NumberTextBox.Text)
+        Assert.Empty(Files(screen))
         Assert.Equal({"frm_masterv1", "frm_Units"}, Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name))
     End Sub
 

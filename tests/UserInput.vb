@@ -16,6 +16,11 @@ Friend Module UserInput
             Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, 5, (combo.FindStringExact(item) + 0.5) * combo.ItemHeight, 0)})
     End Sub
 
+    ''' <summary>Presses the key (Tab, Enter) in the grid, as a user does.</summary>
+    Friend Sub Press(grid As DataGridView, key As Keys)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {key})
+    End Sub
+
     ''' <summary>Picks the day from the picker's drop-down calendar (the picker keeps its time of day).</summary>
     Friend Sub PickDate(picker As DateTimePicker, day As Date)
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
