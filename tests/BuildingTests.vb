@@ -261,7 +261,7 @@ Public Class BuildingTests
         screen.Button12.PerformClick()
         Application.DoEvents()
         Assert.Equal(db.Scalar("SELECT group_concat(PKTTP, ' ') FROM tblttp WHERE FK2Contracts = 2"),
-                     String.Join(" ", screen.DataGridView2.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value)))
+                     String.Join(" ", ColumnValues(screen.DataGridView2, 1)))
     End Sub
 
     <Fact>

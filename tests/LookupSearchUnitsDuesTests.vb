@@ -22,7 +22,7 @@ Public Class LookupTests
         Dim pick = Function(category As Integer)
                        screen.Tbllookup1ComboBox.Focus()
                        screen.Tbllookup1ComboBox.SelectedIndex = category
-                       Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value)
+                       Return ColumnValues(grid, 0)
                    End Function
         Assert.Equal({"Cleaning"}, pick(1))
         Assert.Equal({"Repair", "Painting"}, pick(0))
@@ -45,7 +45,7 @@ Public Class LookupTests
         Assert.Equal({"Fixing", "Deep painting"}, {db.Scalar("SELECT Lookupitem FROM tbllookup WHERE PKLookup = 60"), db.Scalar("SELECT Lookupitem FROM tbllookup WHERE PKLookup = 61")})
         Assert.Equal("Action_Subtype", db.Scalar("SELECT category FROM tbllookup WHERE Lookupitem = 'Plumbing'"))
         Assert.Equal(7L, db.Scalar("SELECT COUNT(*) FROM tbllookup"))
-        Assert.Equal({"Fixing", "Deep painting", "Plumbing"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
+        Assert.Equal({"Fixing", "Deep painting", "Plumbing"}, ColumnValues(grid, 0))
     End Sub
 
     <Fact>
@@ -81,7 +81,7 @@ Public Class LookupTests
         grid.EditingControl.Text = "Paver"
         Press(grid, Keys.Tab)
         Press(grid, Keys.Enter)
-        Assert.Equal({"Cleaning"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
+        Assert.Equal({"Cleaning"}, ColumnValues(grid, 0))
         screen.TbllookupBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbllookup WHERE Lookupitem = 'Paver'"))
     End Sub

@@ -21,6 +21,11 @@ Friend Module UserInput
         GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {key})
     End Sub
 
+    ''' <summary>The values that the grid shows in the column, its new row left out.</summary>
+    Friend Function ColumnValues(grid As DataGridView, column As Integer) As IEnumerable(Of Object)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(column).Value)
+    End Function
+
     ''' <summary>Picks the day from the picker's drop-down calendar (the picker keeps its time of day).</summary>
     Friend Sub PickDate(picker As DateTimePicker, day As Date)
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance

@@ -129,7 +129,7 @@ Public Class VendorTests
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblfile_file WHERE Address = ? AND file_kind = 'vendors' AND fk2key = 1", ".\fil_img\" & name))
         Dim grid = screen.Tblfile_fileDataGridView
         Application.DoEvents()
-        Assert.Equal({".\fil_img\offer.pdf", ".\fil_img\" & name}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
+        Assert.Equal({".\fil_img\offer.pdf", ".\fil_img\" & name}, ColumnValues(grid, 0))
         ' Mono hands no document to a program here: the system's refusal of the named file shows
         ' as .NET's default shows an exception that a handler leaves, once the program has started,
         ' and the program goes on.
