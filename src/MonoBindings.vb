@@ -84,6 +84,31 @@ Friend Module MonoBindings
         Next
     End Sub
 
+    ''' <summary>
+    ''' Before the bindings of the control and of every control in it are bound (as its form is
+    ''' made): gives them the FormattingEnabled that the designer asked for, follows which values
+    ''' change, and keeps a text that the code gave a bound box before, as .NET's form, bound once it
+    ''' is made, shows it (Mono's puts the row's value in over it). FixBindings does the rest.
+    ''' </summary>
+    Friend Sub FormatBindings(ByVal control As Control)
+        For Each b As Binding In control.DataBindings
+            b.FormattingEnabled = True
+            WriteWhenChanged(b)
+            Dim given = control.Text
+            If b.PropertyName = "Text" AndAlso given <> "" Then
+                Dim keep As BindingCompleteEventHandler = Nothing
+                keep = Sub(sender As Object, e As BindingCompleteEventArgs)
+                           RemoveHandler b.BindingComplete, keep
+                           control.Text = given
+                       End Sub
+                AddHandler b.BindingComplete, keep
+            End If
+        Next
+        For Each child As Control In control.Controls
+            FormatBindings(child)
+        Next
+    End Sub
+
     ''' <summary>A change of the current row is shown by the control, also once its edit has ended.</summary>
     Private Sub ShowItemChange(ByVal source As BindingSource, ByVal b As Binding)
         AddHandler source.ListChanged,
@@ -236,9 +261,9 @@ Friend Module MonoBindings
         Next
     End Sub
 
-    ''' <summary>Its values null, or empty where a cell being edited was written.</summary>
+    ''' <summary>Its values null, or empty where a cell being edited was written; its new key aside.</summary>
     Private Function IsBlank(ByVal row As DataRow) As Boolean
-        Return row.ItemArray.All(Function(value) IsDBNull(value) OrElse "".Equals(value))
+        Return row.Table.Columns.Cast(Of DataColumn).All(Function(column) column.AutoIncrement OrElse IsDBNull(row(column)) OrElse "".Equals(row(column)))
     End Function
 
     Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
@@ -316,11 +341,23 @@ Public Class NewRowDataGridView
     Private manager As CurrencyManager
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-        If ContainsFocus AndAlso Not Running("EndEdit") Then
+        If ContainsFocus AndAlso Not Running("EndEdit") AndAlso Not Cancelling() Then
             manager?.EndCurrentEdit()
+            ' Mono's removes the new row to put the item in its place: a current cell on it moved
+            ' off first, cancelling the item to come, and back, adding another.
+            CurrentCell = Nothing
             MyBase.OnUserAddedRow(e)
         End If
     End Sub
+
+    ''' <summary>
+    ''' True while the grid's CancelEdit drops the item that the new row holds (on a move off it when
+    ''' it was never edited, as .NET's grid does, or on Escape): Mono's puts the cursor on the new row
+    ''' again then, which is no user's step onto it.
+    ''' </summary>
+    Private Shared Function Cancelling() As Boolean
+        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "CancelEdit" AndAlso frame.GetMethod().DeclaringType Is GetType(DataGridView))
+    End Function
 
     ''' <summary>
     ''' Mono's grid keeps the current cell's old address when a row before it is removed (a blank
@@ -350,6 +387,12 @@ Public Class NewRowDataGridView
         Return MyBase.BeginEdit(selectAll)
     End Function
 
+    ''' <summary>Its text columns' new row shows the item that the row holds (see NewRowTextBoxCell).</summary>
+    Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
+        If e.Column.CellTemplate?.GetType() Is GetType(DataGridViewTextBoxCell) Then e.Column.CellTemplate = New NewRowTextBoxCell
+        MyBase.OnColumnAdded(e)
+    End Sub
+
     ''' <summary>Once bound, the grid's list changes are followed after the grid's own handler.</summary>
     Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
         If manager IsNot Nothing Then RemoveHandler manager.ListChanged, AddressOf DropSecondRow
@@ -367,6 +410,22 @@ Public Class NewRowDataGridView
             Rows.RemoveAt(manager.Count)
         End If
     End Sub
+End Class
+
+''' <summary>
+''' A text cell whose value on the new row is that of the item the row holds once the cursor has
+''' entered it (its key -1, say), as .NET's: Mono's new row has no value until it is committed.
+''' </summary>
+Public Class NewRowTextBoxCell
+    Inherits DataGridViewTextBoxCell
+
+    Public Overrides ReadOnly Property DefaultNewRowValue As Object
+        Get
+            Dim item = OwningRow?.DataBoundItem
+            If item Is Nothing OrElse OwningColumn.DataPropertyName = "" Then Return MyBase.DefaultNewRowValue
+            Return System.ComponentModel.TypeDescriptor.GetProperties(item)(OwningColumn.DataPropertyName).GetValue(item)
+        End Get
+    End Property
 End Class
 
 ''' <summary>

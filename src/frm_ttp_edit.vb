@@ -21,6 +21,16 @@ Public Class frm_ttp_edit
         Return True
     End Function
 
+    ''' <summary>
+    ''' Its bindings format their values before they first show a row: frm_building adds a new
+    ''' instalment (its Lock null) before it shows the form, and Mono's form shows its bindings as its
+    ''' controls are made, before its Load.
+    ''' </summary>
+    Protected Overrides Sub OnCreateControl()
+        FormatBindings(Me)
+        MyBase.OnCreateControl()
+    End Sub
+
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         FixBindings(Me)
         MyBase.OnLoad(e)

@@ -27,7 +27,8 @@ Partial Public Class syvatiadbDataSet
 
     ''' <summary>
     ''' A typed table: its columns come from a list such as "ID:Int32, Property_name", where a
-    ''' column with no type holds text; its rows are TRow.
+    ''' column with no type holds text; its rows are TRow. A first column of numbers is the key: a
+    ''' row not yet saved holds a negative one (-1, -2, ...), and a save gives it the database's.
     ''' </summary>
     Public Class syvatiadbTable(Of TRow As DataRow)
         Inherits DataTable
@@ -38,6 +39,11 @@ Partial Public Class syvatiadbDataSet
                 Dim parts() As String = column.Trim.Split(":"c)
                 Columns.Add(parts(0), If(parts.Length = 1, GetType(String), Type.GetType("System." & parts(1))))
             Next
+            If Columns(0).DataType Is GetType(Int32) Then
+                Columns(0).AutoIncrement = True
+                Columns(0).AutoIncrementSeed = -1
+                Columns(0).AutoIncrementStep = -1
+            End If
         End Sub
 
         Default Public ReadOnly Property Item(index As Integer) As TRow
@@ -132,11 +138,19 @@ Namespace syvatiadbDataSetTableAdapters
 
         ''' <summary>
         ''' Writes the table's added, changed and deleted rows, matched on the first column. An added
-        ''' row takes the key that the database gave it.
+        ''' row's negative key is not written: the row takes the key that the database gives it.
         ''' </summary>
         Public Overridable Function Update(table As DataTable) As Integer
             Dim adapter As New SqliteDataAdapter("SELECT * FROM " & source, Connection)
             Dim builder As New SqliteCommandBuilder(adapter) With {.ConflictOption = ConflictOption.OverwriteChanges}
+            AddHandler adapter.RowUpdating,
+                Sub(sender As Object, e As System.Data.Common.RowUpdatingEventArgs)
+                    If e.StatementType = StatementType.Insert Then
+                        For Each parameter As SqliteParameter In e.Command.Parameters
+                            If parameter.SourceColumn = table.Columns(0).ColumnName Then parameter.Value = DBNull.Value
+                        Next
+                    End If
+                End Sub
             AddHandler adapter.RowUpdated,
                 Sub(sender As Object, e As System.Data.Common.RowUpdatedEventArgs)
                     If e.StatementType = StatementType.Insert AndAlso e.Status = UpdateStatus.Continue Then

@@ -239,6 +239,28 @@ Public Class BuildingTests
     End Sub
 
     <Fact>
+    Public Sub A_double_click_on_the_schedule_s_new_row_adds_an_instalment_to_the_contract()
+        db.Execute("INSERT INTO tblttp (FK2Contracts, Status, Description, Lock) VALUES (1, 'pending', 'rent', 'True')")
+        Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1")
+        screen.TabControl1.SelectedTab = screen.TabPage3
+        Application.DoEvents()
+        screen.DataGridView2.Focus()
+        ClickRow(screen.DataGridView2, 1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, 1)})
+        Application.DoEvents()
+        Dim editor = TestDb.Forms.frm_ttp_edit
+        editor.Button1.PerformClick()
+        Assert.Equal({"rent", ""}, ColumnValues(screen.DataGridView2, 0).Select(Function(v) v.ToString))
+        Assert.Equal("True", db.Scalar("SELECT Lock FROM tblttp WHERE FK2Contracts = 1 AND Description IS NULL AND Payment_Date IS NULL"))
+
+        Assert.True(editor.DescriptionTextBox.Enabled)
+        editor.DescriptionTextBox.Text = "key money"
+        editor.Button1.PerformClick()
+        Assert.Equal({"rent", "key money"}, ColumnValues(screen.DataGridView2, 0))
+    End Sub
+
+    <Fact>
     Public Sub A_click_on_the_schedule_after_an_instalment_was_saved_selects_its_row()
         Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
         screen.Button3.PerformClick()
@@ -348,6 +370,21 @@ Public Class BuildingTests
         Assert.True(File.Exists(opened))
     End Sub
     <Fact>
+    Public Sub An_image_and_a_file_attached_to_a_new_unit_before_its_save_are_recorded_under_the_last_unit_key()
+        Using image As New Drawing.Bitmap(2, 2)
+            image.Save(Path.Combine(db.Folder, "plan.png"), Drawing.Imaging.ImageFormat.Png)
+        End Using
+        File.WriteAllText(Path.Combine(db.Folder, "deed.txt"), "deed")
+        Dim screen = Open("Alpha", "Tower")
+        screen.Button4.PerformClick()
+        screen.Flat_NumberTextBox.Text = "A3"
+        ClickOn(screen, "TabPage2,TabPage10", "Button6", Path.Combine(db.Folder, "plan.png"))
+        ClickOn(screen, "TabPage2,TabPage11", "Button7", Path.Combine(db.Folder, "deed.txt"))
+        Assert.Equal({"images units 3 .\fil_img\plan.png", "files units 3 .\fil_img\deed.txt"},
+                     New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter().GetData().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("file_type") & " " & r("file_kind") & " " & r("fk2key") & " " & r("Address"))))
+    End Sub
+
+    <Fact>
     Public Sub The_building_s_image_shows_from_its_stored_address()
         Using image As New Drawing.Bitmap(2, 2)
             image.Save(Path.Combine("fil_img", "tower.png"), Drawing.Imaging.ImageFormat.Png)
@@ -368,6 +405,25 @@ Public Class BuildingTests
         screen.TabControl4.SelectedTab = screen.TabPage11
         Application.DoEvents()
         Assert.Equal("b.pdf", ClickRow(screen.Tblfile_fileDataGridView, 1).Cells(0).Value)
+    End Sub
+
+    <Fact>
+    Public Sub Stepping_onto_the_files_new_row_and_back_leaves_one_new_row_and_saves_no_file()
+        db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES ('files', 0, 'a.pdf', '', 'Buildings', 1), ('files', 0, 'b.pdf', '', 'Buildings', 1)")
+        Dim screen = Open("Alpha", "Tower")
+        screen.TabControl2.SelectedTab = screen.TabPage6
+        Application.DoEvents()
+        Dim grid = screen.DataGridView1
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(1)
+        For Each key In {Keys.Down, Keys.Down, Keys.Down}
+            Press(grid, key)
+        Next
+        Assert.Equal({3, 2}, {grid.RowCount, grid.CurrentCellAddress.Y})
+        Press(grid, Keys.Up)
+        Assert.Equal({3, 1}, {grid.RowCount, grid.CurrentCellAddress.Y})
+        screen.ToolStripButton14.PerformClick()
+        Assert.Equal(2L, db.Scalar("SELECT COUNT(*) FROM tblfile_file"))
     End Sub
 
     <Fact>

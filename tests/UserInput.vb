@@ -16,9 +16,14 @@ Friend Module UserInput
             Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, 5, (combo.FindStringExact(item) + 0.5) * combo.ItemHeight, 0)})
     End Sub
 
-    ''' <summary>Presses the key (Tab, Enter) in the grid, as a user does.</summary>
+    ''' <summary>Presses the key (Tab, Enter, Down) in the grid, as a user does: an input key of the grid's goes to its KeyDown, another is a dialog key.</summary>
     Friend Sub Press(grid As DataGridView, key As Keys)
-        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {key})
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        If GetType(DataGridView).GetMethod("IsInputKey", flags).Invoke(grid, {key}) Then
+            GetType(DataGridView).GetMethod("OnKeyDown", flags).Invoke(grid, {New KeyEventArgs(key)})
+        Else
+            GetType(DataGridView).GetMethod("ProcessDialogKey", flags).Invoke(grid, {key})
+        End If
     End Sub
 
     ''' <summary>The values that the grid shows in the column, its new row left out.</summary>

@@ -146,6 +146,18 @@ Public Class VendorTests
     End Sub
 
     <Fact>
+    Public Sub A_file_attached_to_a_new_vendor_before_its_save_is_recorded_under_the_last_building_key()
+        Dim chosen = Path.Combine(db.Folder, "terms.txt")
+        File.WriteAllText(chosen, "terms")
+        Directory.CreateDirectory(Path.Combine(db.Folder, "fil_img"))
+        screen.ToolStripButton1.PerformClick()
+        screen.VendornameTextBox.Text = "Bricks"
+        screen.TabControl1.SelectedTab = screen.TabPage2
+        TestDb.Picking(Sub() screen.Button2.PerformClick(), chosen)
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblfile_file WHERE Address = '.\fil_img\terms.txt' AND file_kind = 'vendors' AND fk2key = 2"))
+    End Sub
+
+    <Fact>
     Public Sub A_work_order_added_from_the_new_row_is_saved_for_the_vendor_once_it_has_a_due_date()
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(1)
         Dim edit = OpenWorkOrder(screen.VendordsDataGridView.NewRowIndex)
