@@ -166,22 +166,24 @@ Friend Module MonoBindings
     Private Sub ShowPick(ByVal sender As Object, ByVal e As EventArgs)
         Dim combo As ComboBox = sender
         If combo.SelectedIndex >= 0 Then combo.Text = combo.GetItemText(combo.SelectedItem)
-        unchanged.ExceptWith(combo.DataBindings.Cast(Of Binding))
+        For Each b As Binding In combo.DataBindings
+            b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
+        Next
     End Sub
-
-    Private ReadOnly unchanged As New HashSet(Of Binding)
 
     ''' <summary>
     ''' A control's value is written only once it has changed since the row's value was put in, as
-    ''' .NET's Validate does: a date picker that can't show an empty date keeps one of its own.
+    ''' .NET's Validate does: a date picker that can't show an empty date keeps one of its own. Till
+    ''' then its binding writes nothing (DataSourceUpdateMode Never), also when the cursor leaves the
+    ''' control, where Mono's wrote it.
     ''' </summary>
     Private Sub WriteWhenChanged(ByVal b As Binding)
         Dim value = System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
         If value Is Nothing OrElse Not value.SupportsChangeEvents Then Exit Sub
-        value.AddValueChanged(b.Control, Sub() unchanged.Remove(b))
+        value.AddValueChanged(b.Control, Sub() b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation)
         AddHandler b.BindingComplete,
             Sub(sender As Object, e As BindingCompleteEventArgs)
-                If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then unchanged.Add(b)
+                If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
             End Sub
     End Sub
 
@@ -235,7 +237,7 @@ Friend Module MonoBindings
                 source.RaiseListChangedEvents = False
                 held.Add(source)
             End If
-            If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso Not unchanged.Contains(b) Then b.WriteValue()
+            If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
         Next
         For Each child As Control In control.Controls
             WriteBindings(child, held)
@@ -326,7 +328,7 @@ End Class
 
 ''' <summary>
 ''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
-''' focus): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
+''' focus, or is clicked as its window comes back): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
 ''' or a filter moves it there (Mono's CurrencyManager moves the position before the grid has the
 ''' refilled rows) or EndEdit moves it there once the new item's edit is ended, and a blank row
 ''' that a filter hides makes it add again without end. The item being added on the row left is
@@ -341,7 +343,7 @@ Public Class NewRowDataGridView
     Private manager As CurrencyManager
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-        If ContainsFocus AndAlso Not Running("EndEdit") AndAlso Not Cancelling() Then
+        If (ContainsFocus OrElse Running("OnMouseDown")) AndAlso Not Running("EndEdit") AndAlso Not Cancelling() Then
             manager?.EndCurrentEdit()
             ' Mono's removes the new row to put the item in its place: a current cell on it moved
             ' off first, cancelling the item to come, and back, adding another.

@@ -250,14 +250,25 @@ Public Class BuildingTests
             Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, 1)})
         Application.DoEvents()
         Dim editor = TestDb.Forms.frm_ttp_edit
+        ' The cursor leaves the due date as it was shown (none given).
+        editor.DuedateDateTimePicker.Focus()
+        editor.DescriptionTextBox.Focus()
         editor.Button1.PerformClick()
         Assert.Equal({"rent", ""}, ColumnValues(screen.DataGridView2, 0).Select(Function(v) v.ToString))
-        Assert.Equal("True", db.Scalar("SELECT Lock FROM tblttp WHERE FK2Contracts = 1 AND Description IS NULL AND Payment_Date IS NULL"))
+        Assert.Equal("True", db.Scalar("SELECT Lock FROM tblttp WHERE FK2Contracts = 1 AND Description IS NULL AND Duedate IS NULL AND Payment_Date IS NULL"))
 
         Assert.True(editor.DescriptionTextBox.Enabled)
         editor.DescriptionTextBox.Text = "key money"
         editor.Button1.PerformClick()
         Assert.Equal({"rent", "key money"}, ColumnValues(screen.DataGridView2, 0))
+        ' Again, clicked as its window comes back (the grid has no focus yet).
+        editor.Button2.PerformClick()
+        screen.Contract_NumberTextBox.Focus()
+        ClickRow(screen.DataGridView2, 2)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, 2)})
+        Application.DoEvents()
+        Assert.Equal("1", TestDb.Forms.frm_ttp_edit.FK2ContractsTextBox.Text)
     End Sub
 
     <Fact>
