@@ -32,8 +32,16 @@
 ''' - a BindingSource raises CurrentChanged after a reset (a refill) only when its list has rows,
 '''   where .NET's raises it also when the list is left empty (no row is current then);
 ''' - a DateTimePicker takes its time of day from a fine clock, so pickers made together hold
-'''   times apart, where .NET's coarse clock gives them one; a date picked keeps that time.
-''' A form calls FixBindings before its Load, and WriteValues from its Validate. (An exception that
+'''   times apart, where .NET's coarse clock gives them one; a date picked keeps that time;
+''' - a Binding writes its control's value when the cursor leaves the control, also a value not
+'''   changed (a date picker's own date), where .NET's writes only a changed one;
+''' - a form's bindings are bound, and put their rows' values in, only as the form is shown, where
+'''   .NET's are bound once it is made: a value the code gave a bound control before is lost;
+''' - a DataGridView's new row has no value until its item is committed, where .NET's shows the
+'''   item it holds (its key -1), and the row moves the cursor off and back as it takes the item
+'''   or drops it, adding more items.
+''' A form calls FixBindings before its Load (and FormatBindings as it is made, where its rows are
+''' given before it is shown), and WriteValues from its Validate. (An exception that
 ''' a handler leaves, on which Mono's default ends the program, is shown by the program's start:
 ''' My Project/ApplicationEvents.vb.)
 ''' </summary>

@@ -23,8 +23,8 @@ Public Class frm_company_info
     End Sub
 
     Private Sub TblcompanyinfoBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblcompanyinfoBindingSource.CurrentItemChanged, TblcompanyinfoBindingSource.ListChanged
-        ' A new company has no key until it is saved; the save gives it one.
-        If TblcompanyinfoBindingSource.Current IsNot Nothing AndAlso Not IsDBNull(TblcompanyinfoBindingSource.Current("PKcompanyInfo")) Then
+        ' A new company's key is negative until it is saved; the save gives it its own.
+        If TblcompanyinfoBindingSource.Current IsNot Nothing AndAlso TblcompanyinfoBindingSource.Current("PKcompanyInfo") > 0 Then
             companylast = TblcompanyinfoBindingSource.Current("PKcompanyInfo")
         End If
     End Sub

@@ -44,6 +44,7 @@ Public Class BuildingTests
         Dim companies = TestDb.Forms.frm_company_info
         companies.AddNewToolStripButton.PerformClick()
         companies.CompanynameTextBox.Text = "Gamma"
+        Assert.Equal(1, companies.companylast)
         companies.SaveToolStripButton.PerformClick()
         Assert.Equal(3, companies.companylast)
 
