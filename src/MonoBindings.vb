@@ -354,8 +354,9 @@ Public Class NewRowDataGridView
         If (ContainsFocus OrElse Running("OnMouseDown")) AndAlso Not Running("EndEdit") AndAlso Not Cancelling() Then
             manager?.EndCurrentEdit()
             ' Mono's removes the new row to put the item in its place: a current cell on it moved
-            ' off first, cancelling the item to come, and back, adding another.
-            CurrentCell = Nothing
+            ' off first, cancelling the item to come, and back, adding another. It waits in the
+            ' row above, in its column, till the item's row takes it.
+            CurrentCell = If(NewRowIndex > 0, Rows(NewRowIndex - 1).Cells(CurrentCellAddress.X), Nothing)
             MyBase.OnUserAddedRow(e)
         End If
     End Sub
