@@ -336,10 +336,10 @@ End Class
 
 ''' <summary>
 ''' A DataGridView whose new row adds an item only when the user steps onto it (the grid has the
-''' focus, or is clicked as its window comes back): Mono's grid adds one whenever its current cell lands on the new row, also when a refill
-''' or a filter moves it there (Mono's CurrencyManager moves the position before the grid has the
-''' refilled rows) or EndEdit moves it there once the new item's edit is ended, and a blank row
-''' that a filter hides makes it add again without end. The item being added on the row left is
+''' focus, or is clicked as its window comes back): Mono's grid adds one whenever its current cell
+''' lands on the new row, also when a refill or a filter moves it there (Mono's CurrencyManager
+''' moves the position before the grid has the refilled rows) or EndEdit moves it there once the
+''' new item's edit is ended, and a blank row that a filter hides makes it add again without end. The item being added on the row left is
 ''' ended first, as .NET's grid does when its position leaves it: Mono's, stepping onto the new
 ''' row, cancelled it (an item left by Enter or Tab was lost and the program ended).
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind

@@ -22,9 +22,9 @@ Public Class frm_ttp_edit
     End Function
 
     ''' <summary>
-    ''' Its bindings format their values before they first show a row: frm_building adds a new
-    ''' instalment (its Lock null) before it shows the form, and Mono's form shows its bindings as its
-    ''' controls are made, before its Load.
+    ''' Its bindings format their values, and keep the contract key given, before they first show a
+    ''' row: frm_building adds a new instalment (its Lock null) and gives its key before it shows the
+    ''' form, and Mono's form puts in its bindings' values as its controls are made, before its Load.
     ''' </summary>
     Protected Overrides Sub OnCreateControl()
         FormatBindings(Me)

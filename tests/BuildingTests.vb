@@ -203,9 +203,14 @@ Public Class BuildingTests
     ''' <summary>Double-clicks the instalment in the schedule: frm_ttp_edit opens on it.</summary>
     Private Shared Function EditInstalment(screen As frm_building, pkttp As Integer) As frm_ttp_edit
         Application.DoEvents()
-        Dim row = screen.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) pkttp.Equals(r.Cells(1).Value))
+        Return DoubleClick(screen, screen.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) pkttp.Equals(r.Cells(1).Value)).Index)
+    End Function
+
+    ''' <summary>Double-clicks the schedule's row as the mouse does; returns frm_ttp_edit, which opens.</summary>
+    Private Shared Function DoubleClick(screen As frm_building, row As Integer) As frm_ttp_edit
+        ClickRow(screen.DataGridView2, row)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, row.Index)})
+            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, row)})
         Application.DoEvents()
         Return TestDb.Forms.frm_ttp_edit
     End Function
@@ -246,11 +251,7 @@ Public Class BuildingTests
         screen.TabControl1.SelectedTab = screen.TabPage3
         Application.DoEvents()
         screen.DataGridView2.Focus()
-        ClickRow(screen.DataGridView2, 1)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, 1)})
-        Application.DoEvents()
-        Dim editor = TestDb.Forms.frm_ttp_edit
+        Dim editor = DoubleClick(screen, 1)
         ' The cursor leaves the due date as it was shown (none given).
         editor.DuedateDateTimePicker.Focus()
         editor.DescriptionTextBox.Focus()
@@ -265,11 +266,7 @@ Public Class BuildingTests
         ' Again, clicked as its window comes back (the grid has no focus yet).
         editor.Button2.PerformClick()
         screen.Contract_NumberTextBox.Focus()
-        ClickRow(screen.DataGridView2, 2)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, 2)})
-        Application.DoEvents()
-        Assert.Equal("1", TestDb.Forms.frm_ttp_edit.FK2ContractsTextBox.Text)
+        Assert.Equal("1", DoubleClick(screen, 2).FK2ContractsTextBox.Text)
     End Sub
 
     <Fact>
