@@ -293,9 +293,9 @@ Friend Module MonoBindings
         Return Running("Clear")
     End Function
 
-    ''' <summary>True while a method of the name runs further up the call stack.</summary>
-    Friend Function Running(ByVal method As String) As Boolean
-        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = method)
+    ''' <summary>True while a method of the name (of the type, if given) runs further up the call stack.</summary>
+    Friend Function Running(ByVal method As String, Optional ByVal type As Type = Nothing) As Boolean
+        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = method AndAlso (type Is Nothing OrElse frame.GetMethod().DeclaringType Is type))
     End Function
 
     ''' <summary>A reset (a refill) that leaves the list empty raises CurrentChanged, as .NET's: no row is current now.</summary>
@@ -339,9 +339,10 @@ End Class
 ''' focus, or is clicked as its window comes back): Mono's grid adds one whenever its current cell
 ''' lands on the new row, also when a refill or a filter moves it there (Mono's CurrencyManager
 ''' moves the position before the grid has the refilled rows) or EndEdit moves it there once the
-''' new item's edit is ended, and a blank row that a filter hides makes it add again without end. The item being added on the row left is
-''' ended first, as .NET's grid does when its position leaves it: Mono's, stepping onto the new
-''' row, cancelled it (an item left by Enter or Tab was lost and the program ended).
+''' new item's edit is ended, and a blank row that a filter hides makes it add again without end.
+''' The item being added on the row left is ended first, as .NET's grid does when its position
+''' leaves it: Mono's, stepping onto the new row, cancelled it (an item left by Enter or Tab was
+''' lost and the program ended).
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
 ''' while one is edited empties a cell of the row then current.
 ''' </summary>
@@ -351,7 +352,10 @@ Public Class NewRowDataGridView
     Private manager As CurrencyManager
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-        If (ContainsFocus OrElse Running("OnMouseDown")) AndAlso Not Running("EndEdit") AndAlso Not Cancelling() Then
+        ' No step either while the grid's CancelEdit drops the item that the new row holds (on a
+        ' move off it when it was never edited, as .NET's grid does, or on Escape): Mono's puts the
+        ' cursor on the new row again then.
+        If (ContainsFocus OrElse Running("OnMouseDown")) AndAlso Not Running("EndEdit") AndAlso Not Running("CancelEdit", GetType(DataGridView)) Then
             manager?.EndCurrentEdit()
             ' Mono's removes the new row to put the item in its place: a current cell on it moved
             ' off first, cancelling the item to come, and back, adding another. It waits in the
@@ -360,15 +364,6 @@ Public Class NewRowDataGridView
             MyBase.OnUserAddedRow(e)
         End If
     End Sub
-
-    ''' <summary>
-    ''' True while the grid's CancelEdit drops the item that the new row holds (on a move off it when
-    ''' it was never edited, as .NET's grid does, or on Escape): Mono's puts the cursor on the new row
-    ''' again then, which is no user's step onto it.
-    ''' </summary>
-    Private Shared Function Cancelling() As Boolean
-        Return New StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "CancelEdit" AndAlso frame.GetMethod().DeclaringType Is GetType(DataGridView))
-    End Function
 
     ''' <summary>
     ''' Mono's grid keeps the current cell's old address when a row before it is removed (a blank
