@@ -39,7 +39,8 @@
 '''   .NET's are bound once it is made: a value the code gave a bound control before is lost;
 ''' - a DataGridView's new row has no value until its item is committed, where .NET's shows the
 '''   item it holds (its key -1), and the row moves the cursor off and back as it takes the item
-'''   or drops it, adding more items.
+'''   or drops it, adding more items;
+''' - a DateTimePicker's check box ticked by the user raises no ValueChanged, where .NET's does.
 ''' A form calls FixBindings before its Load (and FormatBindings as it is made, where its rows are
 ''' given before it is shown), and WriteValues from its Validate. (An exception that
 ''' a handler leaves, on which Mono's default ends the program, is shown by the program's start:
@@ -179,19 +180,24 @@ Friend Module MonoBindings
         Next
     End Sub
 
+    Private ReadOnly followed As New HashSet(Of Binding)
+
     ''' <summary>
     ''' A control's value is written only once it has changed since the row's value was put in, as
     ''' .NET's Validate does: a date picker that can't show an empty date keeps one of its own. Till
     ''' then its binding writes nothing (DataSourceUpdateMode Never), also when the cursor leaves the
-    ''' control, where Mono's wrote it.
+    ''' control, where Mono's wrote it. A row's value that the control can't show (an empty date)
+    ''' leaves a change made before in place. A binding is followed once (frm_ttp_edit's are
+    ''' followed as its form is made, and again before its Load).
     ''' </summary>
     Private Sub WriteWhenChanged(ByVal b As Binding)
         Dim value = System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
-        If value Is Nothing OrElse Not value.SupportsChangeEvents Then Exit Sub
+        If value Is Nothing OrElse Not value.SupportsChangeEvents OrElse Not followed.Add(b) Then Exit Sub
+        b.DataSourceUpdateMode = DataSourceUpdateMode.Never
         value.AddValueChanged(b.Control, Sub() b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation)
         AddHandler b.BindingComplete,
             Sub(sender As Object, e As BindingCompleteEventArgs)
-                If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso e.Exception Is Nothing Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
             End Sub
     End Sub
 
@@ -451,5 +457,26 @@ Public Class TextChangedComboBox
     Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
         If Text <> raised Then OnTextChanged(EventArgs.Empty)
         MyBase.OnSelectedIndexChanged(e)
+    End Sub
+End Class
+
+''' <summary>
+''' A DateTimePicker whose check box, ticked or cleared by the user (a click on it, or Space),
+''' raises ValueChanged, as .NET's does: Mono's raises nothing, so the date shown was not taken
+''' for a change, and its binding wrote none.
+''' </summary>
+Public Class CheckBoxDateTimePicker
+    Inherits DateTimePicker
+
+    Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+        Dim was = Checked
+        MyBase.OnMouseDown(e)
+        If Checked <> was Then OnValueChanged(EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+        Dim was = Checked
+        MyBase.OnKeyPress(e)
+        If Checked <> was Then OnValueChanged(EventArgs.Empty)
     End Sub
 End Class

@@ -35,10 +35,10 @@ Partial Class frm_ttp_edit
         Me.TblttpBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SyvatiadbDataSet = New syvatia.syvatiadbDataSet
         Me.FK2ContractsTextBox = New System.Windows.Forms.TextBox
-        Me.DuedateDateTimePicker = New System.Windows.Forms.DateTimePicker
+        Me.DuedateDateTimePicker = New CheckBoxDateTimePicker()
         Me.PaymnetvalueTextBox = New System.Windows.Forms.TextBox
         Me.StatusComboBox = New System.Windows.Forms.ComboBox
-        Me.Payment_DateDateTimePicker = New System.Windows.Forms.DateTimePicker
+        Me.Payment_DateDateTimePicker = New CheckBoxDateTimePicker()
         Me.DescriptionTextBox = New System.Windows.Forms.TextBox
         Me.AccountTextBox = New System.Windows.Forms.TextBox
         Me.Button1 = New System.Windows.Forms.Button

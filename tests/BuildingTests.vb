@@ -313,6 +313,19 @@ Public Class BuildingTests
     End Sub
 
     <Fact>
+    Public Sub A_payment_date_ticked_is_shown_and_saved_with_the_instalment_paid()
+        Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
+        screen.Button3.PerformClick()
+        Dim editor = EditInstalment(screen, 1)
+        Pick(editor.StatusComboBox, "paid")
+        Tick(editor.Payment_DateDateTimePicker)
+        Assert.Equal("dd/MM/yyyy", editor.Payment_DateDateTimePicker.CustomFormat)
+        Assert.Empty(TestDb.Answering(Sub() editor.Button1.PerformClick()))
+        Assert.Equal(editor.Payment_DateDateTimePicker.Value.ToString("yyyy-MM-dd"), db.Scalar("SELECT date(Payment_Date) FROM tblttp WHERE PKTTP = 1 AND Status = 'paid'"))
+        Assert.Equal("2026-01-01", db.Scalar("SELECT date(Duedate) FROM tblttp WHERE PKTTP = 1"))
+    End Sub
+
+    <Fact>
     Public Sub Settling_the_schedule_of_an_autorenewed_contract_renews_it()
         Dim screen = OpenNewActiveContract("Monthly", #2026-01-01#, #2026-04-01#)
         screen.Button3.PerformClick()

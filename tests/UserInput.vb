@@ -26,6 +26,12 @@ Friend Module UserInput
         End If
     End Sub
 
+    ''' <summary>Clicks the picker's check box, as a user ticks or clears it.</summary>
+    Friend Sub Tick(picker As DateTimePicker)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(picker, {New MouseEventArgs(MouseButtons.Left, 1, 8, picker.ClientSize.Height \ 2, 0)})
+    End Sub
+
     ''' <summary>The values that the grid shows in the column, its new row left out.</summary>
     Friend Function ColumnValues(grid As DataGridView, column As Integer) As IEnumerable(Of Object)
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(column).Value)

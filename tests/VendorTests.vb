@@ -217,12 +217,11 @@ Public Class VendorTests
         Assert.Equal({"payment  date is empty , please fill it before saving"}, texts)
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
 
-        Enter(edit.Action_DateDateTimePicker, "Checked", True)
-        Enter(edit.Action_DateDateTimePicker, "Value", #2026-06-15#)
+        Tick(edit.Action_DateDateTimePicker)
         edit.Button1.PerformClick()
         Application.DoEvents()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 30 AND Action_type = 'Expenses' AND Action_Details LIKE 'tap  contract Number  %' AND Cost_Center_ID = 1 AND Subcost_center = 1"))
-        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE Pk2vendoraccountttp = 1 AND payment_Status = 'paid' AND PaymentType = 'Cash' AND date(Action_Date) = '2026-06-15'"))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE Pk2vendoraccountttp = 1 AND payment_Status = 'paid' AND PaymentType = 'Cash' AND date(Action_Date) = ?", edit.Action_DateDateTimePicker.Value.ToString("yyyy-MM-dd")))
         Assert.Equal("paid", screen.VendordsDataGridView.Rows(0).Cells("payment_Status").Value)
     End Sub
 
