@@ -39,7 +39,7 @@
 '''   .NET's are bound once it is made: a value the code gave a bound control before is lost;
 ''' - a DataGridView's new row has no value until its item is committed, where .NET's shows the
 '''   item it holds (its key -1), and the row moves the cursor off and back as it takes the item
-'''   or drops it, adding more items;
+'''   or drops it, adding more items, and a move to another cell of the new row cancels its item;
 ''' - a DateTimePicker's check box ticked by the user raises no ValueChanged, where .NET's does.
 ''' A form calls FixBindings before its Load (and FormatBindings as it is made, where its rows are
 ''' given before it is shown), and WriteValues from its Validate. (An exception that
@@ -357,11 +357,15 @@ Public Class NewRowDataGridView
 
     Private manager As CurrencyManager
 
+    Private Shared ReadOnly newRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    Private withinRow As Boolean
+
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
         ' No step either while the grid's CancelEdit drops the item that the new row holds (on a
         ' move off it when it was never edited, as .NET's grid does, or on Escape): Mono's puts the
         ' cursor on the new row again then.
-        If (ContainsFocus OrElse Running("OnMouseDown")) AndAlso Not Running("EndEdit") AndAlso Not Running("CancelEdit", GetType(DataGridView)) Then
+        If (ContainsFocus OrElse Running("OnMouseDown")) AndAlso Not withinRow AndAlso Not Running("EndEdit") AndAlso Not Running("CancelEdit", GetType(DataGridView)) Then
             manager?.EndCurrentEdit()
             ' Mono's removes the new row to put the item in its place: a current cell on it moved
             ' off first, cancelling the item to come, and back, adding another. It waits in the
@@ -370,6 +374,24 @@ Public Class NewRowDataGridView
             MyBase.OnUserAddedRow(e)
         End If
     End Sub
+
+    ''' <summary>
+    ''' A move to another cell of the row whose item is being added, its cell not being edited,
+    ''' keeps the item, as .NET's grid does: Mono's cancelled it and removed its row, then entered
+    ''' the cell of that row (an error, and the grid was left broken). Its step onto the cell is
+    ''' then no step onto the new row.
+    ''' </summary>
+    Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+        withinRow = rowIndex = CurrentCellAddress.Y AndAlso rowIndex = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso CBool(newRowEditing.GetValue(Me))
+        If Not withinRow Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        newRowEditing.SetValue(Me, False)
+        Try
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Finally
+            newRowEditing.SetValue(Me, True)
+            withinRow = False
+        End Try
+    End Function
 
     ''' <summary>
     ''' Mono's grid keeps the current cell's old address when a row before it is removed (a blank

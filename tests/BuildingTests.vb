@@ -206,11 +206,11 @@ Public Class BuildingTests
         Return DoubleClick(screen, screen.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) pkttp.Equals(r.Cells(1).Value)).Index)
     End Function
 
-    ''' <summary>Double-clicks the schedule's row as the mouse does; returns frm_ttp_edit, which opens.</summary>
-    Private Shared Function DoubleClick(screen As frm_building, row As Integer) As frm_ttp_edit
-        ClickRow(screen.DataGridView2, row)
+    ''' <summary>Double-clicks the schedule's row (in the column) as the mouse does; returns frm_ttp_edit, which opens.</summary>
+    Private Shared Function DoubleClick(screen As frm_building, row As Integer, Optional column As Integer = 0) As frm_ttp_edit
+        ClickRow(screen.DataGridView2, row, column)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(0, row)})
+            Invoke(screen.DataGridView2, {New DataGridViewCellEventArgs(column, row)})
         Application.DoEvents()
         Return TestDb.Forms.frm_ttp_edit
     End Function
@@ -226,9 +226,9 @@ Public Class BuildingTests
         Return texts
     End Function
 
-    ''' <summary>Clicks the grid's cell (column 0) of the row as the mouse does; returns the row then current.</summary>
-    Private Shared Function ClickRow(grid As DataGridView, row As Integer) As DataGridViewRow
-        Dim cell = grid.GetCellDisplayRectangle(0, row, False)
+    ''' <summary>Clicks the grid's cell (column 0, or the one given) of the row as the mouse does; returns the row then current.</summary>
+    Private Shared Function ClickRow(grid As DataGridView, row As Integer, Optional column As Integer = 0) As DataGridViewRow
+        Dim cell = grid.GetCellDisplayRectangle(column, row, False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
         For Each handler In {"OnMouseDown", "OnMouseUp"}
             GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {e})
@@ -267,6 +267,23 @@ Public Class BuildingTests
         editor.Button2.PerformClick()
         screen.Contract_NumberTextBox.Focus()
         Assert.Equal("1", DoubleClick(screen, 2).FK2ContractsTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub A_click_on_another_cell_of_the_schedule_s_new_row_moves_there_and_its_double_click_adds_an_instalment()
+        db.Execute("INSERT INTO tblttp (FK2Contracts, Status, Description, Lock) VALUES (1, 'pending', 'rent', 'True')")
+        Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1")
+        screen.TabControl1.SelectedTab = screen.TabPage3
+        Application.DoEvents()
+        screen.DataGridView2.Focus()
+        ClickRow(screen.DataGridView2, 1)
+        ClickRow(screen.DataGridView2, 1, 4)
+        Assert.Equal(New Drawing.Point(4, 1), screen.DataGridView2.CurrentCellAddress)
+        Dim editor = DoubleClick(screen, 1, 4)
+        Assert.Equal("1", editor.FK2ContractsTextBox.Text)
+        editor.Button1.PerformClick()
+        Assert.Equal(2L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE FK2Contracts = 1"))
+        Assert.Equal(New Drawing.Point(0, 0), ClickRow(screen.DataGridView2, 0).DataGridView.CurrentCellAddress)
     End Sub
 
     <Fact>
