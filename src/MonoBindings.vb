@@ -350,7 +350,8 @@ End Class
 ''' leaves it: Mono's, stepping onto the new row, cancelled it (an item left by Enter or Tab was
 ''' lost and the program ended).
 ''' FixBindings does not bind it again after a refill: its cells are edited in place, and a rebind
-''' while one is edited empties a cell of the row then current.
+''' while one is edited empties a cell of the row then current. A grid with no new row (the
+''' company list) is one for its items committed (see DropSecondRow).
 ''' </summary>
 Public Class NewRowDataGridView
     Inherits DataGridView

@@ -27,7 +27,7 @@ Partial Class frm_company_info
         Me.AddNewToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.CompanynameTextBox = New System.Windows.Forms.TextBox()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New NewRowDataGridView()
         Me.CompanynameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.SyvatiadbDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TblcompanyinfoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()

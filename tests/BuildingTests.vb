@@ -71,6 +71,20 @@ Public Class BuildingTests
     End Sub
 
     <Fact>
+    Public Sub Companies_added_show_once_each_in_the_company_list()
+        main.CompaniesToolStripMenuItem.PerformClick()
+        Dim companies = TestDb.Forms.frm_company_info
+        For Each name In {"Gamma", "Delta"}
+            companies.AddNewToolStripButton.PerformClick()
+            companies.CompanynameTextBox.Text = name
+            companies.SaveToolStripButton.PerformClick()
+            Application.DoEvents()
+        Next
+        Assert.Equal({"Alpha", "Beta", "Gamma", "Delta"}, ColumnValues(companies.DataGridView1, 0))
+        Assert.Equal(2L, db.Scalar("SELECT COUNT(*) FROM tblcompanyinfo WHERE Companyname IN ('Gamma', 'Delta')"))
+    End Sub
+
+    <Fact>
     Public Sub A_double_click_on_a_node_shows_its_building_unit_contract_and_tenant()
         Dim screen = Open("Beta", "Block", "B1 Occupied", "C-2", "Mary")
         Assert.True(screen.MdiParent Is main)
