@@ -383,13 +383,13 @@ Public Class NewRowDataGridView
     ''' then no step onto the new row.
     ''' </summary>
     Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
-        withinRow = rowIndex = CurrentCellAddress.Y AndAlso rowIndex = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso CBool(newRowEditing.GetValue(Me))
-        If Not withinRow Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
-        newRowEditing.SetValue(Me, False)
+        Dim within = rowIndex = CurrentCellAddress.Y AndAlso rowIndex = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso CBool(newRowEditing.GetValue(Me))
+        If within Then newRowEditing.SetValue(Me, False)
+        withinRow = within
         Try
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         Finally
-            newRowEditing.SetValue(Me, True)
+            If within Then newRowEditing.SetValue(Me, True)
             withinRow = False
         End Try
     End Function

@@ -258,13 +258,19 @@ Public Class BuildingTests
         Assert.False(screen.Button3.Enabled)
     End Sub
 
-    <Fact>
-    Public Sub A_double_click_on_the_schedule_s_new_row_adds_an_instalment_to_the_contract()
+    ''' <summary>Opens contract C-1, with one instalment (rent), on its schedule, the grid focused.</summary>
+    Private Function OpenSchedule() As frm_building
         db.Execute("INSERT INTO tblttp (FK2Contracts, Status, Description, Lock) VALUES (1, 'pending', 'rent', 'True')")
         Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1")
         screen.TabControl1.SelectedTab = screen.TabPage3
         Application.DoEvents()
         screen.DataGridView2.Focus()
+        Return screen
+    End Function
+
+    <Fact>
+    Public Sub A_double_click_on_the_schedule_s_new_row_adds_an_instalment_to_the_contract()
+        Dim screen = OpenSchedule()
         Dim editor = DoubleClick(screen, 1)
         ' The cursor leaves the due date as it was shown (none given).
         editor.DuedateDateTimePicker.Focus()
@@ -285,11 +291,7 @@ Public Class BuildingTests
 
     <Fact>
     Public Sub A_click_on_another_cell_of_the_schedule_s_new_row_moves_there_and_its_double_click_adds_an_instalment()
-        db.Execute("INSERT INTO tblttp (FK2Contracts, Status, Description, Lock) VALUES (1, 'pending', 'rent', 'True')")
-        Dim screen = Open("Alpha", "Tower", "A1 Occupied", "C-1")
-        screen.TabControl1.SelectedTab = screen.TabPage3
-        Application.DoEvents()
-        screen.DataGridView2.Focus()
+        Dim screen = OpenSchedule()
         ClickRow(screen.DataGridView2, 1)
         ClickRow(screen.DataGridView2, 1, 4)
         Assert.Equal(New Drawing.Point(4, 1), screen.DataGridView2.CurrentCellAddress)
@@ -297,7 +299,8 @@ Public Class BuildingTests
         Assert.Equal("1", editor.FK2ContractsTextBox.Text)
         editor.Button1.PerformClick()
         Assert.Equal(2L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE FK2Contracts = 1"))
-        Assert.Equal(New Drawing.Point(0, 0), ClickRow(screen.DataGridView2, 0).DataGridView.CurrentCellAddress)
+        ClickRow(screen.DataGridView2, 0)
+        Assert.Equal(New Drawing.Point(0, 0), screen.DataGridView2.CurrentCellAddress)
     End Sub
 
     <Fact>
