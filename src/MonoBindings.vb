@@ -54,8 +54,8 @@ Friend Module MonoBindings
     ''' their list changes, makes a pick from a combo box's list show the item picked and a combo box
     ''' select the item at its list's position after the list changes, makes bound controls show
     ''' nothing when their list is empty (their binding sources raise CurrentChanged when a refill
-    ''' empties it), and binds its grids again after a refill; a picture box's
-    ''' address is given with this system's separator (and not written back), its image loaded at
+    ''' empties it), and binds its grids again after a refill; a picture box's (also in a
+    ''' DataRepeater's item) address is given with this system's separator (and not written back), its image loaded at
     ''' once; a form's date pickers hold one time.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
@@ -64,11 +64,7 @@ Friend Module MonoBindings
         For Each b As Binding In control.DataBindings
             b.FormattingEnabled = True
             AddHandler b.Parse, AddressOf EmptyIsNull
-            If b.PropertyName = "ImageLocation" Then
-                AddHandler b.Format, AddressOf LocalPath
-                b.DataSourceUpdateMode = DataSourceUpdateMode.Never
-                CType(b.Control, PictureBox).WaitOnLoad = True
-            End If
+            If b.PropertyName = "ImageLocation" Then ShowPicture(b)
             Dim source = TryCast(b.DataSource, BindingSource)
             If source IsNot Nothing Then
                 RemoveHandler source.ListChanged, AddressOf FollowNewRow
@@ -88,6 +84,10 @@ Friend Module MonoBindings
             If CType(control, ComboBox).DataSource IsNot Nothing Then FollowPosition(control)
         End If
         If TypeOf control Is DataGridView AndAlso Not TypeOf control Is NewRowDataGridView Then RebindOnReset(control)
+        If TypeOf control Is Microsoft.VisualBasic.PowerPacks.DataRepeater Then
+            RemoveHandler CType(control, Microsoft.VisualBasic.PowerPacks.DataRepeater).ItemCloned, AddressOf ShowPictures
+            AddHandler CType(control, Microsoft.VisualBasic.PowerPacks.DataRepeater).ItemCloned, AddressOf ShowPictures
+        End If
         For Each child As Control In control.Controls
             FixBindings(child)
         Next
@@ -284,6 +284,20 @@ Friend Module MonoBindings
 
     Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+
+    ''' <summary>The picture box's address is given with this system's separator (and not written back), its image loaded at once.</summary>
+    Private Sub ShowPicture(ByVal b As Binding)
+        AddHandler b.Format, AddressOf LocalPath
+        b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        CType(b.Control, PictureBox).WaitOnLoad = True
+    End Sub
+
+    ''' <summary>A DataRepeater's item made: its picture boxes as the form's, before it is shown.</summary>
+    Private Sub ShowPictures(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.PowerPacks.DataRepeaterItemEventArgs)
+        For Each b In e.DataRepeaterItem.Controls.Cast(Of Control).SelectMany(Function(c) c.DataBindings.Cast(Of Binding)).Where(Function(p) p.PropertyName = "ImageLocation")
+            ShowPicture(b)
+        Next
     End Sub
 
     Private Sub LocalPath(ByVal sender As Object, ByVal e As ConvertEventArgs)

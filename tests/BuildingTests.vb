@@ -441,15 +441,22 @@ Public Class BuildingTests
     End Sub
 
     <Fact>
-    Public Sub The_building_s_image_shows_from_its_stored_address()
-        Using image As New Drawing.Bitmap(2, 2)
-            image.Save(Path.Combine("fil_img", "tower.png"), Drawing.Imaging.ImageFormat.Png)
-        End Using
-        db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES ('images', 0, ?, '', 'Buildings', 1)", ".\fil_img\tower.png")
+    Public Sub The_building_s_images_show_side_by_side_each_from_its_stored_address()
+        For Each side In {2, 3}
+            Using image As New Drawing.Bitmap(side, side)
+                image.Save(Path.Combine("fil_img", side & ".png"), Drawing.Imaging.ImageFormat.Png)
+            End Using
+            db.Execute("INSERT INTO tblfile_file (file_type, fk2unit, Address, location, file_kind, fk2key) VALUES ('images', 0, ?, '', 'Buildings', 1)", ".\fil_img\" & side & ".png")
+        Next
         Dim screen = Open("Alpha", "Tower")
-        Assert.Equal(New Drawing.Size(2, 2), screen.AddressPictureBox.Image.Size)
+        screen.TabControl2.SelectedTab = screen.TabPage5
+        Application.DoEvents()
+        Dim items = screen.Tblfile_imgDataRepeater.Controls.OfType(Of Microsoft.VisualBasic.PowerPacks.DataRepeaterItem).ToList()
+        Assert.Equal({"0 0 2", "1 198 3"}, items.Select(Function(i) i.ItemIndex & " " & (i.Left - items(0).Left) & " " & CType(i.Controls(0), PictureBox).Image.Width))
         screen.ToolStripButton14.PerformClick()
-        Assert.Equal(".\fil_img\tower.png", db.Scalar("SELECT Address FROM tblfile_file"))
+        Assert.Equal(".\fil_img\2.png", db.Scalar("SELECT Address FROM tblfile_file"))
+        screen.Button4.PerformClick()
+        Assert.Empty(screen.Tblfile_imgDataRepeater.Controls.OfType(Of Microsoft.VisualBasic.PowerPacks.DataRepeaterItem))
     End Sub
     <Fact>
     Public Sub A_click_on_a_units_file_selects_it()
