@@ -55,7 +55,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         ''' <summary>Shows one item for each record of the list, in place of those shown.</summary>
         Private Sub ShowItems()
-            For Each shown In Controls.Cast(Of Control).ToList()
+            For Each shown In Controls.OfType(Of DataRepeaterItem).ToList()
                 shown.Dispose()
             Next
             Dim size = ItemTemplate.Size
