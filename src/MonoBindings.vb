@@ -55,8 +55,8 @@ Friend Module MonoBindings
     ''' select the item at its list's position after the list changes, makes bound controls show
     ''' nothing when their list is empty (their binding sources raise CurrentChanged when a refill
     ''' empties it), and binds its grids again after a refill; a picture box's (also in a
-    ''' DataRepeater's item) address is given with this system's separator (and not written back), its image loaded at
-    ''' once; a form's date pickers hold one time.
+    ''' DataRepeater's item) address is given with this system's separator (and not written back),
+    ''' its image loaded at once; a form's date pickers hold one time.
     ''' </summary>
     Friend Sub FixBindings(ByVal control As Control)
         If TypeOf control Is Form Then madeAt = Now
@@ -286,7 +286,10 @@ Friend Module MonoBindings
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
-    ''' <summary>The picture box's address is given with this system's separator (and not written back), its image loaded at once.</summary>
+    ''' <summary>
+    ''' The picture box's address is given with this system's separator (and not written back), its
+    ''' image loaded at once.
+    ''' </summary>
     Private Sub ShowPicture(ByVal b As Binding)
         AddHandler b.Format, AddressOf LocalPath
         b.DataSourceUpdateMode = DataSourceUpdateMode.Never
