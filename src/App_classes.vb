@@ -195,6 +195,7 @@ Public Class App_classes
             Next
 
         Next
+        treeviewsaver.Connection.Close()
         Return ""
     End Function
     ''' <summary>

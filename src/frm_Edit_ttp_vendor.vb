@@ -87,7 +87,7 @@ Public Class frm_Edit_ttp_vendor
 
                 ' This insert goes straight to the database and is not part of the UpdateAll call
                 ' further down.
-                tblpaymenttrackTableAdapter.Insert(PayAmount, paymetType, [const], 1, Now, property_num, shortint, "", CInt(ContractIDComboBox.SelectedValue), 1, "1", "cash", "")
+                tblpaymenttrackTableAdapter.Insert(PayAmount, paymetType, [const], 1, pay_date, property_num, shortint, "", CInt(ContractIDComboBox.SelectedValue), 1, "1", "cash", "")
 
                 'End of payment track 
                 '' update editing status 
@@ -132,11 +132,11 @@ Public Class frm_Edit_ttp_vendor
                 tblttpTableAdapter.Insert(CInt(Me.ContractIDComboBox.SelectedValue), CDate(Me.Due_paidDateTimePicker.Value), CDec(payy), stat, ordnumm, Action_d, ttp, "", "", "True", "", "No")
             End If
 
-            'update editing status
+            'update editing status: a paid entry stays locked
             Dim row2 As syvatiadbDataSet.tblvendoraccountttpRow
             row2 = CType(CType(Me.TblvendoraccountttpBindingSource.Current, DataRowView).Row, syvatiadbDataSet.tblvendoraccountttpRow)
             row2.BeginEdit()
-            row2.venordlock = CType(True, String)
+            row2.venordlock = CType(Me.Payment_StatusComboBox.Text <> "paid", String)
             row2.EndEdit()
             Me.TblvendoraccountttpTableAdapter.Update(syvatiadbDataSet.tblvendoraccountttp)
 

@@ -58,6 +58,7 @@ Partial Public Class frm_building
         Dim ss As OpenFileDialog
         ss = New OpenFileDialog
         ss.InitialDirectory = "C:\My Documents"
+        ss.RestoreDirectory = True
 
         ss.ShowDialog()
         strSourceFile = ss.FileName
@@ -143,6 +144,7 @@ Partial Public Class frm_building
         Dim ss As OpenFileDialog
         ss = New OpenFileDialog
         ss.InitialDirectory = "C:\My Documents"
+        ss.RestoreDirectory = True
 
         ss.ShowDialog()
 
@@ -250,7 +252,7 @@ Partial Public Class frm_building
             last_insert = tbls.Rows(0)("maxunit")
             Me.Tbl_unitsTableAdapter.Fill(Me.SyvatiadbDataSet.tbl_units)
             ' The filter leaves only the new unit in the binding source, so Current is that row;
-            ' the filter stays in place after the final reload.
+            ' the filter stays in place after the final reload, until showselected shows a unit.
             Me.Tbl_unitsBindingSource.Filter = "pkunits = " & last_insert
             Dim unitrow As tbl_unitsRow
             unitrow = CType(Tbl_unitsBindingSource.Current, DataRowView).Row
@@ -277,6 +279,8 @@ Partial Public Class frm_building
         Me.Tblfile_imgTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_img)
         Me.TblttpBindingSource.Filter = "FK2Contracts= " & frm_masterv1.last_select_contract
         Me.TblbuildingsBindingSource.Position = Me.TblbuildingsBindingSource.Find("ID", Val(frm_masterv1.last_select_building))
+        ' A unit added on this screen leaves the units filtered to it alone (ToolStripButton13).
+        Me.Tbl_unitsBindingSource.RemoveFilter()
         Me.Tbl_unitsBindingSource.Position = Me.Tbl_unitsBindingSource.Find("pkunits", Val(frm_masterv1.last_select_Unit))
         If Me.Tbl_contractBindingSource.Current IsNot Nothing Then
             Me.TbltenantsBindingSource.Position = Me.TbltenantsBindingSource.Find("Pktenants", Me.Tbl_contractBindingSource.Current("fK2Custmer"))

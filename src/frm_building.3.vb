@@ -91,8 +91,9 @@ Partial Public Class frm_building
                 st = ttp.GetDataBypending(PKcontractTextBox.Text)
                 If st.Rows.Count <> 0 Then
                     MsgBox("You can not close the contract because till you have pending payment please solve this issue")
-                    ' Skips the unit and tenant changes but still falls through to UpdateAll
-                    ' below, so other edits on the form are saved.
+                    ' Keeps the status saved and skips the unit and tenant changes, but still
+                    ' falls through to UpdateAll below, so other edits on the form are saved.
+                    x("Status") = x("Status", DataRowVersion.Original)
                     GoTo 10
                 End If
 
@@ -169,6 +170,11 @@ Partial Public Class frm_building
             k = prop.Rows(0).Item("PropertyID")
             l = x1.fk2unit
             Dim mytype As String = Me.Type_of_termComboBox.SelectedItem
+            ' With no term type no period ends, so nothing is generated.
+            If mytype = "" Then
+                MsgBox("you should select type of term before recurring the payment")
+                Exit Sub
+            End If
 10:
 
             ' Dim without an initializer does not reset the value when GoTo 10 jumps back above
@@ -181,10 +187,10 @@ Partial Public Class frm_building
             If nocycle = 1 Then
                 Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
                 ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "", "", "True", "", "Yes")
-                If OtherCostsTextBox.Text <> 0 Then
+                If Val(OtherCostsTextBox.Text) <> 0 Then
                     ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, OtherCostsTextBox.Text, "pending", xxx, "Other Fees", "T", "", "", "True", "", "Yes")
                 End If
-                If InsuranceTextBox.Text <> 0 Then
+                If Val(InsuranceTextBox.Text) <> 0 Then
                     ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, InsuranceTextBox.Text, "pending", xxx, "Insurance Fee", "T", "", "", "True", "", "Yes")
                     ' Insurance is booked twice: as pending on the start date and as
                     ' "Payable_from" on the end date.
@@ -395,6 +401,7 @@ Partial Public Class frm_building
         Dim x, currentdir As String
         Dim openfile As New OpenFileDialog
         openfile.InitialDirectory = "C:\My Documents"
+        openfile.RestoreDirectory = True
         openfile.ShowDialog()
         x = openfile.FileName
         currentdir = openfile.SafeFileName
@@ -418,10 +425,10 @@ Partial Public Class frm_building
         Dim fch As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
         Dim fch_tbl As syvatiadbDataSet.tbl_unitsDataTable
         fch_tbl = fch.GetDataBymaxunit
-        ' A unit not yet saved has a negative key, so the attachment is linked to the highest
-        ' saved unit key instead.
+        ' A unit not yet saved has a negative key; its files are added once it is saved.
         If unitrow.pkunits < 0 Then
-            mymax = fch_tbl.Rows(0).Item("max_pkunits")
+            MsgBox("Save the unit before adding its files")
+            Exit Sub
         End If
         ' The stored path is relative, so opening it later resolves against the current directory
         ' at that time.
@@ -434,6 +441,7 @@ Partial Public Class frm_building
         Dim x, currentdir As String
         Dim openfile As New OpenFileDialog
         openfile.InitialDirectory = "C:\My Documents"
+        openfile.RestoreDirectory = True
         openfile.ShowDialog()
         x = openfile.FileName
         currentdir = openfile.SafeFileName
@@ -455,7 +463,8 @@ Partial Public Class frm_building
         Dim fch_tbl As syvatiadbDataSet.tbl_unitsDataTable
         fch_tbl = fch.GetDataBymaxunit
         If unitrow.pkunits < 0 Then
-            mymax = fch_tbl.Rows(0).Item("max_pkunits")
+            MsgBox("Save the unit before adding its files")
+            Exit Sub
         End If
         adp.Insert("files", 0, ".\fil_img\" & currentdir, "", "units", mymax)
         Tblfile_fileTableAdapter.Fill(SyvatiadbDataSet.tblfile_file)
@@ -493,6 +502,7 @@ Partial Public Class frm_building
     Private Sub attachfile(ByVal file_type As String, ByVal file_kind As String, ByVal key As Object)
         Dim openfile As New OpenFileDialog
         openfile.InitialDirectory = "C:\My Documents"
+        openfile.RestoreDirectory = True
         openfile.ShowDialog()
         If openfile.SafeFileName = "" Then Exit Sub
         If Not System.IO.File.Exists(IO.Directory.GetCurrentDirectory() & "/fil_img/" & openfile.SafeFileName) Then

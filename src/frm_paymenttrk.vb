@@ -1,5 +1,5 @@
 Public Class frm_paymenttrk
-    Public arr(20, 20) As String
+    Public arr(4, 10000) As String
     Private Sub Tbl_paymenttrackBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -10,8 +10,8 @@ Public Class frm_paymenttrk
     End Sub
 
     Private Sub TreeView1_AfterCollapse(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterCollapse
-        ' Node Name is parsed as an integer and, with the node Level, indexes arr, so both must
-        ' fall within 0 to 20. A non-numeric Name throws.
+        ' Node Name is parsed as an integer and, with the node Level, indexes arr, so the key must
+        ' fall within 0 to 10000, as in the main window. A non-numeric Name throws.
         If ClearingNodes() Then Exit Sub
         arr(e.Node.Level, CInt(e.Node.Name)) = "No"
     End Sub
@@ -40,12 +40,13 @@ Public Class frm_paymenttrk
         Dim totalrows = Payment_TrkDataGridView.SelectedRows.Count
         For Each row In Payment_TrkDataGridView.SelectedRows
             ' Each selected row is deleted by its hidden pkrep key, one adapter call per row. The
-            ' tree is rebuilt afterwards.
+            ' payments and the tree are reloaded afterwards.
             Dim deleterep As Integer = row.cells("pkrep").value
             Dim deletepaymentmodal As New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter()
             deletepaymentmodal.Delete(deleterep)
 
         Next
+        Payment_TrkTableAdapter.Fill(SyvatiadbDataSet.payment_Trk)
         App_classes.treeviewupdatepayment()
     End Sub
 End Class

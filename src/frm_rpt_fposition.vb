@@ -6,9 +6,9 @@ Public Class frm_rpt_fposition
 
         Me.qry_fpositionTableAdapter.Fill(Me.syvatiadbDataSet.qry_fposition)
         If frm_rpt_filters.durationfilter = 1 Then
-            ' Both bounds are exclusive and keep the picked time of day; the invariant MM/dd/yyyy
-            ' form is what #...# date literals in filter expressions need.
-            Dim filterText As String = "Payment_Date> #" + frm_rpt_filters.startdate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) + "#  And Payment_Date < #" + frm_rpt_filters.enddate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) + "#"
+            ' The whole days from startdate to enddate, whatever time of day the pickers hold; the
+            ' invariant MM/dd/yyyy form is what #...# date literals in filter expressions need.
+            Dim filterText As String = "Payment_Date >= #" + frm_rpt_filters.startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "#  And Payment_Date < #" + frm_rpt_filters.enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "#"
             qry_fpositionBindingSource.Filter = filterText
         Else
             qry_fpositionBindingSource.Filter = Nothing

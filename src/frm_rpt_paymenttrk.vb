@@ -5,10 +5,10 @@
 Public Class frm_rpt_paymenttrk
 
     ''' <summary>
-    ''' Holds expand state, "Yes" or "No", indexed by node level and node Name. Both must fall in 0
-    ''' to 20, and Name must convert to an integer.
+    ''' Holds expand state, "Yes" or "No", indexed by node level and node Name, as the main window's
+    ''' does. Name must convert to an integer.
     ''' </summary>
-    Public arr(20, 20) As String
+    Public arr(4, 10000) As String
     ''' <summary>
     ''' "0" means filter by the two date pickers, "1" means all time. It is a String compared with
     ''' numbers, so VB converts it on each test.
@@ -107,12 +107,12 @@ Public Class frm_rpt_paymenttrk
 
                     startdate = DateTimePicker1.Value
                     enddate = DateTimePicker2.Value
-                    ' Both bounds are strict, so rows dated exactly at the start or end picker
-                    ' value are left out. The node filter and this range are joined with And, so a
-                    ' row must pass both.
-                    Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                    ' The range holds the whole days from the start to the end picker's date, in the
+                    ' invariant form that #...# literals need. The node filter and this range are
+                    ' joined with And, so a row must pass both.
+                    Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                     If Not Filter1 = Nothing Then
-                        Me.Payment_TrkBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                        Me.Payment_TrkBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                     Else
                         Me.Payment_TrkBindingSource.Filter = (filterdate1)
                     End If
@@ -174,9 +174,9 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.Duereport.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.Duereport.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.Duereport.Filter = (filterdate1)
                 End If
@@ -224,9 +224,9 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.qry_fpositionBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.qry_fpositionBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.qry_fpositionBindingSource.Filter = (filterdate1)
                 End If
@@ -274,9 +274,9 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.qry_fpositionBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.qry_fpositionBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.qry_fpositionBindingSource.Filter = (filterdate1)
                 End If
@@ -326,19 +326,19 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
                     ' Revenue accrued is the dues report limited to rows whose Status is
                     ' 'Pending'.
-                    Me.Duereport.Filter = (Filter1 & "And ( " & filterdate1 & ")" & "And Status='Pending'")
+                    Me.Duereport.Filter = (Filter1 & " And ( " & filterdate1 & ")" & " And Status='Pending'")
                 Else
-                    Me.Duereport.Filter = (filterdate1 & "And Status='Pending'")
+                    Me.Duereport.Filter = (filterdate1 & " And Status='Pending'")
                 End If
 
 
             Else
 
-                Me.Duereport.Filter = (Filter1 & "And Status='Pending'")
+                Me.Duereport.Filter = (Filter1 & " And Status='Pending'")
 
             End If
 
@@ -365,7 +365,7 @@ Public Class frm_rpt_paymenttrk
         End If
 
         If ComboBox1.Text = "Expenses acurred" Then
-
+            Lastclick = "due"
             filterdate = "Due_paid"
 
             Payment_TrkBindingSource.Filter = ""
@@ -379,8 +379,8 @@ Public Class frm_rpt_paymenttrk
 
             End Select
 
-            ' Expenses accrued sets no Lastclick of its own. It keeps the node filter only after a
-            ' dues click, whose PropertyID, fkcompany and pkunits columns it shares.
+            ' Expenses accrued shares the dues reports' PropertyID, fkcompany and pkunits columns,
+            ' so it sets their Lastclick above and keeps the node filter just built.
             If Not Lastclick = "due" Then
                 Filter1 = ""
 
@@ -397,9 +397,9 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.Expenses_accureBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.Expenses_accureBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.Expenses_accureBindingSource.Filter = (filterdate1)
                 End If
@@ -407,8 +407,8 @@ Public Class frm_rpt_paymenttrk
 
             Else
 
-                ' In all-time mode expenses show every row, and the node filter is dropped.
-                Me.Expenses_accureBindingSource.Filter = ("")
+                ' In all-time mode only the node filter applies.
+                Me.Expenses_accureBindingSource.Filter = (Filter1)
 
             End If
 
@@ -470,9 +470,9 @@ Public Class frm_rpt_paymenttrk
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
 
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.Payment_TrkBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.Payment_TrkBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.Payment_TrkBindingSource.Filter = (filterdate1)
                 End If
@@ -516,9 +516,9 @@ Public Class frm_rpt_paymenttrk
 
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.Duereport.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.Duereport.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.Duereport.Filter = (filterdate1)
                 End If
@@ -563,11 +563,11 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
 
 
                 If Not Filter1 = Nothing Then
-                    Me.qry_fpositionBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.qry_fpositionBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.qry_fpositionBindingSource.Filter = (filterdate1)
                 End If
@@ -605,11 +605,11 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
 
 
                 If Not Filter1 = Nothing Then
-                    Me.qry_fpositionBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.qry_fpositionBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.qry_fpositionBindingSource.Filter = (filterdate1)
                 End If
@@ -650,11 +650,11 @@ Public Class frm_rpt_paymenttrk
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
 
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.Duereport.Filter = (Filter1 & "And ( " & filterdate1 & ")" & "And Status='Pending'")
+                    Me.Duereport.Filter = (Filter1 & " And ( " & filterdate1 & ")" & " And Status='Pending'")
                 Else
-                    Me.Duereport.Filter = (filterdate1 & "And Status='Pending'")
+                    Me.Duereport.Filter = (filterdate1 & " And Status='Pending'")
                 End If
 
 
@@ -701,9 +701,9 @@ Public Class frm_rpt_paymenttrk
             If durationfilter = 0 Then
                 startdate = DateTimePicker1.Value
                 enddate = DateTimePicker2.Value
-                Dim filterdate1 As String = filterdate & "> #" & startdate & "#  And " & filterdate & " <  #" & enddate & "#"
+                Dim filterdate1 As String = filterdate & " >= #" & startdate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#  And " & filterdate & " <  #" & enddate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 If Not Filter1 = Nothing Then
-                    Me.Expenses_accureBindingSource.Filter = (Filter1 & "And ( " & filterdate1 & ")")
+                    Me.Expenses_accureBindingSource.Filter = (Filter1 & " And ( " & filterdate1 & ")")
                 Else
                     Me.Expenses_accureBindingSource.Filter = (filterdate1)
                 End If

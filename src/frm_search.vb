@@ -92,8 +92,8 @@ Public Class frm_search
             Handles Qry_searchDataGridView.CellDoubleClick
         seacher = 1
 
-        ' Any error, such as no tree row for the key at Rows(0), jumps to err, skips the reset
-        ' below, and leaves seacher at 1.
+        ' Any error, such as no tree row for the key at Rows(0), jumps to err, which resets
+        ' seacher too.
         On Error GoTo err
 
         Dim dttreeTableAdapter As New syvatiadbDataSetTableAdapters.tbl_treeviewTableAdapter
@@ -144,14 +144,16 @@ Public Class frm_search
         Dim thisNode = FindNode(frm_masterv1.TreeView1.Nodes, pk)
 
         ' Clearing first makes the next assignment a change even when the same node is already
-        ' selected.
-        frm_masterv1.TreeView1.SelectedNode = Nothing
-        frm_masterv1.TreeView1.SelectedNode = thisNode
+        ' selected. A column with no node leaves the selection as it is.
+        If thisNode IsNot Nothing Then
+            frm_masterv1.TreeView1.SelectedNode = Nothing
+            frm_masterv1.TreeView1.SelectedNode = thisNode
+        End If
 
         seacher = 0
 
 err:
-
+        seacher = 0
     End Sub
 
 End Class

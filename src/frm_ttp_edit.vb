@@ -190,9 +190,6 @@ Public Class frm_ttp_edit
         ttprow.ContractItem = "No"
         ttprow.EndEdit()
 
-        ' The row is saved here, before the date check. Leaving early below skips the payment
-        ' entry, the schedule refresh and the renewal check.
-        Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
         Dim ta As New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter
 
         If (oldstatus = "pending" Or oldstatus = "" Or oldstatus = "Payable_from") And (Newstatus = "paid" Or (Newstatus = "insurance_return")) Then
@@ -240,10 +237,12 @@ Public Class frm_ttp_edit
             Dim tad = taunit2.GetDataByunitkey(CInt(unitid))
             description = paymentdescription & "  contract Number  " & tacontdr.Rows(0)("Contract_Number")
             PropertyID = CInt(tad.Rows(0)("PropertyID"))
-            ta.Insert(paymentvalue, Incomes_Expenses, description, 1, Now, PropertyID, unitid, "", CInt(Me.FK2ContractsTextBox.Text), 1, "1", Me.ComboBox1.SelectedText, Me.TextBox1.Text)
+            ta.Insert(paymentvalue, Incomes_Expenses, description, 1, paymentdate, PropertyID, unitid, "", CInt(Me.FK2ContractsTextBox.Text), 1, "1", Me.ComboBox1.Text, Me.TextBox1.Text)
             Me.Button2.Text = "Close"
         End If
-      
+        ' The row is saved here, after the date check: leaving early above saves nothing, so the
+        ' paid status waits for its payment date, and a paid row is saved locked.
+        Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
         frm_building.TblttpTableAdapter.FillBycontractID(frm_building.SyvatiadbDataSet.tblttp, CInt(Me.FK2ContractsTextBox.Text))
         Me.TblttpBindingSource.EndEdit()
         Dim tta As New syvatiadbDataSetTableAdapters.tblttpTableAdapter

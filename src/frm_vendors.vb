@@ -81,7 +81,8 @@ Public Class frm_vendors
 
     Private Sub VendordsDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VendordsDataGridView.CellDoubleClick
         ' The placeholder row opens the edit form in add mode. A real row puts its hidden key into
-        ' sn.
+        ' sn. A double-click on a header opens nothing.
+        If e.RowIndex < 0 Then Exit Sub
         If VendordsDataGridView.CurrentRow.IsNewRow Then
             ' No key of an order opened before: the edit form shows the new order alone.
             Me.sn = 0
@@ -105,6 +106,7 @@ Public Class frm_vendors
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim fid As New OpenFileDialog
         fid.InitialDirectory = "C:\My Documents" '<----- starting folder visible 
+        fid.RestoreDirectory = True
         If fid.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim fpath As String = fid.FileName
         Dim fname As String = fid.SafeFileName
@@ -121,10 +123,11 @@ Public Class frm_vendors
         Dim tblbuildings As New syvatiadbDataSetTableAdapters.tblbuildingsTableAdapter
         Dim Tblcontract2 As syvatiadbDataSet.tblbuildingsDataTable
         Tblcontract2 = tblbuildings.GetmaxID()
-        ' A negative key marks a vendor row not yet written to the database. In that case FK1key
-        ' takes MAX_ID from GetmaxID instead.
+        ' A negative key marks a vendor row not yet written to the database: its files are added
+        ' once it is saved.
         If Tblvendors.pk_tblvendors < 0 Then
-            FK1key = CInt(Tblcontract2.Rows(0).Item("MAX_ID"))
+            MsgBox("Save the vendor before adding its files")
+            Exit Sub
         End If
         ' The stored path is relative to the working directory, matching where FileCopy put the
         ' file.

@@ -12,9 +12,10 @@ Public Class tenant_dues
             status = selectedRow.ttpstatus
         End If
 
-        datedifference = DateAdd(DateInterval.Day, 3, Now())
+        ' The invariant MM/dd/yyyy form is what #...# date literals in filter expressions need.
+        datedifference = DateAdd(DateInterval.Day, 3, Now()).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
        
-        datenow = Now.ToString()
+        datenow = Now.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
 
         ' Both grids view one table through separate binding sources; this one keeps pending
         ' unpaid dues strictly between now and three days later.

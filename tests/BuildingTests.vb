@@ -148,9 +148,11 @@ Public Class BuildingTests
         screen.StatusComboBoxx.SelectedValue = 2
         Dim texts = TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick())
         Assert.Equal({"You can not close the contract because till you have pending payment please solve this issue"}, texts)
-        Assert.Equal({"Occupied", "2"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
+        Assert.Equal({"Occupied", "2", "9"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString, db.Scalar("SELECT Status FROM tbl_contract WHERE PKcontract = 4").ToString})
+        Assert.Equal(9, screen.StatusComboBoxx.SelectedValue)
 
         db.Execute("UPDATE tblttp SET Status = 'paid' WHERE FK2Contracts = 4")
+        screen.StatusComboBoxx.SelectedValue = 2
         screen.ToolStripButton28.PerformClick()
         Assert.Equal({"Under maintenace", "0"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
     End Sub
@@ -185,6 +187,17 @@ Public Class BuildingTests
                       "Insurance Fee Payable_from " & endDate, "Contract openning fee pending 2026-01-01",
                       "Rental fee payment pending " & secondRent, "Rental fee payment pending " & thirdRent}, Schedule(4))
         Assert.Equal({"Occupied", "1"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT Noofrenew FROM tbl_contract WHERE PKcontract = 4")})
+    End Sub
+    <Fact>
+    Public Sub Recurring_the_payment_needs_a_term_type_and_takes_empty_fees_for_none()
+        Dim screen = OpenNewActiveContract("", #2026-01-01#, #2026-03-01#)
+        Assert.Equal({"you should select type of term before recurring the payment"}, TestDb.Answering(Sub() screen.Button3.PerformClick()))
+        Assert.Empty(Schedule(4))
+        screen.Type_of_termComboBox.Text = "Monthly"
+        screen.OtherCostsTextBox.Text = ""
+        screen.InsuranceTextBox.Text = ""
+        screen.Button3.PerformClick()
+        Assert.Equal({"Rental fee payment pending 2026-01-01", "Contract openning fee pending 2026-01-01", "Rental fee payment pending 2026-02-01"}, Schedule(4))
     End Sub
     <Theory>
     <InlineData(False)>
@@ -229,12 +242,17 @@ Public Class BuildingTests
         Return TestDb.Forms.frm_ttp_edit
     End Function
 
-    ''' <summary>Sets the instalment paid (on the date, if any) and saves it; returns the messages shown.</summary>
-    Private Shared Function Pay(screen As frm_building, pkttp As Integer, paidOn As Date?) As List(Of String)
+    ''' <summary>Sets the instalment paid (on the date, if any, by the type picked, if any) and saves it; returns the messages shown.</summary>
+    Private Shared Function Pay(screen As frm_building, pkttp As Integer, paidOn As Date?, Optional paymentType As String = Nothing) As List(Of String)
         Dim editor = EditInstalment(screen, pkttp)
         editor.StatusComboBox.SelectedItem = "paid"
         editor.Payment_DateDateTimePicker.Checked = paidOn.HasValue
         If paidOn.HasValue Then editor.Payment_DateDateTimePicker.Value = paidOn.Value
+        If paymentType IsNot Nothing Then
+            editor.ComboBox1.Focus()
+            Pick(editor.ComboBox1, paymentType)
+            editor.TextBox1.Focus()
+        End If
         Dim texts = TestDb.Answering(Sub() editor.Button1.PerformClick())
         editor.Button2.PerformClick()
         Return texts
@@ -335,15 +353,16 @@ Public Class BuildingTests
         screen.Button3.PerformClick()
         Assert.Equal({"payment date is empty , please fill it before saving"}, Pay(screen, 6, Nothing))
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
-        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE Payment_Date IS NOT NULL"))
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblttp WHERE Payment_Date IS NOT NULL OR Status <> 'pending' AND PKTTP = 6"))
 
         Assert.Empty(Pay(screen, 1, #2026-01-05#))
-        Assert.Empty(Pay(screen, 4, #2026-01-06#))
+        Assert.Empty(Pay(screen, 4, #2026-01-06#, "Bank Transfer"))
         Dim track As New syvatiadbDataSet.tbl_paymenttrackDataTable
         Call New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter().Fill(track)
         Assert.Equal({"100 Incomes Rental fee payment  contract Number  C-4 1 2 4", "50 Expenses Insurance Fee  contract Number  C-4 1 2 4"},
                      track.Rows.Cast(Of DataRow).Select(Function(r) CStr(CInt(r("Cost")) & " " & r("Action_type") & " " & r("Action_Details") & " " & r("Cost_Center_ID") & " " & r("Subcost_center") & " " & r("contractID"))))
-        Assert.Equal("paid", db.Scalar("SELECT Status FROM tblttp WHERE PKTTP = 1"))
+        Assert.Equal({"paid False"}, {db.Scalar("SELECT Status || ' ' || Lock FROM tblttp WHERE PKTTP = 1")})
+        Assert.Equal({"2026-01-05 Cash", "2026-01-06 Bank Transfer"}, track.Rows.Cast(Of DataRow).Select(Function(r) CDate(r("Action_Date")).ToString("yyyy-MM-dd") & " " & r("PaymentType")))
     End Sub
 
     <Fact>
@@ -426,7 +445,7 @@ Public Class BuildingTests
         Assert.True(File.Exists(opened))
     End Sub
     <Fact>
-    Public Sub An_image_and_a_file_attached_to_a_new_unit_before_its_save_are_recorded_under_the_last_unit_key()
+    Public Sub An_image_and_a_file_are_attached_to_a_new_unit_once_it_is_saved()
         Using image As New Drawing.Bitmap(2, 2)
             image.Save(Path.Combine(db.Folder, "plan.png"), Drawing.Imaging.ImageFormat.Png)
         End Using
@@ -434,9 +453,12 @@ Public Class BuildingTests
         Dim screen = Open("Alpha", "Tower")
         screen.Button4.PerformClick()
         screen.Flat_NumberTextBox.Text = "A3"
+        Assert.Equal({"Save the unit before adding its files"}, TestDb.Answering(Sub() ClickOn(screen, "TabPage2,TabPage10", "Button6", Path.Combine(db.Folder, "plan.png"))))
+        Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tblfile_file"))
+        screen.ToolStripButton13.PerformClick()
         ClickOn(screen, "TabPage2,TabPage10", "Button6", Path.Combine(db.Folder, "plan.png"))
         ClickOn(screen, "TabPage2,TabPage11", "Button7", Path.Combine(db.Folder, "deed.txt"))
-        Assert.Equal({"images units 3 .\fil_img\plan.png", "files units 3 .\fil_img\deed.txt"},
+        Assert.Equal({"images units 4 .\fil_img\plan.png", "files units 4 .\fil_img\deed.txt"},
                      New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter().GetData().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("file_type") & " " & r("file_kind") & " " & r("fk2key") & " " & r("Address"))))
     End Sub
 

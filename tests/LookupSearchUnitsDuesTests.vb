@@ -151,6 +151,10 @@ Public Class SearchTests
         Assert.Equal("Beta\Block\B1 Occupied\C-2\O'Neil 50%", selected("TelantsNameDataGridViewTextBoxColumn"))
         Assert.Equal("3", main.last_select_Unit)
         Assert.Equal(0, screen.seacher)
+        ' A row header has no column: nothing is found, and the search no longer drives the tree.
+        screen.GetType().GetMethod("Qry_searchDataGridView_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(screen, {grid, New DataGridViewCellEventArgs(-1, 0)})
+        Assert.Equal(0, screen.seacher)
     End Sub
 End Class
 
@@ -279,7 +283,7 @@ Public Class TenantDuesTests
 
         Dim main = TestDb.Forms.frm_masterv1
         TestDb.Show(main)
-        main.TenantDuesToolStripMenuItem.PerformClick()
+        DayFirst(Sub() main.TenantDuesToolStripMenuItem.PerformClick())
         Dim screen = TestDb.Forms.tenant_dues
         Dim values = Function(grid As DataGridView) grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(1).Value)).ToArray
         Assert.Equal({101}, values(screen.Qry_tenant_duesDataGridView))

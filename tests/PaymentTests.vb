@@ -41,13 +41,23 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub The_expanded_company_stays_expanded_after_a_delete_rebuilds_the_tree()
+    Public Sub The_expanded_nodes_stay_expanded_after_a_delete_rebuilds_the_tree_also_for_keys_above_20()
+        db.Execute("INSERT INTO tblcompanyinfo VALUES (21, 'Gamma')")
+        db.Execute("INSERT INTO tblbuildings (ID, fkcompany, Property_name) VALUES (25, 21, 'Hall')")
+        db.Execute("INSERT INTO tbl_units (pkunits, PropertyID, Flat_Number) VALUES (40, 25, 'H1')")
         Dim screen = TestDb.Forms.frm_paymenttrk
         TestDb.Show(screen)
         screen.TreeView1.Nodes(1).Expand()
+        screen.TreeView1.Nodes(2).Expand()
+        screen.TreeView1.Nodes(2).Nodes(0).Expand()
         screen.Payment_TrkDataGridView.Rows(0).Selected = True
         screen.Button1.PerformClick()
-        Assert.True(screen.TreeView1.Nodes(1).IsExpanded)
+        Assert.True(screen.TreeView1.Nodes(1).IsExpanded AndAlso screen.TreeView1.Nodes(2).Nodes(0).IsExpanded)
+
+        Dim reports = TestDb.Forms.frm_rpt_paymenttrk
+        TestDb.Show(reports)
+        reports.TreeView1.Nodes(2).Nodes(0).Expand()
+        Assert.Equal("Yes", reports.arr(1, 25))
     End Sub
 
     ''' <summary>Runs a report of the report screen for a tree node; returns what its viewer shows.</summary>
@@ -64,7 +74,7 @@ Public Class PaymentTests
     <InlineData("Financial_position", 1, 1, 1)>
     <InlineData("Summary_Financial_position", 1, 1, 1)>
     <InlineData("Revenue acurred", 1, 1, 0)>
-    <InlineData("Expenses acurred", 2, 1, 1)>
+    <InlineData("Expenses acurred", 1, 1, 0)>
     Public Sub Each_report_shows_its_rows_for_a_node_and_a_date_range(name As String, allTime As Integer, inRange As Integer, otherCompanyInRange As Integer)
         Dim screen = TestDb.Forms.frm_rpt_paymenttrk
         TestDb.Show(screen)
@@ -75,7 +85,9 @@ Public Class PaymentTests
         screen.CheckBox1.Checked = False
         screen.DateTimePicker1.Value = #2026-01-05#
         screen.DateTimePicker2.Value = #2026-05-05#
-        Assert.Equal(inRange, Report(screen, name, alpha).Count)
-        Assert.Equal(otherCompanyInRange, Report(screen, name, screen.TreeView1.Nodes(1)).Count)
+        DayFirst(Sub()
+                     Assert.Equal(inRange, Report(screen, name, alpha).Count)
+                     Assert.Equal(otherCompanyInRange, Report(screen, name, screen.TreeView1.Nodes(1)).Count)
+                 End Sub)
     End Sub
 End Class

@@ -18,15 +18,15 @@ Public Class ReportFilterTests
     End Sub
 
     ''' <summary>
-    ''' Opens the filters from the menu item, runs them for 2026-01-10..2026-04-01 (or the whole
-    ''' period) and returns the viewer of the report screen that opened.
+    ''' Opens the filters from the menu item, runs them for the days 2026-01-10..2026-03-01 picked at
+    ''' a time of day (or the whole period) and returns the viewer of the report screen that opened.
     ''' </summary>
     Private Function Run(item As ToolStripMenuItem, report As String, wholePeriod As Boolean) As Microsoft.Reporting.WinForms.ReportViewer
         item.PerformClick()
         Dim filters = TestDb.Forms.frm_rpt_filters
         filters.CheckBox1.Checked = wholePeriod
-        filters.DateTimePicker1.Value = #2026-01-10#
-        filters.DateTimePicker2.Value = #2026-04-01#
+        filters.DateTimePicker1.Value = #2026-01-10 13:30#
+        filters.DateTimePicker2.Value = #2026-03-01 09:15#
         filters.Button1.PerformClick()
         Application.DoEvents()
         Assert.Equal(0, CInt(filters.durationfilter))
@@ -39,7 +39,7 @@ Public Class ReportFilterTests
     <InlineData("Financial position", "frm_rpt_fposition", "syvatia.rpt_f_postion.rdlc", 1, 2)>
     <InlineData("Summary financial position", "frm_rpt_sfposition", "syvatia.Srpt_f_postion.rdlc", 1, 2)>
     <InlineData("Tenant due dates", "frm_rpt_track_due", "syvatia.rpt_tracking_dues_c.rdlc", 2, 3)>
-    Public Sub Each_report_shows_the_rows_strictly_inside_the_range_or_the_whole_period(item As String, report As String, definition As String, inRange As Integer, whole As Integer)
+    Public Sub Each_report_shows_the_rows_of_the_days_in_the_range_or_the_whole_period(item As String, report As String, definition As String, inRange As Integer, whole As Integer)
         Dim menuItem = main.ReportsToolStripMenuItem.DropDownItems.Cast(Of ToolStripMenuItem).Single(Function(i) i.Text = item)
         Dim viewer = Run(menuItem, report, False)
         Assert.Equal(definition, viewer.LocalReport.ReportEmbeddedResource)

@@ -37,6 +37,17 @@ Friend Module UserInput
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(column).Value)
     End Function
 
+    ''' <summary>Runs the action with dates written day first (en-GB), as on such a machine.</summary>
+    Friend Sub DayFirst(action As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>Picks the day from the picker's drop-down calendar (the picker keeps its time of day).</summary>
     Friend Sub PickDate(picker As DateTimePicker, day As Date)
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance

@@ -146,15 +146,18 @@ Public Class VendorTests
     End Sub
 
     <Fact>
-    Public Sub A_file_attached_to_a_new_vendor_before_its_save_is_recorded_under_the_last_building_key()
+    Public Sub A_file_is_attached_to_a_new_vendor_once_it_is_saved()
         Dim chosen = Path.Combine(db.Folder, "terms.txt")
         File.WriteAllText(chosen, "terms")
         Directory.CreateDirectory(Path.Combine(db.Folder, "fil_img"))
         screen.ToolStripButton1.PerformClick()
         screen.VendornameTextBox.Text = "Bricks"
         screen.TabControl1.SelectedTab = screen.TabPage2
+        Assert.Equal({"Save the vendor before adding its files"}, TestDb.Answering(Sub() TestDb.Picking(Sub() screen.Button2.PerformClick(), chosen)))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblfile_file WHERE file_kind = 'vendors'"))
+        screen.Tbl_contractBindingNavigatorSaveItem.PerformClick()
         TestDb.Picking(Sub() screen.Button2.PerformClick(), chosen)
-        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblfile_file WHERE Address = '.\fil_img\terms.txt' AND file_kind = 'vendors' AND fk2key = 2"))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblfile_file WHERE Address = '.\fil_img\terms.txt' AND file_kind = 'vendors' AND fk2key = 3"))
     End Sub
 
     <Fact>
@@ -208,6 +211,11 @@ Public Class VendorTests
     Public Sub Paying_a_work_order_records_the_expense_but_not_without_its_action_date()
         db.Execute("UPDATE tblvendoraccountttp SET Action_Date = NULL WHERE Pk2vendoraccountttp = 1")
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
+        ' A double-click on a column's header (as .NET's grid raises it), an order's row current, opens no order.
+        screen.VendordsDataGridView.CurrentCell = screen.VendordsDataGridView.Rows(0).Cells(1)
+        screen.GetType().GetMethod("VendordsDataGridView_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(screen, {screen.VendordsDataGridView, New DataGridViewCellEventArgs(1, -1)})
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is frm_Edit_ttp_vendor)
         Dim edit = OpenWorkOrder(0)
         Assert.Equal("tap", edit.Action_DetailsTextBox.Text)
         Enter(edit.Payment_StatusComboBox, "SelectedItem", "paid")
@@ -218,10 +226,11 @@ Public Class VendorTests
         Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack"))
 
         Tick(edit.Action_DateDateTimePicker)
+        PickDate(edit.Action_DateDateTimePicker, #2026-04-20#)
         edit.Button1.PerformClick()
         Application.DoEvents()
-        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 30 AND Action_type = 'Expenses' AND Action_Details LIKE 'tap  contract Number  %' AND Cost_Center_ID = 1 AND Subcost_center = 1"))
-        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE Pk2vendoraccountttp = 1 AND payment_Status = 'paid' AND PaymentType = 'Cash' AND date(Action_Date) = ?", edit.Action_DateDateTimePicker.Value.ToString("yyyy-MM-dd")))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 30 AND Action_type = 'Expenses' AND Action_Details LIKE 'tap  contract Number  %' AND Cost_Center_ID = 1 AND Subcost_center = 1 AND date(Action_Date) = '2026-04-20'"))
+        Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tblvendoraccountttp WHERE Pk2vendoraccountttp = 1 AND payment_Status = 'paid' AND PaymentType = 'Cash' AND date(Action_Date) = '2026-04-20' AND venordlock = 'False'"))
         Assert.Equal("paid", screen.VendordsDataGridView.Rows(0).Cells("payment_Status").Value)
     End Sub
 
