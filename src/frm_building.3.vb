@@ -536,6 +536,11 @@ Partial Public Class frm_building
     ''' path.
     ''' </summary>
     Public Sub renewcont()
+        ' Button3 makes no schedule without a term type: the term is not moved on either.
+        If Me.Type_of_termComboBox.SelectedItem Is Nothing Then
+            MsgBox("you should select type of term before recurring the payment")
+            Exit Sub
+        End If
         Dim r As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
         Dim months As Long = DateDiff(DateInterval.Month, r("Start_Date"), r("End_Date"))
         If DateAdd(DateInterval.Month, months, r("Start_Date")) > r("End_Date") Then months -= 1

@@ -192,7 +192,9 @@ Public Class BuildingTests
     Public Sub Recurring_the_payment_needs_a_term_type_and_takes_empty_fees_for_none()
         Dim screen = OpenNewActiveContract("", #2026-01-01#, #2026-03-01#)
         Assert.Equal({"you should select type of term before recurring the payment"}, TestDb.Answering(Sub() screen.Button3.PerformClick()))
+        Assert.Equal({"you should select type of term before recurring the payment"}, TestDb.Answering(Sub() screen.renewcont()))
         Assert.Empty(Schedule(4))
+        Assert.Equal(#2026-01-01#, screen.sStart_DateDateTimePicker.Value.Date)
         screen.Type_of_termComboBox.Text = "Monthly"
         screen.OtherCostsTextBox.Text = ""
         screen.InsuranceTextBox.Text = ""
