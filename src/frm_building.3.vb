@@ -422,9 +422,6 @@ Partial Public Class frm_building
         unitrow = Tbl_unitsBindingSource.Current.row
         Dim mymax
         mymax = unitrow.pkunits
-        Dim fch As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
-        Dim fch_tbl As syvatiadbDataSet.tbl_unitsDataTable
-        fch_tbl = fch.GetDataBymaxunit
         ' A unit not yet saved has a negative key; its files are added once it is saved.
         If unitrow.pkunits < 0 Then
             MsgBox("Save the unit before adding its files")
@@ -459,9 +456,6 @@ Partial Public Class frm_building
         unitrow = Tbl_unitsBindingSource.Current.row
         Dim mymax
         mymax = unitrow.pkunits
-        Dim fch As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
-        Dim fch_tbl As syvatiadbDataSet.tbl_unitsDataTable
-        fch_tbl = fch.GetDataBymaxunit
         If unitrow.pkunits < 0 Then
             MsgBox("Save the unit before adding its files")
             Exit Sub

@@ -380,12 +380,7 @@ Public Class frm_rpt_paymenttrk
             End Select
 
             ' Expenses accrued shares the dues reports' PropertyID, fkcompany and pkunits columns,
-            ' so it sets their Lastclick above and keeps the node filter just built.
-            If Not Lastclick = "due" Then
-                Filter1 = ""
-
-            End If
-
+            ' so it sets their Lastclick above: Run Report keeps the node filter just built.
 
             Me.Controls.Remove(ReportViewer1)
             ReportViewer1.Dispose()

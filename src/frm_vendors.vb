@@ -120,9 +120,6 @@ Public Class frm_vendors
         Dim tblfile_file As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
         Tblvendors = CType(TblvendorsBindingSource.Current, DataRowView).Row
         Dim FK1key As Object = Tblvendors.pk_tblvendors
-        Dim tblbuildings As New syvatiadbDataSetTableAdapters.tblbuildingsTableAdapter
-        Dim Tblcontract2 As syvatiadbDataSet.tblbuildingsDataTable
-        Tblcontract2 = tblbuildings.GetmaxID()
         ' A negative key marks a vendor row not yet written to the database: its files are added
         ' once it is saved.
         If Tblvendors.pk_tblvendors < 0 Then

@@ -209,7 +209,7 @@ Namespace syvatiadbDataSetTableAdapters
         End Function
 
         Public Function GetDataBymaxunit() As syvatiadbDataSet.tbl_unitsDataTable
-            Return GetDataWith("SELECT MAX(pkunits) AS maxunit, MAX(pkunits) AS max_pkunits FROM tbl_units")
+            Return GetDataWith("SELECT MAX(pkunits) AS maxunit FROM tbl_units")
         End Function
     End Class
 
