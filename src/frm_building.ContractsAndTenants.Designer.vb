@@ -17,7 +17,7 @@ Partial Class frm_building
     Friend WithEvents TbltenantsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TbltenantsTableAdapter As syvatia.syvatiadbDataSetTableAdapters.tbltenantsTableAdapter
     Friend WithEvents PKcontractTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents sStart_DateDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Start_DateDateTimePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents End_DateDateTimePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents TotalcostTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Term_CostTextBox As System.Windows.Forms.TextBox

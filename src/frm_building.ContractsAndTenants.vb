@@ -59,7 +59,7 @@ Partial Public Class frm_building
         Else
             ' Marks the unit Occupied only when status changes to 9. Re-saving a contract already
             ' at 9 does not touch the unit again.
-            If StatusComboBoxx.SelectedValue = 9 And x.Status <> 9 Then
+            If StatusComboBox.SelectedValue = 9 And x.Status <> 9 Then
 
 
                 Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
@@ -83,7 +83,7 @@ Partial Public Class frm_building
 
             ' Closing (status 2) runs only on a change to 2. Any pending payment row for the
             ' contract blocks it.
-            If Statusoldvalue <> 2 And StatusComboBoxx.SelectedValue = 2 Then
+            If Statusoldvalue <> 2 And StatusComboBox.SelectedValue = 2 Then
 
 
                 Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
@@ -122,7 +122,7 @@ Partial Public Class frm_building
         TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
         ' Status 50 is the value set for a new contract in Button5, which keeps payment generation
         ' off until the contract has a real status.
-        If StatusComboBoxx.SelectedValue = 50 Then
+        If StatusComboBox.SelectedValue = 50 Then
             Button3.Enabled = False
             Button12.Enabled = False
         End If
@@ -142,7 +142,7 @@ Partial Public Class frm_building
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If StatusComboBoxx.SelectedValue = 9 Then
+        If StatusComboBox.SelectedValue = 9 Then
             Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
 
             Dim connenction As New SqliteConnection
@@ -158,7 +158,7 @@ Partial Public Class frm_building
             ' Builds the payment schedule. Pass 1 books the up-front items on the start date. Each
             ' later pass books one rent row and loops while the next period start is still before
             ' the end date.
-            Dim BegunTerm_Date As Date = sStart_DateDateTimePicker.Value
+            Dim BegunTerm_Date As Date = Start_DateDateTimePicker.Value
             Dim EndTerm_Date As Date = End_DateDateTimePicker.Value
             Dim xxx As Nullable(Of Date)
             xxx = Nothing
@@ -303,7 +303,7 @@ Partial Public Class frm_building
         Me.TabControl1.TabPages("TabPage3").Enabled = True
         ' A blank custom format shows the pickers as empty until a date is chosen. The
         ' ValueChanged handlers restore dd/MM/yyyy.
-        Me.sStart_DateDateTimePicker.CustomFormat = " "
+        Me.Start_DateDateTimePicker.CustomFormat = " "
         Me.End_DateDateTimePicker.CustomFormat = " "
         Dim unit_code As String = frm_masterv1.last_select_contract
         Tbl_contractBindingSource.AddNew()
@@ -312,11 +312,11 @@ Partial Public Class frm_building
         ' Only tenants not linked to any unit can be chosen for a new contract.
         TbltenantsBindingSourceAll.Filter = "Fk_flat  Is Null OR Fk_flat = 0 "
 
-        StatusComboBoxx.SelectedText = "New"
-        StatusComboBoxx.Text = "New"
+        StatusComboBox.SelectedText = "New"
+        StatusComboBox.Text = "New"
         ' Status 50 marks a contract that is not yet saved. Button12 and Button13 stay off until
         ' it is.
-        StatusComboBoxx.SelectedValue = 50
+        StatusComboBox.SelectedValue = 50
         Button12.Enabled = False
         Button13.Enabled = False
 
@@ -369,8 +369,8 @@ Partial Public Class frm_building
         currentlocation = x.ItemIndex
 
     End Sub
-    Private Sub Start_DateDateTimePicker_ValueChanged(sender As System.Object, e As System.EventArgs) Handles sStart_DateDateTimePicker.ValueChanged
-        sStart_DateDateTimePicker.CustomFormat = "dd/MM/yyyy"
+    Private Sub Start_DateDateTimePicker_ValueChanged(sender As System.Object, e As System.EventArgs) Handles Start_DateDateTimePicker.ValueChanged
+        Start_DateDateTimePicker.CustomFormat = "dd/MM/yyyy"
     End Sub
 
     Private Sub End_DateDateTimePicker_ValueChanged(sender As System.Object, e As System.EventArgs) Handles End_DateDateTimePicker.ValueChanged

@@ -213,7 +213,7 @@ Partial Class frm_building
         Me.FK2insurance_lookComboBox = New System.Windows.Forms.ComboBox()
         Me.Lookupinsurance = New System.Windows.Forms.BindingSource(Me.components)
         Me.Button12 = New System.Windows.Forms.Button()
-        Me.StatusComboBoxx = New System.Windows.Forms.ComboBox()
+        Me.StatusComboBox = New System.Windows.Forms.ComboBox()
         Me.TbllookupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TabControl5 = New System.Windows.Forms.TabControl()
         Me.TabPage12 = New System.Windows.Forms.TabPage()
@@ -260,7 +260,7 @@ Partial Class frm_building
         Me.ToolStripButton28 = New System.Windows.Forms.ToolStripButton()
         Me.Type_of_termComboBox = New System.Windows.Forms.ComboBox()
         Me.PKcontractTextBox = New System.Windows.Forms.TextBox()
-        Me.sStart_DateDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.Start_DateDateTimePicker = New System.Windows.Forms.DateTimePicker()
         Me.End_DateDateTimePicker = New System.Windows.Forms.DateTimePicker()
         Me.TotalcostTextBox = New System.Windows.Forms.TextBox()
         Me.Term_CostTextBox = New System.Windows.Forms.TextBox()
@@ -2330,7 +2330,7 @@ Partial Class frm_building
         Me.TabPage3.Controls.Add(FK2insurance_lookLabel1)
         Me.TabPage3.Controls.Add(Me.FK2insurance_lookComboBox)
         Me.TabPage3.Controls.Add(Me.Button12)
-        Me.TabPage3.Controls.Add(Me.StatusComboBoxx)
+        Me.TabPage3.Controls.Add(Me.StatusComboBox)
         Me.TabPage3.Controls.Add(Me.TabControl5)
         Me.TabPage3.Controls.Add(Me.TextBox1)
         Me.TabPage3.Controls.Add(Me.ComboBox1)
@@ -2339,7 +2339,7 @@ Partial Class frm_building
         Me.TabPage3.Controls.Add(Me.Type_of_termComboBox)
         Me.TabPage3.Controls.Add(Me.PKcontractTextBox)
         Me.TabPage3.Controls.Add(Start_DateLabel)
-        Me.TabPage3.Controls.Add(Me.sStart_DateDateTimePicker)
+        Me.TabPage3.Controls.Add(Me.Start_DateDateTimePicker)
         Me.TabPage3.Controls.Add(End_DateLabel)
         Me.TabPage3.Controls.Add(Me.End_DateDateTimePicker)
         Me.TabPage3.Controls.Add(StatusLabel)
@@ -2431,17 +2431,17 @@ Partial Class frm_building
         Me.Button12.Text = "Renew contract"
         Me.Button12.UseVisualStyleBackColor = True
         '
-        'StatusComboBoxx
+        'StatusComboBox
         '
-        Me.StatusComboBoxx.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Tbl_contractBindingSource, "Status", True))
-        Me.StatusComboBoxx.DataSource = Me.TbllookupBindingSource
-        Me.StatusComboBoxx.DisplayMember = "Lookupitem"
-        Me.StatusComboBoxx.FormattingEnabled = True
-        Me.StatusComboBoxx.Location = New System.Drawing.Point(160, 118)
-        Me.StatusComboBoxx.Name = "StatusComboBoxx"
-        Me.StatusComboBoxx.Size = New System.Drawing.Size(200, 21)
-        Me.StatusComboBoxx.TabIndex = 90
-        Me.StatusComboBoxx.ValueMember = "PKLookup"
+        Me.StatusComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Tbl_contractBindingSource, "Status", True))
+        Me.StatusComboBox.DataSource = Me.TbllookupBindingSource
+        Me.StatusComboBox.DisplayMember = "Lookupitem"
+        Me.StatusComboBox.FormattingEnabled = True
+        Me.StatusComboBox.Location = New System.Drawing.Point(160, 118)
+        Me.StatusComboBox.Name = "StatusComboBox"
+        Me.StatusComboBox.Size = New System.Drawing.Size(200, 21)
+        Me.StatusComboBox.TabIndex = 90
+        Me.StatusComboBox.ValueMember = "PKLookup"
         '
         'TbllookupBindingSource
         '
@@ -2857,15 +2857,15 @@ Partial Class frm_building
         Me.PKcontractTextBox.Size = New System.Drawing.Size(200, 13)
         Me.PKcontractTextBox.TabIndex = 40
         '
-        'sStart_DateDateTimePicker
+        'Start_DateDateTimePicker
         '
-        Me.sStart_DateDateTimePicker.CustomFormat = " """""
-        Me.sStart_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Tbl_contractBindingSource, "Start_Date", True))
-        Me.sStart_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        Me.sStart_DateDateTimePicker.Location = New System.Drawing.Point(160, 68)
-        Me.sStart_DateDateTimePicker.Name = "sStart_DateDateTimePicker"
-        Me.sStart_DateDateTimePicker.Size = New System.Drawing.Size(200, 20)
-        Me.sStart_DateDateTimePicker.TabIndex = 42
+        Me.Start_DateDateTimePicker.CustomFormat = " """""
+        Me.Start_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Tbl_contractBindingSource, "Start_Date", True))
+        Me.Start_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.Start_DateDateTimePicker.Location = New System.Drawing.Point(160, 68)
+        Me.Start_DateDateTimePicker.Name = "Start_DateDateTimePicker"
+        Me.Start_DateDateTimePicker.Size = New System.Drawing.Size(200, 20)
+        Me.Start_DateDateTimePicker.TabIndex = 42
         '
         'End_DateDateTimePicker
         '

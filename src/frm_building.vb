@@ -39,7 +39,7 @@ Partial Public Class frm_building
     Friend WithEvents TabControl5 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
-    Friend WithEvents StatusComboBoxx As System.Windows.Forms.ComboBox
+    Friend WithEvents StatusComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents DataGridView2 As NewRowDataGridView
     Friend WithEvents DescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Button6 As System.Windows.Forms.Button

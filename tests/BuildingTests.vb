@@ -141,18 +141,18 @@ Public Class BuildingTests
         App_classes.treeviewupdate(0, 0)
         Dim screen = Open("Alpha", "Tower", "A2 Vacant", "C-4")
         screen.TabControl1.SelectedTab = screen.TabPage3
-        screen.StatusComboBoxx.SelectedValue = 9
+        screen.StatusComboBox.SelectedValue = 9
         screen.ToolStripButton28.PerformClick()
         Assert.Equal("Occupied", db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"))
 
-        screen.StatusComboBoxx.SelectedValue = 2
+        screen.StatusComboBox.SelectedValue = 2
         Dim texts = TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick())
         Assert.Equal({"You can not close the contract because till you have pending payment please solve this issue"}, texts)
         Assert.Equal({"Occupied", "2", "9"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString, db.Scalar("SELECT Status FROM tbl_contract WHERE PKcontract = 4").ToString})
-        Assert.Equal(9, screen.StatusComboBoxx.SelectedValue)
+        Assert.Equal(9, screen.StatusComboBox.SelectedValue)
 
         db.Execute("UPDATE tblttp SET Status = 'paid' WHERE FK2Contracts = 4")
-        screen.StatusComboBoxx.SelectedValue = 2
+        screen.StatusComboBox.SelectedValue = 2
         screen.ToolStripButton28.PerformClick()
         Assert.Equal({"Under maintenace", "0"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
     End Sub
@@ -194,7 +194,7 @@ Public Class BuildingTests
         Assert.Equal({"you should select type of term before recurring the payment"}, TestDb.Answering(Sub() screen.Button3.PerformClick()))
         Assert.Equal({"you should select type of term before recurring the payment"}, TestDb.Answering(Sub() screen.renewcont()))
         Assert.Empty(Schedule(4))
-        Assert.Equal(#2026-01-01#, screen.sStart_DateDateTimePicker.Value.Date)
+        Assert.Equal(#2026-01-01#, screen.Start_DateDateTimePicker.Value.Date)
         screen.Type_of_termComboBox.Text = "Monthly"
         screen.OtherCostsTextBox.Text = ""
         screen.InsuranceTextBox.Text = ""
@@ -212,18 +212,18 @@ Public Class BuildingTests
         screen.Contract_NumberTextBox.Text = "C-4"
         screen.Type_of_termComboBox.Text = "Monthly"
         If picked Then
-            PickDate(screen.sStart_DateDateTimePicker, #2026-12-01#)
+            PickDate(screen.Start_DateDateTimePicker, #2026-12-01#)
             PickDate(screen.End_DateDateTimePicker, #2027-03-01#)
-            Assert.Equal(90.0, (screen.End_DateDateTimePicker.Value - screen.sStart_DateDateTimePicker.Value).TotalDays)
+            Assert.Equal(90.0, (screen.End_DateDateTimePicker.Value - screen.Start_DateDateTimePicker.Value).TotalDays)
         Else
-            screen.sStart_DateDateTimePicker.Value = #2026-12-01 21:40:14#.AddTicks(9036430)
+            screen.Start_DateDateTimePicker.Value = #2026-12-01 21:40:14#.AddTicks(9036430)
             screen.End_DateDateTimePicker.Value = #2027-03-01 21:40:14#.AddTicks(9037290)
         End If
         screen.Term_CostTextBox.Text = "100"
         screen.OtherCostsTextBox.Text = "0"
         screen.InsuranceTextBox.Text = "0"
         screen.ToolStripButton28.PerformClick()
-        screen.StatusComboBoxx.SelectedValue = 9
+        screen.StatusComboBox.SelectedValue = 9
         screen.ToolStripButton28.PerformClick()
         screen.Button3.PerformClick()
         Assert.Equal({"Rental fee payment pending 2026-12-01", "Rental fee payment pending 2027-01-01", "Rental fee payment pending 2027-02-01"}, Schedule(4).Where(Function(line) line.StartsWith("Rental")))

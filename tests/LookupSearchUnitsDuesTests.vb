@@ -221,7 +221,7 @@ Public Class UnitsTests
         Assert.Equal({"2", "1"}, {main.last_select_Unit, main.last_select_building})
         Assert.Equal({"Tower", "A2"}, {building.Property_nameTextBox.Text, building.Flat_NumberTextBox.Text})
         Assert.Same(building.TabPage3, building.TabControl1.SelectedTab)
-        Assert.Equal(50, building.StatusComboBoxx.SelectedValue)
+        Assert.Equal(50, building.StatusComboBox.SelectedValue)
         Assert.True(CType(building.Tbl_contractBindingSource.Current, DataRowView).IsNew)
     End Sub
 
