@@ -17,13 +17,8 @@ Public Class App_classes
     Public Shared Function treeviewupdate(ByVal task As Integer, ByVal start As Integer) As String
 
 
-        Dim countervar As Integer = 0
-        Dim buildingCounter As Integer
         Dim unitCounter As Integer = 0
         Dim i As Integer = 0
-        Dim x As Integer = 0
-        Dim y As Integer = 0
-        Dim z As Integer = 0
         Dim treeviewsaver As New syvatia.syvatiadbDataSetTableAdapters.tbl_treeviewTableAdapter
         treeviewsaver.Connection.Open()
         If task = 0 Then
@@ -51,51 +46,48 @@ Public Class App_classes
 
 
         For m As Integer = 0 To infodat.Rows.Count - 1
-            buildingCounter += 1
-            Dim newNodex As New TreeNode(infodat.Rows(m)(1))
-            newNodex.Tag = "company"
+            Dim companyNode As New TreeNode(infodat.Rows(m)(1))
+            companyNode.Tag = "company"
             ' Each node's Name holds the row's first column. That same value is the second index
             ' into arr when the state is restored.
-            newNodex.Name = infodat.Rows(m)(0)
-            frm_masterv1.TreeView1.Nodes.Add(newNodex)
+            companyNode.Name = infodat.Rows(m)(0)
+            frm_masterv1.TreeView1.Nodes.Add(companyNode)
             If task = 0 Then
                 ' FullPath is read only after the node is in the TreeView, because a TreeNode that
                 ' belongs to no tree throws when asked for its path. Keep the Add before every
                 ' Insert at each level.
-                treeviewsaver.Insert(newNodex.Name, newNodex.FullPath, "", "Company")
+                treeviewsaver.Insert(companyNode.Name, companyNode.FullPath, "", "Company")
             End If
 
             ' This expands before any children exist. The restore pass further down sets the final
             ' state.
-            If frm_masterv1.arr(0, newNodex.Name) = "Yes" Then
+            If frm_masterv1.arr(0, companyNode.Name) = "Yes" Then
                 frm_masterv1.TreeView1.Nodes(m).Expand()
             End If
 
 
-            Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(newNodex.Name)
+            Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(companyNode.Name)
             For i = 0 To BuildingsBYid.Rows.Count - 1
-                countervar += 1
                 Dim units As syvatiadbDataSet.tbl_unitsDataTable = unitAdapter.GetDataByBuilID(BuildingsBYid.Rows(i)(0))
-                Dim newNode As New TreeNode(BuildingsBYid.Rows(i).Item("Property_name"))
-                newNode.Tag = "building"
-                newNode.Name = BuildingsBYid.Rows(i)(0)
-                newNodex.Nodes.Add(newNode)
+                Dim buildingNode As New TreeNode(BuildingsBYid.Rows(i).Item("Property_name"))
+                buildingNode.Tag = "building"
+                buildingNode.Name = BuildingsBYid.Rows(i)(0)
+                companyNode.Nodes.Add(buildingNode)
                 If task = 0 Then
-                    treeviewsaver.Insert(newNode.Name, newNode.FullPath, "", "Building")
+                    treeviewsaver.Insert(buildingNode.Name, buildingNode.FullPath, "", "Building")
                 End If
 
                 For unitCounter = 0 To units.Rows.Count - 1
-                    x += 1
                     ' Unit status is part of the label, so it is also part of the saved FullPath.
                     ' A status change alters the saved path of the unit and of every node beneath
                     ' it.
-                    Dim newsubNode As New TreeNode(units.Rows(unitCounter).Item("Flat_Number") & " " & units.Rows(unitCounter).Item("Unit_status"))
-                    newsubNode.Tag = "unit"
-                    newsubNode.Name = units.Rows(unitCounter)(0)
-                    newNode.Nodes.Add(newsubNode)
+                    Dim unitNode As New TreeNode(units.Rows(unitCounter).Item("Flat_Number") & " " & units.Rows(unitCounter).Item("Unit_status"))
+                    unitNode.Tag = "unit"
+                    unitNode.Name = units.Rows(unitCounter)(0)
+                    buildingNode.Nodes.Add(unitNode)
 
                     If task = 0 Then
-                        treeviewsaver.Insert(newsubNode.Name, newsubNode.FullPath, "", "unit")
+                        treeviewsaver.Insert(unitNode.Name, unitNode.FullPath, "", "unit")
                     End If
 
                     ' Only the contracts returned by this query become nodes. The restore pass
@@ -103,12 +95,12 @@ Public Class App_classes
                     Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(units.Rows(unitCounter)(0))
                     For contractcounter = 0 To contracts.Rows.Count - 1
 
-                        Dim cotests As New TreeNode(contracts.Rows(contractcounter).Item("Contract_Number"))
-                        cotests.Name = contracts.Rows(contractcounter)(0)
-                        cotests.Tag = "contract"
-                        newsubNode.Nodes.Add(cotests)
+                        Dim contractNode As New TreeNode(contracts.Rows(contractcounter).Item("Contract_Number"))
+                        contractNode.Name = contracts.Rows(contractcounter)(0)
+                        contractNode.Tag = "contract"
+                        unitNode.Nodes.Add(contractNode)
                         If task = 0 Then
-                            treeviewsaver.Insert(cotests.Name, cotests.FullPath, "", "Contract")
+                            treeviewsaver.Insert(contractNode.Name, contractNode.FullPath, "", "Contract")
                         End If
 
                         ' Tenant nodes come from the contract's fK2Custmer value, so a contract
@@ -117,12 +109,12 @@ Public Class App_classes
                         Dim tenants As syvatiadbDataSet.tbltenantsDataTable = tenantadap.GetDataBypktenant(contracts.Rows(contractcounter).Item("fK2Custmer"))
 
                         For tenantcounter = 0 To tenants.Rows.Count - 1
-                            Dim scst As New TreeNode(tenants.Rows(tenantcounter).Item("Telants_Name"))
-                            scst.Name = tenants.Rows(tenantcounter)(0)
-                            scst.Tag = "tenant"
-                            cotests.Nodes.Add(scst)
+                            Dim tenantNode As New TreeNode(tenants.Rows(tenantcounter).Item("Telants_Name"))
+                            tenantNode.Name = tenants.Rows(tenantcounter)(0)
+                            tenantNode.Tag = "tenant"
+                            contractNode.Nodes.Add(tenantNode)
                             If task = 0 Then
-                                treeviewsaver.Insert(scst.Name, scst.FullPath, "", "tenant")
+                                treeviewsaver.Insert(tenantNode.Name, tenantNode.FullPath, "", "tenant")
                             End If
 
 
@@ -145,7 +137,7 @@ Public Class App_classes
             ' "Yes" and "Yess" both mean expanded; any other value collapses the node. This runs
             ' after the whole subtree exists, so it decides the final state regardless of the
             ' earlier Expand call.
-            If frm_masterv1.arr(0, newNodex.Name) = "Yes" Or frm_masterv1.arr(0, newNodex.Name) = "Yess" Then
+            If frm_masterv1.arr(0, companyNode.Name) = "Yes" Or frm_masterv1.arr(0, companyNode.Name) = "Yess" Then
                 frm_masterv1.TreeView1.Nodes(m).Expand()
             Else : frm_masterv1.TreeView1.Nodes(m).Collapse()
             End If
@@ -208,39 +200,34 @@ Public Class App_classes
         Dim BuildingIDAdapter As New syvatiadbDataSetTableAdapters.tblbuildingsTableAdapter
 
         Dim unitAdapter As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
-        Dim contractAdapter As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
         Dim coinfoadap As New syvatiadbDataSetTableAdapters.tblcompanyinfoTableAdapter
-        Dim tenantadap As New syvatiadbDataSetTableAdapters.tbltenantsTableAdapter
         unitAdapter.Connection.Open()
-        contractAdapter.Connection.Open()
-        tenantadap.Connection.Open()
         BuildingIDAdapter.Connection.Open()
         Dim infodat As syvatiadbDataSet.tblcompanyinfoDataTable = coinfoadap.GetData
 
 
         For m As Integer = 0 To infodat.Rows.Count - 1
 
-            Dim newNodex As New TreeNode(infodat.Rows(m)(1))
-            newNodex.Tag = "company"
-            newNodex.Name = infodat.Rows(m)(0)
-            frm_paymenttrk.TreeView1.Nodes.Add(newNodex)
-            If frm_paymenttrk.arr(0, newNodex.Name) = "Yes" Then
+            Dim companyNode As New TreeNode(infodat.Rows(m)(1))
+            companyNode.Tag = "company"
+            companyNode.Name = infodat.Rows(m)(0)
+            frm_paymenttrk.TreeView1.Nodes.Add(companyNode)
+            If frm_paymenttrk.arr(0, companyNode.Name) = "Yes" Then
                 frm_paymenttrk.TreeView1.Nodes(m).Expand()
             End If
-            Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(newNodex.Name)
+            Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(companyNode.Name)
 
             For i = 0 To BuildingsBYid.Rows.Count - 1
                 Dim units As syvatiadbDataSet.tbl_unitsDataTable = unitAdapter.GetDataByBuilID(BuildingsBYid.Rows(i)(0))
-                Dim newNode As New TreeNode(BuildingsBYid.Rows(i).Item("Property_name"))
-                newNode.Tag = "building"
-                newNode.Name = BuildingsBYid.Rows(i)(0)
-                newNodex.Nodes.Add(newNode)
+                Dim buildingNode As New TreeNode(BuildingsBYid.Rows(i).Item("Property_name"))
+                buildingNode.Tag = "building"
+                buildingNode.Name = BuildingsBYid.Rows(i)(0)
+                companyNode.Nodes.Add(buildingNode)
                 For unitCounter = 0 To units.Rows.Count - 1
-                    Dim newsubNode As New TreeNode(units.Rows(unitCounter).Item("Flat_Number"))
-                    newsubNode.Tag = "unit"
-                    newsubNode.Name = units.Rows(unitCounter)(0)
-                    newNode.Nodes.Add(newsubNode)
-                    Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(units.Rows(unitCounter)(0))
+                    Dim unitNode As New TreeNode(units.Rows(unitCounter).Item("Flat_Number"))
+                    unitNode.Tag = "unit"
+                    unitNode.Name = units.Rows(unitCounter)(0)
+                    buildingNode.Nodes.Add(unitNode)
 
                 Next
 
@@ -248,10 +235,8 @@ Public Class App_classes
 
             coinfoadap.Connection.Close()
             BuildingIDAdapter.Connection.Close()
-            tenantadap.Connection.Close()
-            contractAdapter.Connection.Close()
             unitAdapter.Connection.Close()
-            If frm_paymenttrk.arr(0, newNodex.Name) = "Yes" Or frm_paymenttrk.arr(0, newNodex.Name) = "Yess" Then
+            If frm_paymenttrk.arr(0, companyNode.Name) = "Yes" Or frm_paymenttrk.arr(0, companyNode.Name) = "Yess" Then
                 frm_paymenttrk.TreeView1.Nodes(m).Expand()
             Else : frm_paymenttrk.TreeView1.Nodes(m).Collapse()
             End If
@@ -270,7 +255,6 @@ Public Class App_classes
                     Else : frm_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Collapse()
                     End If
 
-                    Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(unitsa.Rows(unitc).Item(0))
 
                 Next
             Next
@@ -305,39 +289,34 @@ Public Class App_classes
         Dim BuildingIDAdapter As New syvatiadbDataSetTableAdapters.tblbuildingsTableAdapter
 
         Dim unitAdapter As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
-        Dim contractAdapter As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
         Dim coinfoadap As New syvatiadbDataSetTableAdapters.tblcompanyinfoTableAdapter
-        Dim tenantadap As New syvatiadbDataSetTableAdapters.tbltenantsTableAdapter
         unitAdapter.Connection.Open()
-        contractAdapter.Connection.Open()
-        tenantadap.Connection.Open()
         BuildingIDAdapter.Connection.Open()
         Dim infodat As syvatiadbDataSet.tblcompanyinfoDataTable = coinfoadap.GetData
 
 
         For m As Integer = 0 To infodat.Rows.Count - 1
 
-            Dim newNodex As New TreeNode(infodat.Rows(m)(1))
-            newNodex.Tag = "company"
-            newNodex.Name = infodat.Rows(m)(0)
-            frm_rpt_paymenttrk.TreeView1.Nodes.Add(newNodex)
-            If frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yes" Then
+            Dim companyNode As New TreeNode(infodat.Rows(m)(1))
+            companyNode.Tag = "company"
+            companyNode.Name = infodat.Rows(m)(0)
+            frm_rpt_paymenttrk.TreeView1.Nodes.Add(companyNode)
+            If frm_rpt_paymenttrk.arr(0, companyNode.Name) = "Yes" Then
                 frm_rpt_paymenttrk.TreeView1.Nodes(m).Expand()
             End If
-            Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(newNodex.Name)
+            Dim BuildingsBYid As syvatiadbDataSet.tblbuildingsDataTable = BuildingIDAdapter.GetDataBycompnayID(companyNode.Name)
 
             For i = 0 To BuildingsBYid.Rows.Count - 1
                 Dim units As syvatiadbDataSet.tbl_unitsDataTable = unitAdapter.GetDataByBuilID(BuildingsBYid.Rows(i)(0))
-                Dim newNode As New TreeNode(BuildingsBYid.Rows(i).Item("Property_name"))
-                newNode.Tag = "building"
-                newNode.Name = BuildingsBYid.Rows(i)(0)
-                newNodex.Nodes.Add(newNode)
+                Dim buildingNode As New TreeNode(BuildingsBYid.Rows(i).Item("Property_name"))
+                buildingNode.Tag = "building"
+                buildingNode.Name = BuildingsBYid.Rows(i)(0)
+                companyNode.Nodes.Add(buildingNode)
                 For unitCounter = 0 To units.Rows.Count - 1
-                    Dim newsubNode As New TreeNode(units.Rows(unitCounter).Item("Flat_Number"))
-                    newsubNode.Tag = "unit"
-                    newsubNode.Name = units.Rows(unitCounter)(0)
-                    newNode.Nodes.Add(newsubNode)
-                    Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(units.Rows(unitCounter)(0))
+                    Dim unitNode As New TreeNode(units.Rows(unitCounter).Item("Flat_Number"))
+                    unitNode.Tag = "unit"
+                    unitNode.Name = units.Rows(unitCounter)(0)
+                    buildingNode.Nodes.Add(unitNode)
 
                 Next
 
@@ -345,15 +324,13 @@ Public Class App_classes
 
             coinfoadap.Connection.Close()
             BuildingIDAdapter.Connection.Close()
-            tenantadap.Connection.Close()
-            contractAdapter.Connection.Close()
             unitAdapter.Connection.Close()
             ' In this tree "Yess" also selects the node. Selection is set level by level, so the
             ' last "Yess" found wins. For example, if both a company and one of its units hold
             ' "Yess", the unit ends up selected.
-            If frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yes" Or frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yess" Then
+            If frm_rpt_paymenttrk.arr(0, companyNode.Name) = "Yes" Or frm_rpt_paymenttrk.arr(0, companyNode.Name) = "Yess" Then
                 frm_rpt_paymenttrk.TreeView1.Nodes(m).Expand()
-                If frm_rpt_paymenttrk.arr(0, newNodex.Name) = "Yess" Then
+                If frm_rpt_paymenttrk.arr(0, companyNode.Name) = "Yess" Then
                     frm_rpt_paymenttrk.TreeView1.SelectedNode = frm_rpt_paymenttrk.TreeView1.Nodes(m)
                 End If
 
@@ -380,7 +357,6 @@ Public Class App_classes
                     Else : frm_rpt_paymenttrk.TreeView1.Nodes(m).Nodes(building).Nodes(unitc).Collapse()
                     End If
 
-                    Dim contracts As syvatiadbDataSet.tbl_contractDataTable = contractAdapter.GetDataBy_Unit_Noclosed(unitsa.Rows(unitc).Item(0))
 
                 Next
             Next
