@@ -19,8 +19,6 @@ Partial Public Class frm_building
         Me.TbllookupTableAdapter.Fill(Me.SyvatiadbDataSet.tbllookup)
 
 
-        Dim contractlast As String
-        contractlast = frm_masterv1.last_select_contract
         ' Loads only the contract chosen on the main screen; last_select_contract must hold a
         ' number or CInt throws.
         Me.Tbl_contractTableAdapter.FillBy1(Me.SyvatiadbDataSet.tbl_contract, CInt(frm_masterv1.last_select_contract))
@@ -55,14 +53,14 @@ Partial Public Class frm_building
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim strSourceFile As String
         Dim filename As String
-        Dim ss As OpenFileDialog
-        ss = New OpenFileDialog
-        ss.InitialDirectory = "C:\My Documents"
-        ss.RestoreDirectory = True
+        Dim openfile As OpenFileDialog
+        openfile = New OpenFileDialog
+        openfile.InitialDirectory = "C:\My Documents"
+        openfile.RestoreDirectory = True
 
-        ss.ShowDialog()
-        strSourceFile = ss.FileName
-        filename = ss.SafeFileName
+        openfile.ShowDialog()
+        strSourceFile = openfile.FileName
+        filename = openfile.SafeFileName
         ' A cancelled dialog leaves SafeFileName empty; nothing is copied or recorded then.
         If filename = "" Then Exit Sub
         Dim curntdir1 As String
@@ -130,7 +128,7 @@ Partial Public Class frm_building
 
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblbuildingsBindingSource.AddingNew
+    Private Sub TblbuildingsBindingSource_AddingNew(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblbuildingsBindingSource.AddingNew
         ' Both attach buttons link files by building ID, so they stay disabled until the new
         ' building is saved.
         addnewbuilding = "New"
@@ -141,15 +139,15 @@ Partial Public Class frm_building
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim strSourceFile As String
         Dim filename As String
-        Dim ss As OpenFileDialog
-        ss = New OpenFileDialog
-        ss.InitialDirectory = "C:\My Documents"
-        ss.RestoreDirectory = True
+        Dim openfile As OpenFileDialog
+        openfile = New OpenFileDialog
+        openfile.InitialDirectory = "C:\My Documents"
+        openfile.RestoreDirectory = True
 
-        ss.ShowDialog()
+        openfile.ShowDialog()
 
-        strSourceFile = ss.FileName
-        filename = ss.SafeFileName
+        strSourceFile = openfile.FileName
+        filename = openfile.SafeFileName
 
 
         If filename = "" Then

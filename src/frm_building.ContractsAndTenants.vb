@@ -11,11 +11,6 @@ Partial Public Class frm_building
         ' branch it is the row as it was when saving began.
         Dim x As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
         If addnewcontract = "New" Then
-
-        Else
-
-        End If
-        If addnewcontract = "New" Then
             If ComboBox1.Text = "" Then
                 MsgBox("you should select tenant before save")
                 Exit Sub
@@ -64,20 +59,20 @@ Partial Public Class frm_building
 
                 Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
 
-                Dim connenction As New SqliteConnection
-                connenction.ConnectionString = connstr
+                Dim connection As New SqliteConnection
+                connection.ConnectionString = connstr
                 Dim Str As String = "Update tbl_units   SET  Unit_status='Occupied'  where pkunits = ?"
-                Dim command As New SqliteCommand(Str, connenction)
+                Dim command As New SqliteCommand(Str, connection)
                 command.Parameters.AddWithValue("@pkunits", CInt(TextBox1.Text))
-                connenction.Open()
+                connection.Open()
                 command.ExecuteNonQuery()
-                connenction.Close()
+                connection.Close()
 
                 Dim y As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
                 ' recur "True" means the schedule already exists, so generation (Button3) and
                 ' Button12 are enabled as a pair of opposites.
-                Button3.Enabled = IIf(y.recur = "True", True, False)
-                Button12.Enabled = IIf(y.recur = "True", False, True)
+                Button3.Enabled = (y.recur = "True")
+                Button12.Enabled = (y.recur <> "True")
 
             End If
 
@@ -145,14 +140,14 @@ Partial Public Class frm_building
         If StatusComboBox.SelectedValue = 9 Then
             Dim connstr As String = My.Settings.Item("newsyvatiadbConnectionString").ToString
 
-            Dim connenction As New SqliteConnection
-            connenction.ConnectionString = connstr
+            Dim connection As New SqliteConnection
+            connection.ConnectionString = connstr
             Dim Str As String = "Update tbl_units   SET  Unit_status='Occupied'  where pkunits = ?"
-            Dim command As New SqliteCommand(Str, connenction)
+            Dim command As New SqliteCommand(Str, connection)
             command.Parameters.AddWithValue("@pkunits", CInt(TextBox1.Text))
-            connenction.Open()
+            connection.Open()
             command.ExecuteNonQuery()
-            connenction.Close()
+            connection.Close()
 
 
             ' Builds the payment schedule. Pass 1 books the up-front items on the start date. Each
@@ -160,8 +155,7 @@ Partial Public Class frm_building
             ' the end date.
             Dim BegunTerm_Date As Date = Start_DateDateTimePicker.Value
             Dim EndTerm_Date As Date = End_DateDateTimePicker.Value
-            Dim xxx As Nullable(Of Date)
-            xxx = Nothing
+            Dim nopaymentdate As Nullable(Of Date)
             Dim k, l As Integer
             Dim x1 As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
             Dim propdata As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
@@ -186,19 +180,19 @@ Partial Public Class frm_building
             Dim EndValue, BegunValue As Date
             If nocycle = 1 Then
                 Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
-                ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "", "", "True", "", "Yes")
+                ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Term_CostTextBox.Text, "pending", nopaymentdate, "Rental fee payment", "T", "", "", "True", "", "Yes")
                 If Val(OtherCostsTextBox.Text) <> 0 Then
-                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, OtherCostsTextBox.Text, "pending", xxx, "Other Fees", "T", "", "", "True", "", "Yes")
+                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, OtherCostsTextBox.Text, "pending", nopaymentdate, "Other Fees", "T", "", "", "True", "", "Yes")
                 End If
                 If Val(InsuranceTextBox.Text) <> 0 Then
-                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, InsuranceTextBox.Text, "pending", xxx, "Insurance Fee", "T", "", "", "True", "", "Yes")
+                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, InsuranceTextBox.Text, "pending", nopaymentdate, "Insurance Fee", "T", "", "", "True", "", "Yes")
                     ' Insurance is booked twice: as pending on the start date and as
                     ' "Payable_from" on the end date.
-                    ttp.Insert(PKcontractTextBox.Text, EndTerm_Date, InsuranceTextBox.Text, "Payable_from", xxx, "Insurance Fee", "T", "", "", "True", "", "Yes")
+                    ttp.Insert(PKcontractTextBox.Text, EndTerm_Date, InsuranceTextBox.Text, "Payable_from", nopaymentdate, "Insurance Fee", "T", "", "", "True", "", "Yes")
 
                 End If
                 If Opening_contractTextBox.Text <> "" Then
-                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Opening_contractTextBox.Text, "pending", xxx, "Contract openning fee", "T", "", "", "True", "", "Yes")
+                    ttp.Insert(PKcontractTextBox.Text, BegunTerm_Date, Opening_contractTextBox.Text, "pending", nopaymentdate, "Contract openning fee", "T", "", "", "True", "", "Yes")
                 End If
                 EndValue = BegunTerm_Date
                 BegunValue = BegunTerm_Date
@@ -230,9 +224,9 @@ Partial Public Class frm_building
 
                 Dim ttp As New syvatiadbDataSetTableAdapters.tblttpTableAdapter
                 If nocycle = 1 Then
-                    ttp.Insert(PKcontractTextBox.Text, EndValue, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "cash", "", "True", "", "Yes")
+                    ttp.Insert(PKcontractTextBox.Text, EndValue, Term_CostTextBox.Text, "pending", nopaymentdate, "Rental fee payment", "T", "cash", "", "True", "", "Yes")
                 Else
-                    ttp.Insert(PKcontractTextBox.Text, EndValue, Term_CostTextBox.Text, "pending", xxx, "Rental fee payment", "T", "", "", "True", "", "Yes")
+                    ttp.Insert(PKcontractTextBox.Text, EndValue, Term_CostTextBox.Text, "pending", nopaymentdate, "Rental fee payment", "T", "", "", "True", "", "Yes")
 
                 End If
             End If
@@ -260,7 +254,7 @@ Partial Public Class frm_building
         TblttpBindingSource.Filter = "FK2Contracts= " & IIf(PKcontractTextBox.Text = "", "0", PKcontractTextBox.Text)
         TblttpTableAdapter.FillBycontractID(SyvatiadbDataSet.tblttp, PKcontractTextBox.Text)
         Dim y As syvatiadbDataSet.tbl_contractRow = Tbl_contractBindingSource.Current.row
-        Button12.Enabled = IIf(y.recur = True, False, True)
+        Button12.Enabled = (y.recur <> True)
 
     End Sub
 
@@ -296,8 +290,6 @@ Partial Public Class frm_building
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         addnewcontract_tab = "New"
         addnewcontract = "New"
-        Dim xxx As Nullable(Of Date)
-        xxx = Nothing
 
         Me.TabControl1.SelectedTab = Me.TabPage3
         Me.TabControl1.TabPages("TabPage3").Enabled = True
@@ -350,8 +342,8 @@ Partial Public Class frm_building
         End If
         Dim x As System.Windows.Forms.ComboBox
         x = sender
-        newovalue = x.Text
-        If newovalue = "paid" And oldvalue = "pending" Then
+        newvalue = x.Text
+        If newvalue = "paid" And oldvalue = "pending" Then
             ' Only a change from pending to paid flags the row, at the index recorded by
             ' DataRepeater1_ItemTemplate_Enter.
             payment_cell(currentlocation) = 1
@@ -394,34 +386,31 @@ Partial Public Class frm_building
 
         frm_ttp_edit.Show()
 10:
-2150:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim x, currentdir As String
+        Dim sourcefile, filename As String
         Dim openfile As New OpenFileDialog
         openfile.InitialDirectory = "C:\My Documents"
         openfile.RestoreDirectory = True
         openfile.ShowDialog()
-        x = openfile.FileName
-        currentdir = openfile.SafeFileName
+        sourcefile = openfile.FileName
+        filename = openfile.SafeFileName
 
         Dim appPath As String = IO.Directory.GetCurrentDirectory()
         ' A cancelled dialog leaves SafeFileName empty, so nothing is copied or recorded.
-        If currentdir = "" Then
+        If filename = "" Then
             Exit Sub
         End If
         ' If a file with the same name already exists in fil_img, it is kept and the new record
         ' points at it. Files are never overwritten.
-        If System.IO.File.Exists(appPath & "/fil_img/" & currentdir) = True Then
+        If System.IO.File.Exists(appPath & "/fil_img/" & filename) = True Then
         Else
-            FileCopy(x, appPath & "/fil_img/" & currentdir)
+            FileCopy(sourcefile, appPath & "/fil_img/" & filename)
         End If
         Dim adp As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
         Dim unitrow As syvatiadbDataSet.tbl_unitsRow
         unitrow = Tbl_unitsBindingSource.Current.row
-        Dim mymax
-        mymax = unitrow.pkunits
         ' A unit not yet saved has a negative key; its files are added once it is saved.
         If unitrow.pkunits < 0 Then
             MsgBox("Save the unit before adding its files")
@@ -429,38 +418,36 @@ Partial Public Class frm_building
         End If
         ' The stored path is relative, so opening it later resolves against the current directory
         ' at that time.
-        adp.Insert("images", 0, ".\fil_img\" & currentdir, "", "units", mymax)
+        adp.Insert("images", 0, ".\fil_img\" & filename, "", "units", unitrow.pkunits)
         Tblfile_imgTableAdapter.Fill(SyvatiadbDataSet.tblfile_img)
 
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim x, currentdir As String
+        Dim sourcefile, filename As String
         Dim openfile As New OpenFileDialog
         openfile.InitialDirectory = "C:\My Documents"
         openfile.RestoreDirectory = True
         openfile.ShowDialog()
-        x = openfile.FileName
-        currentdir = openfile.SafeFileName
+        sourcefile = openfile.FileName
+        filename = openfile.SafeFileName
 
         Dim appPath As String = IO.Directory.GetCurrentDirectory()
-        If currentdir = "" Then
+        If filename = "" Then
             Exit Sub
         End If
-        If System.IO.File.Exists(appPath & "/fil_img/" & currentdir) = True Then
+        If System.IO.File.Exists(appPath & "/fil_img/" & filename) = True Then
         Else
-            FileCopy(x, appPath & "/fil_img/" & currentdir)
+            FileCopy(sourcefile, appPath & "/fil_img/" & filename)
         End If
         Dim adp As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
         Dim unitrow As syvatiadbDataSet.tbl_unitsRow
         unitrow = Tbl_unitsBindingSource.Current.row
-        Dim mymax
-        mymax = unitrow.pkunits
         If unitrow.pkunits < 0 Then
             MsgBox("Save the unit before adding its files")
             Exit Sub
         End If
-        adp.Insert("files", 0, ".\fil_img\" & currentdir, "", "units", mymax)
+        adp.Insert("files", 0, ".\fil_img\" & filename, "", "units", unitrow.pkunits)
         Tblfile_fileTableAdapter.Fill(SyvatiadbDataSet.tblfile_file)
 
     End Sub

@@ -127,7 +127,7 @@ Partial Public Class frm_building
     ''' </summary>
     Public payment_cell() As Integer
     Public oldvalue As String
-    Public newovalue As String
+    Public newvalue As String
     Public currentlocation As Integer
     Public addnewunit_tab As String
     Public addnewcontract_tab As String
