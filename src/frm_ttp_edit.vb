@@ -3,7 +3,6 @@
 ''' payment-track entry, then refreshes the schedule shown on frm_building.
 ''' </summary>
 Public Class frm_ttp_edit
-    Dim oldkey As String
     Public currentfromstatus As String
     Dim Newstatus As String
     Dim oldstatus As String
@@ -46,8 +45,6 @@ Public Class frm_ttp_edit
             Me.TblttpBindingSource.Filter = "PKTTP =" & key
             Me.TblttpTableAdapter.Fill(Me.SyvatiadbDataSet.tblttp)
         End If
-        If oldkey <> frm_building.editttp Then
-        End If
 
 
         ' oldstatus keeps the status as loaded. The save compares it with Newstatus, so an entry
@@ -63,16 +60,16 @@ Public Class frm_ttp_edit
         ' status, type, date and reference fields disabled here.
         If StatusComboBox.Text = "paid" And ttprowcheck.Lock = "False" Then
 
-            StatusComboBox.Enabled = "False"
-            ComboBox1.Enabled = "False"
-            Payment_DateDateTimePicker.Enabled = "False"
-            TextBox1.Enabled = "False"
+            StatusComboBox.Enabled = False
+            ComboBox1.Enabled = False
+            Payment_DateDateTimePicker.Enabled = False
+            TextBox1.Enabled = False
         End If
         If StatusComboBox.Text = "pending" And ttprowcheck.Lock = "True" Then
 
-            StatusComboBox.Enabled = "True"
-            ComboBox1.Enabled = "False"
-            Payment_DateDateTimePicker.Enabled = "False"
+            StatusComboBox.Enabled = True
+            ComboBox1.Enabled = False
+            Payment_DateDateTimePicker.Enabled = False
         End If
 
 
@@ -133,15 +130,12 @@ Public Class frm_ttp_edit
         Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
         Dim ta As New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter
         If (oldstatus = "pending" Or oldstatus = "" Or oldstatus = "Payable_from") And (Newstatus = "paid" Or Newstatus = "insurance_return") Then
-            Dim insertdate As DateTime
             Dim description As String
             Dim Incomes_Expenses As String
             Dim PropertyID As Integer
             Dim paymentvalue As Double
             Dim paymentdescription As String
             Dim unitid As Integer
-            Dim paymentdate As Date?
-            paymentdate = Nothing
             If Not (DuedateDateTimePicker.Checked = True And Payment_DateDateTimePicker.Checked = True) Then
                 MsgBox("payment date is empty , please fill it before saving")
                 Exit Sub
@@ -156,14 +150,13 @@ Public Class frm_ttp_edit
             End If
 
 
-            insertdate = Me.Payment_DateDateTimePicker.Value
-            Dim taconrt2 As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
-            Dim tacontdr = taconrt2.GetDataBy(CInt(Me.FK2ContractsTextBox.Text))
-            unitid = tacontdr.Rows(0)("fk2unit")
-            Dim taunit2 As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
-            Dim tad = taunit2.GetDataByunitkey(CInt(unitid))
-            description = paymentdescription & "  contract Number  " & tacontdr.Rows(0)("Contract_Number")
-            PropertyID = CInt(tad.Rows(0)("PropertyID"))
+            Dim contractadapter As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
+            Dim contracts = contractadapter.GetDataBy(CInt(Me.FK2ContractsTextBox.Text))
+            unitid = contracts.Rows(0)("fk2unit")
+            Dim unitadapter As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
+            Dim units = unitadapter.GetDataByunitkey(unitid)
+            description = paymentdescription & "  contract Number  " & contracts.Rows(0)("Contract_Number")
+            PropertyID = CInt(units.Rows(0)("PropertyID"))
             ta.Insert(paymentvalue, Incomes_Expenses, description, 1, Now, PropertyID, unitid, "", CInt(Me.FK2ContractsTextBox.Text), 1, "1", Me.ComboBox1.SelectedText, Me.TextBox1.Text)
             Me.Button2.Text = "Close"
         End If
@@ -193,7 +186,6 @@ Public Class frm_ttp_edit
         Dim ta As New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter
 
         If (oldstatus = "pending" Or oldstatus = "" Or oldstatus = "Payable_from") And (Newstatus = "paid" Or (Newstatus = "insurance_return")) Then
-            Dim insertdate As DateTime
             Dim description As String
             Dim Incomes_Expenses As String
             Dim PropertyID As Integer
@@ -209,10 +201,10 @@ Public Class frm_ttp_edit
             ttprow.Lock = "False"
             ttprow.EndEdit()
 
-            Me.StatusComboBox.Enabled = "False"
-            Me.ComboBox1.Enabled = "False"
-            Me.Payment_DateDateTimePicker.Enabled = "False"
-            Me.TextBox1.Enabled = "False"
+            Me.StatusComboBox.Enabled = False
+            Me.ComboBox1.Enabled = False
+            Me.Payment_DateDateTimePicker.Enabled = False
+            Me.TextBox1.Enabled = False
             paymentdescription = Me.DescriptionTextBox.Text
             ' The text is converted to Double implicitly, so empty or non-numeric text throws.
             paymentvalue = Me.PaymnetvalueTextBox.Text
@@ -228,15 +220,15 @@ Public Class frm_ttp_edit
 
             Dim paymentdate As Date
             paymentdate = Me.Payment_DateDateTimePicker.Value
-            Dim taconrt2 As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
+            Dim contractadapter As New syvatiadbDataSetTableAdapters.tbl_contractTableAdapter
             ' Expects a contract row for this key. An empty result throws at Rows(0), and the same
             ' holds for the unit lookup.
-            Dim tacontdr = taconrt2.GetDataBy(CInt(Me.FK2ContractsTextBox.Text))
-            unitid = tacontdr.Rows(0)("fk2unit")
-            Dim taunit2 As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
-            Dim tad = taunit2.GetDataByunitkey(CInt(unitid))
-            description = paymentdescription & "  contract Number  " & tacontdr.Rows(0)("Contract_Number")
-            PropertyID = CInt(tad.Rows(0)("PropertyID"))
+            Dim contracts = contractadapter.GetDataBy(CInt(Me.FK2ContractsTextBox.Text))
+            unitid = contracts.Rows(0)("fk2unit")
+            Dim unitadapter As New syvatiadbDataSetTableAdapters.tbl_unitsTableAdapter
+            Dim units = unitadapter.GetDataByunitkey(unitid)
+            description = paymentdescription & "  contract Number  " & contracts.Rows(0)("Contract_Number")
+            PropertyID = CInt(units.Rows(0)("PropertyID"))
             ta.Insert(paymentvalue, Incomes_Expenses, description, 1, paymentdate, PropertyID, unitid, "", CInt(Me.FK2ContractsTextBox.Text), 1, "1", Me.ComboBox1.Text, Me.TextBox1.Text)
             Me.Button2.Text = "Close"
         End If
