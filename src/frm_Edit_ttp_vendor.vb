@@ -57,11 +57,11 @@ Public Class frm_Edit_ttp_vendor
                 'declare vars for insert 
                 Dim tblpaymenttrackTableAdapter As syvatia.syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter
                 Dim pay_date As Date
-                Dim [const] As String
-                Dim paymetType As String
+                Dim description As String
+                Dim paymentType As String
                 Dim property_num As Integer
                 Dim PayAmount As Double
-                Dim remaRKS As String
+                Dim remarks As String
 
                 ' Stops before any database write, so nothing is saved when the action date is
                 ' missing.
@@ -72,22 +72,22 @@ Public Class frm_Edit_ttp_vendor
 
 
                 tblpaymenttrackTableAdapter = New syvatia.syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter
-                remaRKS = Me.Action_DetailsTextBox.Text
+                remarks = Me.Action_DetailsTextBox.Text
 
                 ' An empty or non-numeric cost throws here, before the payment row is inserted.
                 PayAmount = CDbl(Me.CostTextBox.Text)
-                paymetType = "Expenses"
-                [const] = remaRKS & "  contract Number  " & Me.ContractIDComboBox.Text
+                paymentType = "Expenses"
+                description = remarks & "  contract Number  " & Me.ContractIDComboBox.Text
 
                 pay_date = CDate(IIf(Me.Action_DateDateTimePicker.Value = New Date, Now, Me.Action_DateDateTimePicker.Value))
                 property_num = CInt(Me.Cost_Center_IDComboBox.SelectedValue)
 
-                Dim shortint As Integer
-                shortint = CInt(Me.SubCost_CenterComboBox.SelectedValue)
+                Dim unitid As Integer
+                unitid = CInt(Me.SubCost_CenterComboBox.SelectedValue)
 
                 ' This insert goes straight to the database and is not part of the UpdateAll call
                 ' further down.
-                tblpaymenttrackTableAdapter.Insert(PayAmount, paymetType, [const], 1, pay_date, property_num, shortint, "", CInt(ContractIDComboBox.SelectedValue), 1, "1", "cash", "")
+                tblpaymenttrackTableAdapter.Insert(PayAmount, paymentType, description, 1, pay_date, property_num, unitid, "", CInt(ContractIDComboBox.SelectedValue), 1, "1", "cash", "")
 
                 'End of payment track 
                 '' update editing status 
@@ -96,7 +96,7 @@ Public Class frm_Edit_ttp_vendor
                 row.BeginEdit()
                 ' venordlock is a string column holding "False" or "True". It is bound to
                 ' Panel1.Enabled, so it decides whether the fields can be edited.
-                row.venordlock = CType(False, String)
+                row.venordlock = "False"
                 row.EndEdit()
                 Me.TblvendoraccountttpTableAdapter.Update(syvatiadbDataSet.tblvendoraccountttp)
 
@@ -110,26 +110,11 @@ Public Class frm_Edit_ttp_vendor
             If Me.OnAccountComboBox.SelectedItem = "Tenant" And Form_status = "Addnew" Then
                 Dim tblttpTableAdapter As New syvatia.syvatiadbDataSetTableAdapters.tblttpTableAdapter
                 Dim Action_d As String
-                Dim contract As String
-                Dim payy As Double
-                Dim py_date As Date
-                Dim property_num As Integer
-                Dim paymetType As String
-                property_num = CInt(Me.Cost_Center_IDComboBox.SelectedValue)
-                Dim shortintt As Integer
-                shortintt = CInt(Me.SubCost_CenterComboBox.SelectedValue)
+                Dim PayAmount As Double
                 Action_d = Me.Action_DetailsTextBox.Text
-                payy = CDbl(Me.CostTextBox.Text)
-                paymetType = "Expenses"
-                contract = Action_d & "  contract Number  " & Me.ContractIDComboBox.Text
-
-                py_date = CDate(IIf(Me.Action_DateDateTimePicker.Value = New Date, Now, Me.Action_DateDateTimePicker.Value))
-                Dim stat As String
-                stat = "pending"
-                Dim ordnumm As Date?
-                Dim ttp As String
-                ttp = "T"
-                tblttpTableAdapter.Insert(CInt(Me.ContractIDComboBox.SelectedValue), CDate(Me.Due_paidDateTimePicker.Value), CDec(payy), stat, ordnumm, Action_d, ttp, "", "", "True", "", "No")
+                PayAmount = CDbl(Me.CostTextBox.Text)
+                Dim nopaymentdate As Date?
+                tblttpTableAdapter.Insert(CInt(Me.ContractIDComboBox.SelectedValue), Me.Due_paidDateTimePicker.Value, CDec(PayAmount), "pending", nopaymentdate, Action_d, "T", "", "", "True", "", "No")
             End If
 
             'update editing status: a paid entry stays locked
