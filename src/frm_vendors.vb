@@ -25,15 +25,15 @@ Public Class frm_vendors
         Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
         Me.VendordsTableAdapter.Fill(Me.SyvatiadbDataSet.Vendords)
         Me.TblvendorsTableAdapter.Fill(Me.SyvatiadbDataSet.tblvendors)
-        Dim tblaccountno As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
-        Dim Tblperson As syvatiadbDataSet.tblvendorsDataTable
-        Tblperson = tblaccountno.GetData
+        Dim vendoradapter As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
+        Dim vendors As syvatiadbDataSet.tblvendorsDataTable
+        vendors = vendoradapter.GetData
         ' With no vendor rows the range is 0 To -1, and the loop runs zero times.
-        For rowcounter As Integer = 0 To 0 + (Tblperson.Rows.Count - 1)
+        For rowcounter As Integer = 0 To vendors.Rows.Count - 1
             Dim Nd As TreeNode
-            Nd = New TreeNode(Tblperson.Rows(rowcounter).Item("Vendorname"))
+            Nd = New TreeNode(vendors.Rows(rowcounter).Item("Vendorname"))
             Nd.Tag = "vendor"
-            Nd.Name = Tblperson.Rows(rowcounter).Item("Pk_tblvendors")
+            Nd.Name = vendors.Rows(rowcounter).Item("Pk_tblvendors")
             TreeView1.Nodes.Add(Nd)
         Next
     End Sub
@@ -53,15 +53,15 @@ Public Class frm_vendors
 
     Private Sub TblvendorsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
-        Dim tblaccountno As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
-        Dim Tblperson As syvatiadbDataSet.tblvendorsDataTable
-        Tblperson = tblaccountno.GetData
+        Dim vendoradapter As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
+        Dim vendors As syvatiadbDataSet.tblvendorsDataTable
+        vendors = vendoradapter.GetData
         Me.TreeView1.Nodes.Clear()
-        For rowcounter As Integer = 0 To 0 + (Tblperson.Rows.Count - 1)
+        For rowcounter As Integer = 0 To vendors.Rows.Count - 1
             Dim Nd As TreeNode
-            Nd = New TreeNode(Tblperson.Rows(rowcounter).Item("Vendorname"))
+            Nd = New TreeNode(vendors.Rows(rowcounter).Item("Vendorname"))
             Nd.Tag = "vendor"
-            Nd.Name = Tblperson.Rows(rowcounter).Item("Pk_tblvendors")
+            Nd.Name = vendors.Rows(rowcounter).Item("Pk_tblvendors")
             TreeView1.Nodes.Add(Nd)
         Next
     End Sub
@@ -116,19 +116,19 @@ Public Class frm_vendors
         'copy file to filder
         FileCopy(fpath, curr_dir & "/fil_img/" & fname)
         'write file into file database
-        Dim Tblvendors As syvatiadbDataSet.tblvendorsRow
-        Dim tblfile_file As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
-        Tblvendors = CType(TblvendorsBindingSource.Current, DataRowView).Row
-        Dim FK1key As Object = Tblvendors.pk_tblvendors
+        Dim vendorrow As syvatiadbDataSet.tblvendorsRow
+        Dim fileadapter As New syvatiadbDataSetTableAdapters.tblfile_fileTableAdapter
+        vendorrow = CType(TblvendorsBindingSource.Current, DataRowView).Row
+        Dim FK1key As Object = vendorrow.pk_tblvendors
         ' A negative key marks a vendor row not yet written to the database: its files are added
         ' once it is saved.
-        If Tblvendors.pk_tblvendors < 0 Then
+        If vendorrow.pk_tblvendors < 0 Then
             MsgBox("Save the vendor before adding its files")
             Exit Sub
         End If
         ' The stored path is relative to the working directory, matching where FileCopy put the
         ' file.
-        tblfile_file.Insert("files", 0, ".\fil_img\" & fname, "", "vendors", FK1key)
+        fileadapter.Insert("files", 0, ".\fil_img\" & fname, "", "vendors", FK1key)
 
         Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
     End Sub
@@ -144,45 +144,42 @@ Public Class frm_vendors
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim ss As String = ""
+        Dim filter As String = ""
         Dim i As Integer = 0
         ' Cells(0) is the hidden Pk2vendoraccountttp column, the first one added to the grid. With
-        ' no rows selected, ss stays empty and the report's filter is cleared.
+        ' no rows selected, filter stays empty and the report's filter is cleared.
         For Each row As System.Windows.Forms.DataGridViewRow In Me.VendordsDataGridView.SelectedRows
             If i = 0 Then
-                ss = " Pk2vendoraccountttp=" & row.Cells(0).Value
+                filter = " Pk2vendoraccountttp=" & row.Cells(0).Value
             Else
                 ' No space precedes "Or", so it sits right after the previous key, e.g.
                 ' "Pk2vendoraccountttp=5Or Pk2vendoraccountttp=7".
-                ss = ss & "Or Pk2vendoraccountttp=" & row.Cells(0).Value
+                filter = filter & "Or Pk2vendoraccountttp=" & row.Cells(0).Value
             End If
             i = i + 1
         Next
-        frm_rpt_v_voucher.QryvendorvoucherBindingSource.Filter = ss
+        frm_rpt_v_voucher.QryvendorvoucherBindingSource.Filter = filter
         frm_rpt_v_voucher.MdiParent = frm_masterv1
         frm_rpt_v_voucher.WindowState = FormWindowState.Maximized
         frm_rpt_v_voucher.Show()
-        ss = ""
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim accountfilter As String
-        Dim tblaccountno As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
-        Dim Tblperson
+        Dim vendoradapter As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
+        Dim vendors
         ' "All" is matched by displayed text. Any other choice passes the PKLookup value to
         ' GetDataBytype.
         If ComboBox1.Text = "All" Then
-            Tblperson = tblaccountno.GetData()
+            vendors = vendoradapter.GetData()
         Else
-            accountfilter = ComboBox1.SelectedValue
-            Tblperson = tblaccountno.GetDataBytype(ComboBox1.SelectedValue)
+            vendors = vendoradapter.GetDataBytype(ComboBox1.SelectedValue)
         End If
         Me.TreeView1.Nodes.Clear()
-        For rowcounter = 0 To 0 + (Tblperson.Rows.Count - 1)
+        For rowcounter = 0 To vendors.Rows.Count - 1
             Dim NewNode As TreeNode
-            NewNode = New TreeNode(Tblperson.Rows(rowcounter).Item("Vendorname"))
+            NewNode = New TreeNode(vendors.Rows(rowcounter).Item("Vendorname"))
             NewNode.Tag = "vendor"
-            NewNode.Name = Tblperson.Rows(rowcounter).Item("Pk_tblvendors")
+            NewNode.Name = vendors.Rows(rowcounter).Item("Pk_tblvendors")
             TreeView1.Nodes.Add(NewNode)
         Next
     End Sub
@@ -194,15 +191,15 @@ Public Class frm_vendors
         TblvendorsBindingSource.EndEdit()
         ' Only tblvendorsTableAdapter is set on the manager, so only vendor rows are written.
         Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
-        Dim tblaccountno As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
-        Dim Tblperson As syvatiadbDataSet.tblvendorsDataTable
-        Tblperson = tblaccountno.GetData
+        Dim vendoradapter As New syvatiadbDataSetTableAdapters.tblvendorsTableAdapter
+        Dim vendors As syvatiadbDataSet.tblvendorsDataTable
+        vendors = vendoradapter.GetData
         Me.TreeView1.Nodes.Clear()
-        For rowcounter As Integer = 0 To 0 + (Tblperson.Rows.Count - 1)
+        For rowcounter As Integer = 0 To vendors.Rows.Count - 1
             Dim Nd As TreeNode
-            Nd = New TreeNode(Tblperson.Rows(rowcounter).Item("Vendorname"))
+            Nd = New TreeNode(vendors.Rows(rowcounter).Item("Vendorname"))
             Nd.Tag = "vendor"
-            Nd.Name = Tblperson.Rows(rowcounter).Item("Pk_tblvendors")
+            Nd.Name = vendors.Rows(rowcounter).Item("Pk_tblvendors")
             TreeView1.Nodes.Add(Nd)
         Next
     End Sub
