@@ -52,7 +52,7 @@ Public Class frm_rpt_paymenttrk
     ''' All four tables are filled once here. Every later run only refilters this data, so rows
     ''' added afterwards do not appear until this DataSet is filled again.
     ''' </summary>
-    Private Sub frm_paymenttrk_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_rpt_paymenttrk_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.qry_fpositionTableAdapter.Fill(Me.SyvatiadbDataSet.qry_fposition)
 
         Me.TrackingduesTableAdapter.Fill(Me.SyvatiadbDataSet.Trackingdues)
@@ -134,18 +134,15 @@ Public Class frm_rpt_paymenttrk
                 ReportViewer1.Dock = DockStyle.Fill
                 ReportViewer1.Visible = True
 
-                Dim tempDs As New syvatiadbDataSet
-
-                Me.Payment_TrkTableAdapter.Fill(tempDs.payment_Trk)
                 Me.ReportViewer1.LocalReport.DataSources.Clear()
-                Dim rtempDs As New Microsoft.Reporting.WinForms.ReportDataSource
+                Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
                 ' This name must match the dataset name inside the RDLC, or the report finds no
                 ' data.
-                rtempDs.Name = "DataSet1"
+                reportsource.Name = "DataSet1"
                 ' The report reads through the binding source, so the filter set above decides
                 ' which rows it shows.
-                rtempDs.Value = Me.Payment_TrkBindingSource
-                Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs)
+                reportsource.Value = Me.Payment_TrkBindingSource
+                Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
                 Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.Report1.rdlc"
 
                 ReportViewer1.RefreshReport()
@@ -192,14 +189,12 @@ Public Class frm_rpt_paymenttrk
             ReportViewer1.Dock = DockStyle.Fill
             ReportViewer1.Visible = True
 
-            Dim tempDs1 As New syvatiadbDataSet
-            Me.TrackingduesTableAdapter.Fill(tempDs1.Trackingdues)
 
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs1 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs1.Name = "DataSet1"
-            rtempDs1.Value = Me.Duereport
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs1)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Duereport
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.rpt_tracking_dues_c.rdlc"
             ReportViewer1.RefreshReport()
             Me.ReportViewer1.RefreshReport()
@@ -243,14 +238,12 @@ Public Class frm_rpt_paymenttrk
             ReportViewer1.Dock = DockStyle.Fill
             ReportViewer1.Visible = True
 
-            Dim tempDs3 As New syvatiadbDataSet
-            Me.qry_fpositionTableAdapter.Fill(tempDs3.qry_fposition)
 
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs3 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs3.Name = "DataSet1"
-            rtempDs3.Value = Me.qry_fpositionBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs3)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.qry_fpositionBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.rpt_f_postion.rdlc"
             ReportViewer1.RefreshReport()
 
@@ -293,14 +286,12 @@ Public Class frm_rpt_paymenttrk
             ReportViewer1.Dock = DockStyle.Fill
             ReportViewer1.Visible = True
 
-            Dim tempDs4 As New syvatiadbDataSet
-            Me.qry_fpositionTableAdapter.Fill(tempDs4.qry_fposition)
 
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs4 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs4.Name = "DataSet1"
-            rtempDs4.Value = Me.qry_fpositionBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs4)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.qry_fpositionBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.Srpt_f_postion.rdlc"
             ReportViewer1.RefreshReport()
 
@@ -349,15 +340,13 @@ Public Class frm_rpt_paymenttrk
             ReportViewer1.Dock = DockStyle.Fill
             ReportViewer1.Visible = True
 
-            Dim tempDs1 As New syvatiadbDataSet
-            Me.TrackingduesTableAdapter.Fill(tempDs1.Trackingdues)
 
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs1 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs1.Name = "DataSet1"
-            rtempDs1.Value = Me.Duereport
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Duereport
 
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs1)
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.rpt_tracking_dues_c.rdlc"
             ReportViewer1.RefreshReport()
             Me.ReportViewer1.RefreshReport()
@@ -407,13 +396,11 @@ Public Class frm_rpt_paymenttrk
 
             End If
 
-            Dim tempDs2 As New syvatiadbDataSet
-            Me.Expenses_accureTableAdapter.Fill(tempDs2.expenses_accure)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs2 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs2.Name = "DataSet1"
-            rtempDs2.Value = Me.Expenses_accureBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs2)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Expenses_accureBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.expenses_accure.rdlc"
             ReportViewer1.RefreshReport()
 
@@ -477,13 +464,11 @@ Public Class frm_rpt_paymenttrk
                 Me.Payment_TrkBindingSource.Filter = (Filter1)
 
             End If
-            Dim tempDs As New syvatiadbDataSet
-            Me.Payment_TrkTableAdapter.Fill(tempDs.payment_Trk)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs.Name = "DataSet1"
-            rtempDs.Value = Me.Payment_TrkBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Payment_TrkBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.Report1.rdlc"
             ReportViewer1.RefreshReport()
         End If
@@ -526,15 +511,13 @@ Public Class frm_rpt_paymenttrk
             End If
 
 
-            Dim tempDs1 As New syvatiadbDataSet
-            Me.TrackingduesTableAdapter.Fill(tempDs1.Trackingdues)
 
             Me.ReportViewer1.LocalReport.DataSources.Clear()
 
-            Dim rtempDs1 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs1.Name = "DataSet1"
-            rtempDs1.Value = Me.Duereport
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs1)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Duereport
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.rpt_tracking_dues_c.rdlc"
             ReportViewer1.RefreshReport()
         End If
@@ -572,13 +555,11 @@ Public Class frm_rpt_paymenttrk
 
                 Me.qry_fpositionBindingSource.Filter = (Filter1)
             End If
-            Dim tempDs3 As New syvatiadbDataSet
-            Me.qry_fpositionTableAdapter.Fill(tempDs3.qry_fposition)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs3 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs3.Name = "DataSet1"
-            rtempDs3.Value = Me.qry_fpositionBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs3)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.qry_fpositionBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.rpt_f_postion.rdlc"
             ReportViewer1.RefreshReport()
         End If
@@ -614,13 +595,11 @@ Public Class frm_rpt_paymenttrk
 
                 Me.qry_fpositionBindingSource.Filter = (Filter1)
             End If
-            Dim tempDs4 As New syvatiadbDataSet
-            Me.qry_fpositionTableAdapter.Fill(tempDs4.qry_fposition)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs4 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs4.Name = "DataSet1"
-            rtempDs4.Value = Me.qry_fpositionBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs4)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.qry_fpositionBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.Srpt_f_postion.rdlc"
             ReportViewer1.RefreshReport()
         End If
@@ -661,13 +640,11 @@ Public Class frm_rpt_paymenttrk
             End If
 
 
-            Dim tempDs1 As New syvatiadbDataSet
-            Me.TrackingduesTableAdapter.Fill(tempDs1.Trackingdues)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs1 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs1.Name = "DataSet1"
-            rtempDs1.Value = Me.Duereport
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs1)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Duereport
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.rpt_tracking_dues_c.rdlc"
             ReportViewer1.RefreshReport()
         End If
@@ -710,13 +687,11 @@ Public Class frm_rpt_paymenttrk
 
             End If
 
-            Dim tempDs2 As New syvatiadbDataSet
-            Me.Expenses_accureTableAdapter.Fill(tempDs2.expenses_accure)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            Dim rtempDs2 As New Microsoft.Reporting.WinForms.ReportDataSource
-            rtempDs2.Name = "DataSet1"
-            rtempDs2.Value = Me.Expenses_accureBindingSource
-            Me.ReportViewer1.LocalReport.DataSources.Add(rtempDs2)
+            Dim reportsource As New Microsoft.Reporting.WinForms.ReportDataSource
+            reportsource.Name = "DataSet1"
+            reportsource.Value = Me.Expenses_accureBindingSource
+            Me.ReportViewer1.LocalReport.DataSources.Add(reportsource)
             Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "syvatia.expenses_accure.rdlc"
             ReportViewer1.RefreshReport()
         End If
