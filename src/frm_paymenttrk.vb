@@ -37,13 +37,12 @@ Public Class frm_paymenttrk
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim totalrows = Payment_TrkDataGridView.SelectedRows.Count
         For Each row In Payment_TrkDataGridView.SelectedRows
             ' Each selected row is deleted by its hidden pkrep key, one adapter call per row. The
             ' payments and the tree are reloaded afterwards.
             Dim deleterep As Integer = row.cells("pkrep").value
-            Dim deletepaymentmodal As New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter()
-            deletepaymentmodal.Delete(deleterep)
+            Dim paymentadapter As New syvatiadbDataSetTableAdapters.tbl_paymenttrackTableAdapter()
+            paymentadapter.Delete(deleterep)
 
         Next
         Payment_TrkTableAdapter.Fill(SyvatiadbDataSet.payment_Trk)

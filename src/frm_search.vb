@@ -2,7 +2,7 @@ Public Class frm_search
     ''' <summary>
     ''' Set to 1 while this form is driving the main tree's selection.
     ''' </summary>
-    Public seacher As Integer = 0
+    Public searcher As Integer = 0
 
     ''' <summary>
     ''' Escapes text for a DataView LIKE filter: "*", "%", "[" and "]" are wrapped in brackets so
@@ -90,15 +90,15 @@ Public Class frm_search
     Private Sub Qry_searchDataGridView_CellDoubleClick(sender As System.Object, _
                                 e As System.Windows.Forms.DataGridViewCellEventArgs) _
             Handles Qry_searchDataGridView.CellDoubleClick
-        seacher = 1
+        searcher = 1
 
         ' Any error, such as no tree row for the key at Rows(0), jumps to err, which resets
-        ' seacher too.
+        ' searcher too.
         On Error GoTo err
 
         Dim dttreeTableAdapter As New syvatiadbDataSetTableAdapters.tbl_treeviewTableAdapter
-        Dim data1
-        Dim pk = ""
+        Dim treerows
+        Dim fullpath = ""
         Dim key As String
 
         Select Case Qry_searchDataGridView.Columns(e.ColumnIndex).Name
@@ -108,40 +108,40 @@ Public Class frm_search
                 ' Pktenant, 2 PKcompanyInfo, 9 pkunits, 11 ID), so reordering columns changes
                 ' which key is looked up.
                 key = Qry_searchDataGridView.Rows(e.RowIndex).Cells(2).Value
-                data1 = dttreeTableAdapter.GetDataBykey("Company", key)
+                treerows = dttreeTableAdapter.GetDataBykey("Company", key)
 
                 ' The "level" value is compared against TreeNode.FullPath, so it must hold the
                 ' node's full path, not just its text.
-                pk = data1.Rows(0).Item("level")
+                fullpath = treerows.Rows(0).Item("level")
 
             Case "PropertynameDataGridViewTextBoxColumn"
                 key = Qry_searchDataGridView.Rows(e.RowIndex).Cells(11).Value
-                data1 = dttreeTableAdapter.GetDataBykey("Building", key)
+                treerows = dttreeTableAdapter.GetDataBykey("Building", key)
 
-                pk = data1.Rows(0).Item("level")
+                fullpath = treerows.Rows(0).Item("level")
 
             Case "FlatNumberDataGridViewTextBoxColumn"
                 key = Qry_searchDataGridView.Rows(e.RowIndex).Cells(9).Value
-                data1 = dttreeTableAdapter.GetDataBykey("unit", key)
+                treerows = dttreeTableAdapter.GetDataBykey("unit", key)
 
-                pk = data1.Rows(0).Item("level")
+                fullpath = treerows.Rows(0).Item("level")
 
             Case "ContractNumberDataGridViewTextBoxColumn"
                 key = Qry_searchDataGridView.Rows(e.RowIndex).Cells(0).Value
-                data1 = dttreeTableAdapter.GetDataBykey("Contract", key)
+                treerows = dttreeTableAdapter.GetDataBykey("Contract", key)
 
-                pk = data1.Rows(0).Item("level")
+                fullpath = treerows.Rows(0).Item("level")
 
             Case "TelantsNameDataGridViewTextBoxColumn"
                 key = Qry_searchDataGridView.Rows(e.RowIndex).Cells(1).Value
-                data1 = dttreeTableAdapter.GetDataBykey("tenant", key)
+                treerows = dttreeTableAdapter.GetDataBykey("tenant", key)
 
-                pk = data1.Rows(0).Item("level")
+                fullpath = treerows.Rows(0).Item("level")
 
         End Select
-        seacher = 1
+        searcher = 1
 
-        Dim thisNode = FindNode(frm_masterv1.TreeView1.Nodes, pk)
+        Dim thisNode = FindNode(frm_masterv1.TreeView1.Nodes, fullpath)
 
         ' Clearing first makes the next assignment a change even when the same node is already
         ' selected. A column with no node leaves the selection as it is.
@@ -150,10 +150,10 @@ Public Class frm_search
             frm_masterv1.TreeView1.SelectedNode = thisNode
         End If
 
-        seacher = 0
+        searcher = 0
 
 err:
-        seacher = 0
+        searcher = 0
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Public Class tenant_dues
         ' Fill comes first, because Current and both filters read the loaded rows.
         Me.Qry_tenant_duesTableAdapter.Fill(Me.SyvatiadbDataSet.qry_tenant_dues)
     
-        Dim datedifference As String
+        Dim threedayslater As String
         Dim datenow As String
         Dim status As String
         If Me.Qry_tenant_duesBindingSource.Current IsNot Nothing Then
@@ -13,13 +13,13 @@ Public Class tenant_dues
         End If
 
         ' The invariant MM/dd/yyyy form is what #...# date literals in filter expressions need.
-        datedifference = DateAdd(DateInterval.Day, 3, Now()).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        threedayslater = DateAdd(DateInterval.Day, 3, Now()).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
        
         datenow = Now.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
 
         ' Both grids view one table through separate binding sources; this one keeps pending
         ' unpaid dues strictly between now and three days later.
-        Qry_tenant_duesBindingSourceby3.Filter = "ttpstatus='pending' and (Payment_Date IS NULL) AND (Duedate < #" & datedifference & "#)AND (Duedate > #" & datenow & "#)"
+        Qry_tenant_duesBindingSourceby3.Filter = "ttpstatus='pending' and (Payment_Date IS NULL) AND (Duedate < #" & threedayslater & "#)AND (Duedate > #" & datenow & "#)"
         Qry_tenant_duesBindingSource.Filter = "ttpstatus='pending' and (Payment_Date IS NULL) AND (Duedate <= #" & datenow & "#) "
     End Sub
 End Class

@@ -150,11 +150,11 @@ Public Class SearchTests
         Assert.Equal("Beta\Block\B1 Occupied\C-2", selected("ContractNumberDataGridViewTextBoxColumn"))
         Assert.Equal("Beta\Block\B1 Occupied\C-2\O'Neil 50%", selected("TelantsNameDataGridViewTextBoxColumn"))
         Assert.Equal("3", main.last_select_Unit)
-        Assert.Equal(0, screen.seacher)
+        Assert.Equal(0, screen.searcher)
         ' A row header has no column: nothing is found, and the search no longer drives the tree.
         screen.GetType().GetMethod("Qry_searchDataGridView_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(screen, {grid, New DataGridViewCellEventArgs(-1, 0)})
-        Assert.Equal(0, screen.seacher)
+        Assert.Equal(0, screen.searcher)
     End Sub
 End Class
 
