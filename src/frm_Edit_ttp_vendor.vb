@@ -1,5 +1,5 @@
 Public Class frm_Edit_ttp_vendor
-    Public vn As Integer
+    Public vendorkey As Integer
     Public Runform As Integer
     Dim old_status As String
     Dim old_onaccount As String
@@ -23,9 +23,9 @@ Public Class frm_Edit_ttp_vendor
         Me.Tbl_unitsTableAdapter.Fill(Me.SyvatiadbDataSet.tbl_units)
         Me.TblbuildingsTableAdapter.Fill(Me.SyvatiadbDataSet.tblbuildings)
         Me.TbllookupTableAdapter.Fill(Me.SyvatiadbDataSet.tbllookup)
-        ' Set the filter before Fill so only the entry picked in the vendor list (frm_vendors.sn)
-        ' is shown.
-        Me.TblvendoraccountttpBindingSource.Filter = "Pk2vendoraccountttp = " & frm_vendors.sn
+        ' Set the filter before Fill so only the entry picked in the vendor list
+        ' (frm_vendors.workorderkey) is shown.
+        Me.TblvendoraccountttpBindingSource.Filter = "Pk2vendoraccountttp = " & frm_vendors.workorderkey
         Me.TblvendoraccountttpTableAdapter.Fill(Me.SyvatiadbDataSet.tblvendoraccountttp)
         '' action sub type combo box
         Me.TbllookupBindingSource.Filter = "[category]='Action_Subtype'"
@@ -104,7 +104,7 @@ Public Class frm_Edit_ttp_vendor
             End If
             ''passing parameters to frm_vendor.datagridview
 
-            vn = CInt(frm_vendors.Pk_tblvendorsTextBox.Text)
+            vendorkey = CInt(frm_vendors.Pk_tblvendorsTextBox.Text)
             Runform = 1
             ''insert to tbltenants statment 
             If Me.OnAccountComboBox.SelectedItem = "Tenant" And Form_status = "Addnew" Then
@@ -129,7 +129,7 @@ Public Class frm_Edit_ttp_vendor
             If Runform = 1 Then
                 ' Reapply the parent filter to this vendor so its list shows the same vendor once
                 ' it is refilled.
-                frm_vendors.VendordsBindingSource.Filter = "VendorID = " & vn
+                frm_vendors.VendordsBindingSource.Filter = "VendorID = " & vendorkey
                 Runform = 0
             End If
 

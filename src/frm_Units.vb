@@ -54,7 +54,7 @@ Public Class frm_Units
     End Sub
 
     Private Sub Tbl_unitsBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles Tbl_unitsBindingSource.CurrentChanged
-        Me.Tblfile_fileBindingSource.Filter = "fk2key=" & CStr(Units_filter) & " and file_type ='files' and file_kind='units'"
+        Me.Tblfile_fileBindingSource.Filter = "fk2key=" & Units_filter & " and file_type ='files' and file_kind='units'"
         Me.Tblfile_fileTableAdapter.Fill(Me.SyvatiadbDataSet.tblfile_file)
 
     End Sub

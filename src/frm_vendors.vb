@@ -1,5 +1,5 @@
 Public Class frm_vendors
-    Public sn As Integer
+    Public workorderkey As Integer
 
     ''' <summary>Before a save: each bound control's value goes to its row, as on .NET (MonoBindings).</summary>
     Public Shadows Function Validate() As Boolean
@@ -16,7 +16,7 @@ Public Class frm_vendors
         ' again.
         If frm_Edit_ttp_vendor.Runform = 1 Then
             VendordsTableAdapter.Fill(SyvatiadbDataSet.Vendords)
-            VendordsBindingSource.Filter = "VendorID = " & frm_Edit_ttp_vendor.vn
+            VendordsBindingSource.Filter = "VendorID = " & frm_Edit_ttp_vendor.vendorkey
             frm_Edit_ttp_vendor.Runform = 0
         End If
     End Sub
@@ -81,16 +81,16 @@ Public Class frm_vendors
 
     Private Sub VendordsDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VendordsDataGridView.CellDoubleClick
         ' The placeholder row opens the edit form in add mode. A real row puts its hidden key into
-        ' sn. A double-click on a header opens nothing.
+        ' workorderkey. A double-click on a header opens nothing.
         If e.RowIndex < 0 Then Exit Sub
         If VendordsDataGridView.CurrentRow.IsNewRow Then
             ' No key of an order opened before: the edit form shows the new order alone.
-            Me.sn = 0
+            Me.workorderkey = 0
             frm_Edit_ttp_vendor.form2status = "Add_new"
             frm_Edit_ttp_vendor.Show()
             frm_Edit_ttp_vendor.TblvendoraccountttpBindingSource.AddNew()
         Else
-            Me.sn = Me.VendordsDataGridView.Rows(e.RowIndex).Cells("Pk2vendoraccountttp").Value
+            Me.workorderkey = Me.VendordsDataGridView.Rows(e.RowIndex).Cells("Pk2vendoraccountttp").Value
             frm_Edit_ttp_vendor.Show()
         End If
         ' This runs in both branches, after the edit form is shown.
