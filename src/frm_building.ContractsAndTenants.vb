@@ -86,9 +86,9 @@ Partial Public Class frm_building
                 st = ttp.GetDataBypending(PKcontractTextBox.Text)
                 If st.Rows.Count <> 0 Then
                     MsgBox("You can not close the contract because till you have pending payment please solve this issue")
-                    ' Keeps the status saved and skips the unit and tenant changes, but still
-                    ' falls through to UpdateAll below, so other edits on the form are saved.
-                    x("Status") = x("Status", DataRowVersion.Original)
+                    ' Puts the saved status back in its box, which the Validate below writes with
+                    ' the form's other edits; skips the unit and tenant changes.
+                    StatusComboBox.SelectedValue = x("Status", DataRowVersion.Original)
                     GoTo 10
                 End If
 

@@ -150,6 +150,19 @@ Public Class BuildingTests
         Assert.Equal({"You can not close the contract because till you have pending payment please solve this issue"}, texts)
         Assert.Equal({"Occupied", "2", "9"}, {db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString, db.Scalar("SELECT Status FROM tbl_contract WHERE PKcontract = 4").ToString})
         Assert.Equal(9, screen.StatusComboBox.SelectedValue)
+        ' Refused after other edits, in either order: the box left with the focus is saved too,
+        ' and in a new visit the row is being edited when the status is picked.
+        Enter(screen.StatusComboBox, "SelectedValue", 2)
+        screen.Remarks_ContractTextBox.Text = "close tried"
+        TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick())
+        Assert.Equal({"9", "close tried"}, {db.Scalar("SELECT Status FROM tbl_contract WHERE PKcontract = 4").ToString, db.Scalar("SELECT Remarks_Contract FROM tbl_contract WHERE PKcontract = 4")})
+        Assert.Equal(9, screen.StatusComboBox.SelectedValue)
+        Open("Alpha", "Tower", "A2 Vacant", "C-4")
+        Enter(screen.TotalcostTextBox, "Text", "18005")
+        Pick(screen.StatusComboBox, "Closed")
+        TestDb.Answering(Sub() screen.ToolStripButton28.PerformClick())
+        Assert.Equal({"9", "18005", "Occupied", "2"}, {db.Scalar("SELECT Status FROM tbl_contract WHERE PKcontract = 4").ToString, db.Scalar("SELECT Totalcost FROM tbl_contract WHERE PKcontract = 4").ToString, db.Scalar("SELECT Unit_status FROM tbl_units WHERE pkunits = 2"), db.Scalar("SELECT fk_flat FROM tbltenants WHERE Pktenants = 3").ToString})
+        Assert.Equal(9, screen.StatusComboBox.SelectedValue)
 
         db.Execute("UPDATE tblttp SET Status = 'paid' WHERE FK2Contracts = 4")
         screen.StatusComboBox.SelectedValue = 2
