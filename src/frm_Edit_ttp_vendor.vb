@@ -117,6 +117,9 @@ Public Class frm_Edit_ttp_vendor
                 tblttpTableAdapter.Insert(CInt(Me.ContractIDComboBox.SelectedValue), Me.Due_paidDateTimePicker.Value, CDec(PayAmount), "pending", nopaymentdate, Action_d, "T", "", "", "True", "", "No")
             End If
 
+            ' Validate pushes pending control edits into the row before its lock is set, so that
+            ' UpdateAll saves them and the lock stands.
+            Me.Validate()
             'update editing status: a paid entry stays locked
             Dim row2 As syvatiadbDataSet.tblvendoraccountttpRow
             row2 = CType(CType(Me.TblvendoraccountttpBindingSource.Current, DataRowView).Row, syvatiadbDataSet.tblvendoraccountttpRow)
@@ -133,9 +136,6 @@ Public Class frm_Edit_ttp_vendor
                 Runform = 0
             End If
 
-            ' Validate and EndEdit push pending control edits into the row, so UpdateAll saves
-            ' them.
-            Me.Validate()
             Me.TblvendoraccountttpBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SyvatiadbDataSet)
             Form_status = ""

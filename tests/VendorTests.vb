@@ -235,7 +235,7 @@ Public Class VendorTests
     End Sub
 
     <Fact>
-    Public Sub A_new_work_order_saved_paid_after_a_paid_one_was_opened_records_its_expense()
+    Public Sub A_new_work_order_saved_paid_after_a_paid_one_was_opened_records_its_expense_and_reopens_locked()
         db.Execute("UPDATE tblvendoraccountttp SET payment_Status = 'paid' WHERE Pk2vendoraccountttp = 1")
         screen.TreeView1.SelectedNode = screen.TreeView1.Nodes(0)
         OpenWorkOrder(0).Button2.PerformClick()
@@ -245,6 +245,8 @@ Public Class VendorTests
         Enter(edit.Due_paidDateTimePicker, "Checked", True)
         edit.Button1.PerformClick()
         Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM tbl_paymenttrack WHERE Cost = 80 AND Action_Details LIKE 'boiler  contract Number%'"))
+        Assert.Equal("False", db.Scalar("SELECT venordlock FROM tblvendoraccountttp WHERE Action_Details = 'boiler'"))
+        Assert.False(OpenWorkOrder(3).Panel1.Enabled)
     End Sub
 
     <Fact>
